@@ -1,0 +1,399 @@
+Partial Class Edifici_strategici
+    Inherits System.Windows.Forms.Form
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla nell'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Edifici_strategici))
+        Me.DTGedifici = New System.Windows.Forms.DataGridView()
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip()
+        Me.BTTmodifica = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BTTelimina = New System.Windows.Forms.ToolStripButton()
+        Me.TXBrich = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.TXBcodice_ES = New System.Windows.Forms.TextBox()
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
+        Me.TSBaggiungi = New System.Windows.Forms.ToolStripButton()
+        Me.TSBimporta = New System.Windows.Forms.ToolStripButton()
+        Me.TSBstampa = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.TSBcartella = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.TSBmanuale = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.TSBmanualeCLE = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSBistruzioni = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSBinfo = New System.Windows.Forms.ToolStripButton()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.TSMFile = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSMaggiungi = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSMimporta = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSMstampa = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.TSMcartella = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSMHelp = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TSMinfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TXBid_cle = New System.Windows.Forms.TextBox()
+        Me.DTGnascosto = New System.Windows.Forms.DataGridView()
+        CType(Me.DTGedifici, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ToolStrip3.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
+        CType(Me.DTGnascosto, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DTGedifici
+        '
+        Me.DTGedifici.AllowUserToAddRows = False
+        Me.DTGedifici.AllowUserToDeleteRows = False
+        Me.DTGedifici.AllowUserToOrderColumns = True
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DTGedifici.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.DTGedifici.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopLeft
+        DataGridViewCellStyle4.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle4.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle4.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle4.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DTGedifici.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle4
+        Me.DTGedifici.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DTGedifici.Location = New System.Drawing.Point(12, 74)
+        Me.DTGedifici.MultiSelect = False
+        Me.DTGedifici.Name = "DTGedifici"
+        Me.DTGedifici.ReadOnly = True
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DTGedifici.RowHeadersDefaultCellStyle = DataGridViewCellStyle2
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DTGedifici.RowsDefaultCellStyle = DataGridViewCellStyle3
+        Me.DTGedifici.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DTGedifici.Size = New System.Drawing.Size(743, 412)
+        Me.DTGedifici.TabIndex = 0
+        '
+        'ToolStrip3
+        '
+        Me.ToolStrip3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ToolStrip3.BackColor = System.Drawing.SystemColors.Control
+        Me.ToolStrip3.Dock = System.Windows.Forms.DockStyle.None
+        Me.ToolStrip3.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip3.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip3.ImageScalingSize = New System.Drawing.Size(25, 25)
+        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BTTmodifica, Me.ToolStripSeparator6, Me.BTTelimina})
+        Me.ToolStrip3.Location = New System.Drawing.Point(580, 489)
+        Me.ToolStrip3.Name = "ToolStrip3"
+        Me.ToolStrip3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ToolStrip3.Size = New System.Drawing.Size(175, 32)
+        Me.ToolStrip3.TabIndex = 71
+        Me.ToolStrip3.Text = "ToolStrip3"
+        '
+        'BTTmodifica
+        '
+        Me.BTTmodifica.Enabled = False
+        Me.BTTmodifica.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BTTmodifica.Image = My.Resources.Resources.modifica
+        Me.BTTmodifica.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BTTmodifica.Name = "BTTmodifica"
+        Me.BTTmodifica.ShowDropDownArrow = False
+        Me.BTTmodifica.Size = New System.Drawing.Size(88, 29)
+        Me.BTTmodifica.Text = "&Modifica"
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 32)
+        '
+        'BTTelimina
+        '
+        Me.BTTelimina.Enabled = False
+        Me.BTTelimina.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BTTelimina.Image = CType(resources.GetObject("BTTelimina.Image"), System.Drawing.Image)
+        Me.BTTelimina.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BTTelimina.Name = "BTTelimina"
+        Me.BTTelimina.Size = New System.Drawing.Size(78, 29)
+        Me.BTTelimina.Text = "&Elimina"
+        '
+        'TXBrich
+        '
+        Me.TXBrich.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.TXBrich.BackColor = System.Drawing.SystemColors.Window
+        Me.TXBrich.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TXBrich.Location = New System.Drawing.Point(150, 495)
+        Me.TXBrich.Margin = New System.Windows.Forms.Padding(2)
+        Me.TXBrich.Name = "TXBrich"
+        Me.TXBrich.ReadOnly = True
+        Me.TXBrich.Size = New System.Drawing.Size(40, 25)
+        Me.TXBrich.TabIndex = 1
+        Me.TXBrich.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label6
+        '
+        Me.Label6.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(11, 497)
+        Me.Label6.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(134, 17)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = "Numero di schede ES"
+        '
+        'TXBcodice_ES
+        '
+        Me.TXBcodice_ES.Location = New System.Drawing.Point(399, 494)
+        Me.TXBcodice_ES.Name = "TXBcodice_ES"
+        Me.TXBcodice_ES.Size = New System.Drawing.Size(107, 25)
+        Me.TXBcodice_ES.TabIndex = 74
+        Me.TXBcodice_ES.Visible = False
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.AutoSize = False
+        Me.ToolStrip2.BackColor = System.Drawing.SystemColors.Control
+        Me.ToolStrip2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip2.ImageScalingSize = New System.Drawing.Size(30, 30)
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBaggiungi, Me.TSBimporta, Me.TSBstampa, Me.ToolStripSeparator3, Me.TSBcartella, Me.ToolStripSeparator2, Me.TSBmanuale, Me.TSBinfo})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 25)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.ToolStrip2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.ToolStrip2.Size = New System.Drawing.Size(767, 35)
+        Me.ToolStrip2.TabIndex = 78
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'TSBaggiungi
+        '
+        Me.TSBaggiungi.Image = My.Resources.Resources.new_1
+        Me.TSBaggiungi.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBaggiungi.Name = "TSBaggiungi"
+        Me.TSBaggiungi.Size = New System.Drawing.Size(94, 32)
+        Me.TSBaggiungi.Text = "Aggiungi"
+        '
+        'TSBimporta
+        '
+        Me.TSBimporta.Image = My.Resources.Resources.box_download_48
+        Me.TSBimporta.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBimporta.Name = "TSBimporta"
+        Me.TSBimporta.Size = New System.Drawing.Size(88, 32)
+        Me.TSBimporta.Text = "Importa"
+        '
+        'TSBstampa
+        '
+        Me.TSBstampa.Image = My.Resources.Resources.printer_48
+        Me.TSBstampa.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBstampa.Name = "TSBstampa"
+        Me.TSBstampa.Size = New System.Drawing.Size(116, 32)
+        Me.TSBstampa.Text = "Stampa tutte"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 35)
+        '
+        'TSBcartella
+        '
+        Me.TSBcartella.Image = My.Resources.Resources.Folder_blu_2
+        Me.TSBcartella.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBcartella.Name = "TSBcartella"
+        Me.TSBcartella.Size = New System.Drawing.Size(133, 32)
+        Me.TSBcartella.Text = "Cartella stampe"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 35)
+        '
+        'TSBmanuale
+        '
+        Me.TSBmanuale.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBmanualeCLE, Me.TSBistruzioni})
+        Me.TSBmanuale.Image = My.Resources.Resources.manuale
+        Me.TSBmanuale.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBmanuale.Name = "TSBmanuale"
+        Me.TSBmanuale.ShowDropDownArrow = False
+        Me.TSBmanuale.Size = New System.Drawing.Size(92, 32)
+        Me.TSBmanuale.Text = "Manuale"
+        '
+        'TSBmanualeCLE
+        '
+        Me.TSBmanualeCLE.Name = "TSBmanualeCLE"
+        Me.TSBmanualeCLE.Size = New System.Drawing.Size(209, 22)
+        Me.TSBmanualeCLE.Text = "Manuale SoftCLE"
+        '
+        'TSBistruzioni
+        '
+        Me.TSBistruzioni.Name = "TSBistruzioni"
+        Me.TSBistruzioni.Size = New System.Drawing.Size(209, 22)
+        Me.TSBistruzioni.Text = "Istruzioni e schede CLE"
+        '
+        'TSBinfo
+        '
+        Me.TSBinfo.Image = My.Resources.Resources.info
+        Me.TSBinfo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBinfo.Name = "TSBinfo"
+        Me.TSBinfo.Size = New System.Drawing.Size(114, 32)
+        Me.TSBinfo.Text = "Informazioni"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.BackColor = System.Drawing.SystemColors.Control
+        Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMFile, Me.TSMHelp})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
+        Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.MenuStrip1.Size = New System.Drawing.Size(767, 25)
+        Me.MenuStrip1.TabIndex = 77
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'TSMFile
+        '
+        Me.TSMFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMaggiungi, Me.TSMimporta, Me.TSMstampa, Me.ToolStripSeparator1, Me.TSMcartella})
+        Me.TSMFile.Name = "TSMFile"
+        Me.TSMFile.Size = New System.Drawing.Size(34, 21)
+        Me.TSMFile.Text = "&ES"
+        '
+        'TSMaggiungi
+        '
+        Me.TSMaggiungi.Image = My.Resources.Resources.new_1
+        Me.TSMaggiungi.Name = "TSMaggiungi"
+        Me.TSMaggiungi.Size = New System.Drawing.Size(167, 22)
+        Me.TSMaggiungi.Text = "&Aggiungi"
+        '
+        'TSMimporta
+        '
+        Me.TSMimporta.Image = My.Resources.Resources.box_download_48
+        Me.TSMimporta.Name = "TSMimporta"
+        Me.TSMimporta.Size = New System.Drawing.Size(167, 22)
+        Me.TSMimporta.Text = "&Importa"
+        '
+        'TSMstampa
+        '
+        Me.TSMstampa.Image = My.Resources.Resources.printer_48piccolo
+        Me.TSMstampa.Name = "TSMstampa"
+        Me.TSMstampa.Size = New System.Drawing.Size(167, 22)
+        Me.TSMstampa.Text = "&Stampa tutte"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(164, 6)
+        '
+        'TSMcartella
+        '
+        Me.TSMcartella.Image = My.Resources.Resources.Folder_blu
+        Me.TSMcartella.Name = "TSMcartella"
+        Me.TSMcartella.Size = New System.Drawing.Size(167, 22)
+        Me.TSMcartella.Text = "&Cartella stampe"
+        '
+        'TSMHelp
+        '
+        Me.TSMHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.TSMinfo})
+        Me.TSMHelp.Name = "TSMHelp"
+        Me.TSMHelp.Size = New System.Drawing.Size(47, 21)
+        Me.TSMHelp.Text = "&Help"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripMenuItem3})
+        Me.ToolStripMenuItem1.Image = My.Resources.Resources.manuale
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(148, 22)
+        Me.ToolStripMenuItem1.Text = "Manuale"
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(209, 22)
+        Me.ToolStripMenuItem2.Text = "Manuale SoftCLE"
+        '
+        'ToolStripMenuItem3
+        '
+        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
+        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(209, 22)
+        Me.ToolStripMenuItem3.Text = "Istruzioni e schede CLE"
+        '
+        'TSMinfo
+        '
+        Me.TSMinfo.Image = My.Resources.Resources.info
+        Me.TSMinfo.Name = "TSMinfo"
+        Me.TSMinfo.Size = New System.Drawing.Size(148, 22)
+        Me.TSMinfo.Text = "Informazioni"
+        '
+        'TXBid_cle
+        '
+        Me.TXBid_cle.Location = New System.Drawing.Point(264, 495)
+        Me.TXBid_cle.Name = "TXBid_cle"
+        Me.TXBid_cle.Size = New System.Drawing.Size(100, 25)
+        Me.TXBid_cle.TabIndex = 80
+        Me.TXBid_cle.Visible = False
+        '
+        'DTGnascosto
+        '
+        Me.DTGnascosto.AllowUserToAddRows = False
+        Me.DTGnascosto.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DTGnascosto.Location = New System.Drawing.Point(796, 74)
+        Me.DTGnascosto.Name = "DTGnascosto"
+        Me.DTGnascosto.RowTemplate.Height = 24
+        Me.DTGnascosto.Size = New System.Drawing.Size(434, 412)
+        Me.DTGnascosto.TabIndex = 81
+        '
+        'Edifici_strategici
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(767, 530)
+        Me.Controls.Add(Me.DTGnascosto)
+        Me.Controls.Add(Me.TXBid_cle)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Controls.Add(Me.TXBcodice_ES)
+        Me.Controls.Add(Me.TXBrich)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.ToolStrip3)
+        Me.Controls.Add(Me.DTGedifici)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MaximizeBox = False
+        Me.Name = "Edifici_strategici"
+        Me.Text = "Edifici Strategici"
+        CType(Me.DTGedifici, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolStrip3.ResumeLayout(False)
+        Me.ToolStrip3.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        CType(Me.DTGnascosto, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents DTGedifici As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents BTTmodifica As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BTTelimina As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TXBrich As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TXBcodice_ES As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents TSBaggiungi As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,64 @@
+Partial Class scheda_AC
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RBTpav_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LBLost_dis As System.Windows.Forms.Label
+    Friend WithEvents RBTostacoli_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTostacoli_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTostacoli_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTostacoli_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LineShape4 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents LBLmorf As System.Windows.Forms.Label
+    Friend WithEvents RBTmorf_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTmorf_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTmorf_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LineShape5 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents TXBpendenza As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents CKBubi_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents CKBubi_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LineShape7 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents TXBn_aggreg As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents TXBn_manuf As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents LineShape8 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents TXBelem_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TXBelem_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TXBelem_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TXBelem_2 As System.Windows.Forms.TextBox
+    Friend WithEvents LineShape9 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents LBLzon As System.Windows.Forms.Label
+    Friend WithEvents RBTzona_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTzona_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBTzona_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LineShape11 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape10 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LBLtip As System.Windows.Forms.Label
+    Friend WithEvents CKBinst_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+
+End Class
