@@ -1,0 +1,3 @@
+Public Class Indice
+
+End Class

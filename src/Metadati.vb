@@ -1,0 +1,3 @@
+Public Class Metadati
+
+End Class

@@ -1,0 +1,3 @@
+Public Class esporta_CLE_new
+
+End Class
