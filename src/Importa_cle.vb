@@ -96,8 +96,8 @@ Partial Public Class Importa_cle
     End Function
 
     ''' <summary>
-    ''' Loads the records whose id starts with the code from the local file and from the source file
-    ''' into one table, then hands off to copia_metadati.
+    ''' Loads the source file's records whose id starts with the code into DTGappoggio, then hands
+    ''' off to copia_metadati.
     ''' </summary>
     Private Sub importa_metadati()
         Dim connDB As OleDbConnection
@@ -149,10 +149,9 @@ Partial Public Class Importa_cle
                 ' Fill opens and closes a connection that was closed before it ran, so only
                 ' connDBnew, opened by hand, needs closing here.
                 connDBnew.Close()
-                ' Fill sets no primary key here, so Merge appends rather than matching rows. The
-                ' grid then holds the local rows followed by the source rows, and copia_metadati
-                ' reinserts all of them.
-                dsnew.Tables(0).Merge(ds.Tables(0))
+                ' Only the source rows go on: copia_metadati deletes the local rows for the code
+                ' and inserts these in their place.
+                dsnew = ds
 
                 ds_new = dsnew.Tables("dati")
                 dv = ds_new.DefaultView
@@ -185,10 +184,10 @@ Partial Public Class Importa_cle
         Dim cont_nome, cont_email, cont_sito As String
         Dim desc, keyw, keywi, limit, vincoloa, vincolof, vincolos, cate, form, form_dati As String
         Dim distribu, teleff, emai, site, url, funzion, genea As String
-        Dim srs, scal As Integer
-        Dim datagi, datagire As Date
+        Dim srs, scal As Object
+        Dim datagi, datagire As Object
 
-        Dim est, est1, sud, nord, precis As Single
+        Dim est, est1, sud, nord, precis As Object
         Dim cmdDelete As OleDbCommand
         Dim connnew As OleDbConnection
         Dim err As Exception
@@ -225,24 +224,20 @@ Partial Public Class Importa_cle
 
         For i As Integer = 0 To conta_righe - 1
 
-            ' A cell that cannot convert to the variable's type throws here. The exception reaches
-            ' the handler in seleTAB, which ends the loop after the local records were already
-            ' deleted and only some rows were reinserted.
+            ' Dates and numbers are taken as stored (an empty one stays NULL), text as formatted.
             id = DTGappoggio.Item("id_metadato", i).FormattedValue
             liv_gerarch = DTGappoggio.Item("liv_gerarchico", i).FormattedValue
             respo = DTGappoggio.Item("resp_metadato_nome", i).FormattedValue
             respon = DTGappoggio.Item("resp_metadato_email", i).FormattedValue
             respos = DTGappoggio.Item("resp_metadato_sito", i).FormattedValue
 
-            ' The date comes from the cell's formatted text, so converting it depends on the
-            ' current culture's date format.
-            datagi = DTGappoggio.Item("data_metadato", i).FormattedValue
-            srs = DTGappoggio.Item("srs_dati", i).FormattedValue
+            datagi = DTGappoggio.Item("data_metadato", i).Value
+            srs = DTGappoggio.Item("srs_dati", i).Value
             prop_nome = DTGappoggio.Item("proprieta_dato_nome", i).FormattedValue
             prop_email = DTGappoggio.Item("proprieta_dato_email", i).FormattedValue
             prop_sito = DTGappoggio.Item("proprieta_dato_sito", i).FormattedValue
 
-            datagire = DTGappoggio.Item("data_dato", i).FormattedValue
+            datagire = DTGappoggio.Item("data_dato", i).Value
             ruolo = DTGappoggio.Item("ruolo", i).FormattedValue
             desc = DTGappoggio.Item("desc_dato", i).FormattedValue
             form = DTGappoggio.Item("formato", i).FormattedValue
@@ -257,13 +252,13 @@ Partial Public Class Importa_cle
             vincoloa = DTGappoggio.Item("vincoli_accesso", i).FormattedValue
             vincolof = DTGappoggio.Item("vincoli_fruibilita", i).FormattedValue
             vincolos = DTGappoggio.Item("vincoli_sicurezza", i).FormattedValue
-            scal = DTGappoggio.Item("scala", i).FormattedValue
+            scal = DTGappoggio.Item("scala", i).Value
             cate = DTGappoggio.Item("categoria_iso", i).FormattedValue
-            est = DTGappoggio.Item("estensione_ovest", i).FormattedValue
+            est = DTGappoggio.Item("estensione_ovest", i).Value
 
-            est1 = DTGappoggio.Item("estensione_est", i).FormattedValue
-            sud = DTGappoggio.Item("estensione_sud", i).FormattedValue
-            nord = DTGappoggio.Item("estensione_nord", i).FormattedValue
+            est1 = DTGappoggio.Item("estensione_est", i).Value
+            sud = DTGappoggio.Item("estensione_sud", i).Value
+            nord = DTGappoggio.Item("estensione_nord", i).Value
             form_dati = DTGappoggio.Item("formato_dati", i).FormattedValue
             distribu = DTGappoggio.Item("distributore_dato_nome", i).FormattedValue
             teleff = DTGappoggio.Item("distributore_dato_telefono", i).FormattedValue
@@ -272,7 +267,7 @@ Partial Public Class Importa_cle
 
             url = DTGappoggio.Item("url_accesso_dato", i).FormattedValue
             funzion = DTGappoggio.Item("funzione_accesso_dato", i).FormattedValue
-            precis = DTGappoggio.Item("precisione", i).FormattedValue
+            precis = DTGappoggio.Item("precisione", i).Value
             genea = DTGappoggio.Item("genealogia", i).FormattedValue
 
             insertstr = "INSERT into Metadati (id_metadato, liv_gerarchico, resp_metadato_nome, resp_metadato_email, resp_metadato_sito, data_metadato, srs_dati, proprieta_dato_nome, proprieta_dato_email, proprieta_dato_sito, data_dato, ruolo, desc_dato, formato, tipo_dato, contatto_dato_nome, contatto_dato_email, contatto_dato_sito, keywords, keywords_inspire, limitazione, vincoli_accesso, vincoli_fruibilita, vincoli_sicurezza, scala, categoria_iso, estensione_ovest, estensione_est, estensione_sud, estensione_nord, formato_dati, distributore_dato_nome, distributore_dato_telefono, distributore_dato_email, distributore_dato_sito, url_accesso_dato, funzione_accesso_dato, precisione, genealogia) VALUES (" & _
@@ -397,12 +392,12 @@ Partial Public Class Importa_cle
         DTGres.Columns.Clear()
     End Sub
 
-    Private Sub BTTchiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTTchiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTchiudi.Click
         Me.Close()
         Cle.Show()
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Cle.Show()
     End Sub
 

@@ -1,0 +1,14 @@
+Partial Public Class Indice
+    ''' <summary>
+    ''' The list buttons whose lists come with their own sheets (AE, AC, AS). The header stays open.
+    ''' </summary>
+    Private Sub BTTae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTae.Click
+        Aree_di_emergenza.Show()
+    End Sub
+    Private Sub BTTac_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTac.Click
+        Infrastrutture.Show()
+    End Sub
+    Private Sub BTTas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTas.Click
+        Aggregato.Show()
+    End Sub
+End Class
