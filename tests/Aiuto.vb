@@ -7,6 +7,13 @@ Imports Mono.Data.Sqlite
 Public Module Aiuto
 
     Public messaggi As New List(Of String)
+
+    ''' <summary>The program's default form instances (main, Cle, the lists ...), as its own code reaches them.</summary>
+    Friend ReadOnly Property Forme As WindowsApplication1.My.MyProject.MyForms
+        Get
+            Return WindowsApplication1.My.MyProject.Forms
+        End Get
+    End Property
     Private risposte As DialogResult()
     Private WithEvents orologio As Timer
 
@@ -18,7 +25,7 @@ Public Module Aiuto
 
     Private ReadOnly Property sorgente As String
         Get
-            Return Path.GetDirectoryName(GetType(Aiuto).Assembly.Location)
+            Return Path.GetDirectoryName(New Uri(GetType(Aiuto).Assembly.CodeBase).LocalPath)
         End Get
     End Property
 
@@ -47,7 +54,7 @@ Public Module Aiuto
     Public Function nuova_CLE() As String
         esegui("INSERT INTO Indice VALUES ('01/02/2024','Lazio','12','Rieti','057','Amatrice','002','Comune','Tecnico','Rossi','057002')")
         esegui("INSERT INTO Metadati (id_metadato) VALUES ('057002M1')")
-        Cle.TXBid_CLE.Text = "057002"
+        Forme.Cle.TXBid_CLE.Text = "057002"
         Return "057002"
     End Function
 
@@ -131,5 +138,20 @@ Public Module Aiuto
         p.WaitForExit()
         Return t
     End Function
+
+    ''' <summary>Shows the form and raises Activated, as the window manager does when it comes to the front.</summary>
+    Public Sub attiva(f As Form)
+        f.Show()
+        Dim m = GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        m.Invoke(f, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A click on a cell of row riga of the grid, as the user makes it.</summary>
+    Public Sub clic_cella(g As DataGridView, riga As Integer, Optional colonna As Integer = 0)
+        g.CurrentCell = g.Rows(riga).Cells(colonna)
+        Dim m = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        m.Invoke(g, {New DataGridViewCellEventArgs(colonna, riga)})
+    End Sub
 
 End Module
