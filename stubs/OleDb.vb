@@ -16,7 +16,6 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Private ReadOnly connString As String
         Friend Sqlite As SqliteConnection
-        Friend ReadOnly Readers As New List(Of OleDbDataReader)
 
         Public Sub New(connectionString As String)
             connString = connectionString
@@ -50,9 +49,6 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Close()
-            For Each r As OleDbDataReader In Readers.ToArray()
-                r.Close()
-            Next
             If Sqlite IsNot Nothing Then Sqlite.Dispose()
             Sqlite = Nothing
         End Sub
@@ -158,7 +154,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(Prepara().ExecuteReader(), Connection)
+            Using cmd As SqliteCommand = Prepara()
+                Return New OleDbDataReader(cmd.ExecuteReader())
+            End Using
         End Function
 
         Public Function ExecuteNonQuery() As Integer
@@ -168,24 +166,51 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ' It reads all rows at once and lets SQLite go, so no open reader keeps other connections from
+    ' writing (Jet let them).
     Public Class OleDbDataReader
         Implements IDisposable
-        Private ReadOnly r As SqliteDataReader
-        Private ReadOnly conn As OleDbConnection
+        Private ReadOnly nomi As New List(Of String)
+        Private ReadOnly tipi As New List(Of String)
+        Private ReadOnly righe As New List(Of Object())
+        Private riga As Object() = Nothing
 
-        Friend Sub New(reader As SqliteDataReader, connection As OleDbConnection)
-            r = reader
-            conn = connection
-            conn.Readers.Add(Me)
+        Friend Sub New(r As SqliteDataReader)
+            For i As Integer = 0 To r.FieldCount - 1
+                nomi.Add(r.GetName(i))
+                tipi.Add(If(r.GetDataTypeName(i), "").ToUpperInvariant())
+            Next
+            While r.Read()
+                Dim valori(r.FieldCount - 1) As Object
+                For i As Integer = 0 To r.FieldCount - 1
+                    valori(i) = Grezzo(r, i)
+                Next
+                righe.Add(valori)
+            End While
+            r.Close()
         End Sub
 
+        ' The stored value as SQLite holds it (text, whole number, real), before the column type speaks.
+        Private Function Grezzo(r As SqliteDataReader, i As Integer) As Object
+            If r.IsDBNull(i) Then Return DBNull.Value
+            Try
+                Return r.GetString(i)
+            Catch ex As InvalidCastException
+            End Try
+            If tipi(i) = "REAL" Then Return r.GetDouble(i)
+            Return r.GetValue(i)
+        End Function
+
         Public Function Read() As Boolean
-            Return r.Read()
+            riga = Nothing
+            If righe.Count = 0 Then Return False
+            riga = righe(0)
+            righe.RemoveAt(0)
+            Return True
         End Function
 
         Public Sub Close()
-            r.Close()
-            conn.Readers.Remove(Me)
+            righe.Clear()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -194,21 +219,17 @@ Namespace Global.System.Data.OleDb
 
         Friend ReadOnly Property FieldCount As Integer
             Get
-                Return r.FieldCount
+                Return nomi.Count
             End Get
         End Property
 
         Friend Function GetName(i As Integer) As String
-            Return r.GetName(i)
-        End Function
-
-        Private Function Tipo(i As Integer) As String
-            Return If(r.GetDataTypeName(i), "").ToUpperInvariant()
+            Return nomi(i)
         End Function
 
         ' The type a Fill column gets, as Jet would give it.
         Friend Function GetFieldType(i As Integer) As Type
-            Select Case Tipo(i)
+            Select Case tipi(i)
                 Case "YESNO" : Return GetType(Boolean)
                 Case "DATETEXT" : Return GetType(Date)
                 Case "INTEGER" : Return GetType(Integer)
@@ -218,15 +239,9 @@ Namespace Global.System.Data.OleDb
             End Select
         End Function
 
-        ' The stored value as SQLite holds it (text, whole number, real), before the column type speaks.
         Private Function Grezzo(i As Integer) As Object
-            If r.IsDBNull(i) Then Return DBNull.Value
-            Try
-                Return r.GetString(i)
-            Catch ex As InvalidCastException
-            End Try
-            If Tipo(i) = "REAL" Then Return r.GetDouble(i)
-            Return r.GetValue(i)
+            If riga Is Nothing Then Throw New InvalidOperationException("No data exists for the row/column.")
+            Return riga(i)
         End Function
 
         Private Function Sì(i As Integer) As Boolean
@@ -243,13 +258,13 @@ Namespace Global.System.Data.OleDb
 
         ' The value as Fill puts it in its column (YESNO as Boolean), otherwise as GetValue gives it.
         Friend Function ValoreFill(i As Integer) As Object
-            If Tipo(i) = "YESNO" Then Return Sì(i)
+            If tipi(i) = "YESNO" Then Return Sì(i)
             Return GetValue(i)
         End Function
 
         Public Function GetValue(i As Integer) As Object
             Dim v As Object = Grezzo(i)
-            Select Case Tipo(i)
+            Select Case tipi(i)
                 Case "YESNO"
                     Return If(Sì(i), -1, 0)
                 Case "DATETEXT"
@@ -258,7 +273,7 @@ Namespace Global.System.Data.OleDb
                 Case "INTEGER", "REAL"
                     If TypeOf v Is String Then
                         If CStr(v).Trim() = "" Then Return DBNull.Value
-                        If Tipo(i) = "REAL" Then Return CDbl(v)
+                        If tipi(i) = "REAL" Then Return CDbl(v)
                         Return CInt(v)
                     End If
             End Select
@@ -274,8 +289,8 @@ Namespace Global.System.Data.OleDb
 
         Default Public ReadOnly Property Item(name As String) As Object
             Get
-                For i As Integer = 0 To r.FieldCount - 1
-                    If String.Equals(r.GetName(i), name, StringComparison.OrdinalIgnoreCase) Then Return GetValue(i)
+                For i As Integer = 0 To nomi.Count - 1
+                    If String.Equals(nomi(i), name, StringComparison.OrdinalIgnoreCase) Then Return GetValue(i)
                 Next
                 Throw New IndexOutOfRangeException(name)
             End Get
