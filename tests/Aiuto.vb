@@ -121,7 +121,7 @@ Public Module Aiuto
     ''' <summary>The log that the shell and reader stand-ins write.</summary>
     Private ReadOnly Property registro As String
         Get
-            Return "/tmp/CLE_aperti.log"
+            Return Path.Combine(If(Environment.GetEnvironmentVariable("TMPDIR"), "/tmp"), "AcroRd32.log")
         End Get
     End Property
 
