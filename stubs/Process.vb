@@ -10,7 +10,7 @@
 ' that does not exist throws, as the shell does.
 Namespace Global.System.Diagnostics
 
-    Public Class Process
+    Friend Class Process
         Implements IDisposable
         Public Property StartInfo As New ProcessStartInfo
         Private vero As IDisposable

@@ -133,7 +133,10 @@ Public Module Aiuto
 
     ''' <summary>The text of a PDF, by pdftotext.</summary>
     Public Function testo_pdf(percorso As String) As String
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & percorso & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        ' The framework's Process (the program's own Process is the shell stand-in).
+        Dim tipo = GetType(Diagnostics.ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process")
+        Dim info = New Diagnostics.ProcessStartInfo("pdftotext", """" & percorso & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim p As Object = tipo.GetMethod("Start", {GetType(Diagnostics.ProcessStartInfo)}).Invoke(Nothing, {info})
         Dim t = p.StandardOutput.ReadToEnd()
         p.WaitForExit()
         Return t

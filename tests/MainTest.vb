@@ -20,8 +20,10 @@ Public Class MainTest
         Forme.main.Show()
         Assert.True(Forme.main.Visible)
         Forme.main.TSBinfo.PerformClick()
-        Dim info = Application.OpenForms.OfType(Of startup).Single()
-        Assert.Equal(Forme.main.Text, info.LBLtitolo.Text)
+        Forme.Cle.TSBinfo.PerformClick()
+        Dim info = Application.OpenForms.OfType(Of startup).ToList()
+        Assert.Equal(2, info.Count)
+        Assert.Equal(Forme.main.Text, info(0).LBLtitolo.Text)
     End Sub
 
     <Fact>
@@ -44,8 +46,9 @@ Public Class MainTest
         Forme.main.Show()
         Forme.main.TSBmanualeCLE.PerformClick()
         Forme.main.TSMistruzioni.PerformClick()
+        Forme.Cle.ToolStripMenuItem2.PerformClick()
         Dim visti = String.Join(vbLf, Aiuto.aperti())
-        Assert.Contains("Manuale.pdf", visti)
+        Assert.Equal(2, Aiuto.aperti().Where(Function(l) l.EndsWith("/Manuale.pdf")).Count())
         Assert.Contains("Istruzioni.pdf", visti)
     End Sub
 
