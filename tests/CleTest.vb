@@ -32,6 +32,7 @@ Public Class CleTest
     End Sub
 
     Private Sub importa(percorso As String)
+        Aiuto.rispondi(DialogResult.OK)
         Forme.Importa_cle.Show()
         Forme.Importa_cle.TXBfile.Text = percorso
         Forme.Importa_cle.TXBcomune.Text = "057002"
