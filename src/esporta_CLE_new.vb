@@ -4,7 +4,7 @@ Public Class esporta_CLE_new
     ''' Writes the CLE chosen in Cle to the file named in TXBfile: a copy of CLE_db.MDB from which the
     ''' other CLEs' rows are deleted, so Importa can read it back.
     ''' </summary>
-    Private Sub esporta_CLE_new_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub esporta_CLE_new_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, MyBase.Activated
         TXBid_cle.Text = Cle.TXBid_CLE.Text
     End Sub
 
