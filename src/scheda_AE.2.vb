@@ -40,6 +40,10 @@ Partial Public Class scheda_AE
     ''' Checked is not tested, so this also runs when the button is being unchecked. Code added here
     ''' must not assume this button is the selected one.
     ''' </summary>
+    Private Sub RBTacqua_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBTacqua_1.CheckedChanged
+        infra_acq = "1"
+        LBLacqua.BackColor = Color.Transparent
+    End Sub
     Private Sub RBTacqua_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBTacqua_2.CheckedChanged
         infra_acq = "2"
         LBLacqua.BackColor = Color.Transparent
@@ -337,12 +341,12 @@ Partial Public Class scheda_AE
     'LBLalluv_no:10596:
 #End Region
 
-    Private Sub RBTalluvio_sì_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RBTalluvio_sì_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBTalluvio_sì.CheckedChanged
         ' Yes is stored as "-1" and no as "0", the integer values VB gives True and False.
         alluvio = "-1"
 
     End Sub
-    Private Sub RBTalluvio_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RBTalluvio_no_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBTalluvio_no.CheckedChanged
         alluvio = "0"
 
     End Sub
@@ -371,7 +375,7 @@ Partial Public Class scheda_AE
     Private Sub CKBinst_4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CKBinst_4.CheckedChanged
         LBLtip.BackColor = Color.Transparent
     End Sub
-    Private Sub CKBinst_5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CKBinst_5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CKBinst_5.CheckedChanged
         LBLtip.BackColor = Color.Transparent
     End Sub
 #End Region
@@ -457,7 +461,7 @@ Partial Public Class scheda_AE
         End If
     End Sub
 
-    Private Sub TXBden_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TXBden_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXBden.TextChanged
         TXBden.BackColor = Color.White
     End Sub
 
