@@ -43,3 +43,16 @@ INSERT INTO Località VALUES ('057', '002', 'Sommati', '10002');
 INSERT INTO Località VALUES ('058', '091', 'Roma', '10001');
 INSERT INTO Località VALUES ('066', '049', 'L''Aquila', '10001');
 INSERT INTO Località VALUES ('066', '049', 'Paganica', '10002');
+
+-- scheda_AE: one row per emergency-area sheet, in the order of scheda_AE.colonne (compila writes
+-- it, Aree_di_emergenza reads it by position). ID_AE = cod_prov & cod_com & ID_area.
+CREATE TABLE scheda_AE (
+  data_ae DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
+  cod_com TEXT, località TEXT, cod_local TEXT, tipo_area INTEGER, ID_area TEXT, denom TEXT,
+  piano INTEGER, anno_piano TEXT, ID_infra_a TEXT, ID_infra_b TEXT, ID_infra_c TEXT, ID_infra_d TEXT,
+  superf_m INTEGER, rett_max INTEGER, rett_min INTEGER, pav_per INTEGER, infra_acq INTEGER,
+  infra_ele INTEGER, infra_fog INTEGER, n_aggreg INTEGER, n_manuf INTEGER, morf INTEGER,
+  ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER, inst_fran YESNO, inst_liq YESNO,
+  inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_ar YESNO, frana_mon YESNO, frana_val YESNO,
+  falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AE TEXT, test TEXT
+);
