@@ -255,7 +255,9 @@ Partial Public Class scheda_AE
         Dim image_1 As iTextSharp.text.Image
         Dim table_1 As PdfPTable
 
-        PdfWriter.GetInstance(pdfdoc, New FileStream(sfilestr, FileMode.Create))
+        ' iTextSharp.LGPLv2.Core lascia aperto il file dopo Close: lo chiude flusso.Close().
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(pdfdoc, flusso)
         pdfdoc.Open()
         image_1 = iTextSharp.text.Image.GetInstance(percorsoesecuzione & "schedaAE_1.jpg")
         image_1.ScalePercent(24)
@@ -297,6 +299,7 @@ Partial Public Class scheda_AE
         riga(table_1, "29 - Area alluvionabile", scelta(RBTalluvio_sì, RBTalluvio_no))
         pdfdoc.Add(table_1)
         pdfdoc.Close()
+        flusso.Close()
     End Sub
 
     Private Sub riga(ByVal table_1 As PdfPTable, ByVal didascalia As String, ByVal valore As String, Optional ByVal altezza As Single = 15.7)
