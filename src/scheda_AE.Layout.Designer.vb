@@ -368,7 +368,7 @@ Partial Class scheda_AE
         Me.RBTtipo_1.AutoSize = True
         Me.RBTtipo_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTtipo_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTtipo_1.Size = New System.Drawing.Size(120, 24)
+        Me.RBTtipo_1.Size = New System.Drawing.Size(114, 24)
         Me.RBTtipo_1.Text = "Ammassamento"
         Me.RBTtipo_1.UseVisualStyleBackColor = True
         Me.RBTtipo_1.Name = "RBTtipo_1"
@@ -378,8 +378,8 @@ Partial Class scheda_AE
         '
         Me.RBTtipo_2.AutoSize = True
         Me.RBTtipo_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTtipo_2.Location = New System.Drawing.Point(132, 2)
-        Me.RBTtipo_2.Size = New System.Drawing.Size(88, 24)
+        Me.RBTtipo_2.Location = New System.Drawing.Point(126, 2)
+        Me.RBTtipo_2.Size = New System.Drawing.Size(86, 24)
         Me.RBTtipo_2.Text = "Ricovero"
         Me.RBTtipo_2.UseVisualStyleBackColor = True
         Me.RBTtipo_2.Name = "RBTtipo_2"
@@ -389,8 +389,8 @@ Partial Class scheda_AE
         '
         Me.RBTtipo_3.AutoSize = True
         Me.RBTtipo_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTtipo_3.Location = New System.Drawing.Point(230, 2)
-        Me.RBTtipo_3.Size = New System.Drawing.Size(208, 24)
+        Me.RBTtipo_3.Location = New System.Drawing.Point(222, 2)
+        Me.RBTtipo_3.Size = New System.Drawing.Size(191, 24)
         Me.RBTtipo_3.Text = "Ammassamento e ricovero"
         Me.RBTtipo_3.UseVisualStyleBackColor = True
         Me.RBTtipo_3.Name = "RBTtipo_3"
@@ -423,7 +423,7 @@ Partial Class scheda_AE
         Me.RBTpiano_1.AutoSize = True
         Me.RBTpiano_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTpiano_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTpiano_1.Size = New System.Drawing.Size(176, 24)
+        Me.RBTpiano_1.Size = New System.Drawing.Size(163, 24)
         Me.RBTpiano_1.Text = "Sì, piano approvato"
         Me.RBTpiano_1.UseVisualStyleBackColor = True
         Me.RBTpiano_1.Name = "RBTpiano_1"
@@ -433,8 +433,8 @@ Partial Class scheda_AE
         '
         Me.RBTpiano_2.AutoSize = True
         Me.RBTpiano_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTpiano_2.Location = New System.Drawing.Point(188, 2)
-        Me.RBTpiano_2.Size = New System.Drawing.Size(232, 24)
+        Me.RBTpiano_2.Location = New System.Drawing.Point(175, 2)
+        Me.RBTpiano_2.Size = New System.Drawing.Size(212, 24)
         Me.RBTpiano_2.Text = "Sì, piano in aggiornamento"
         Me.RBTpiano_2.UseVisualStyleBackColor = True
         Me.RBTpiano_2.Name = "RBTpiano_2"
@@ -444,7 +444,7 @@ Partial Class scheda_AE
         '
         Me.RBTpiano_3.AutoSize = True
         Me.RBTpiano_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTpiano_3.Location = New System.Drawing.Point(430, 2)
+        Me.RBTpiano_3.Location = New System.Drawing.Point(397, 2)
         Me.RBTpiano_3.Size = New System.Drawing.Size(60, 24)
         Me.RBTpiano_3.Text = "No"
         Me.RBTpiano_3.UseVisualStyleBackColor = True
@@ -475,7 +475,7 @@ Partial Class scheda_AE
         Me.Label7.Location = New System.Drawing.Point(10, 358)
         Me.Label7.Size = New System.Drawing.Size(380, 24)
         Me.Label7.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.Text = "11 - Identificativi delle infrastrutture di accessibilità/connessione"
+        Me.Label7.Text = "11 - ID infrastrutture di accessibilità/connessione"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Label7.Name = "Label7"
         Me.Label7.TabIndex = 25
@@ -900,7 +900,7 @@ Partial Class scheda_AE
         Me.Panel11.Controls.Add(Me.RBTmorf_1)
         Me.Panel11.BackColor = System.Drawing.Color.Transparent
         Me.Panel11.Location = New System.Drawing.Point(400, 624)
-        Me.Panel11.Size = New System.Drawing.Size(470, 28)
+        Me.Panel11.Size = New System.Drawing.Size(470, 80)
         Me.Panel11.Name = "Panel11"
         Me.Panel11.TabIndex = 19
         '
@@ -909,7 +909,7 @@ Partial Class scheda_AE
         Me.RBTmorf_1.AutoSize = True
         Me.RBTmorf_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTmorf_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTmorf_1.Size = New System.Drawing.Size(120, 24)
+        Me.RBTmorf_1.Size = New System.Drawing.Size(460, 24)
         Me.RBTmorf_1.Text = "Pianeggiante"
         Me.RBTmorf_1.UseVisualStyleBackColor = True
         Me.RBTmorf_1.Name = "RBTmorf_1"
@@ -919,8 +919,8 @@ Partial Class scheda_AE
         '
         Me.RBTmorf_2.AutoSize = True
         Me.RBTmorf_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTmorf_2.Location = New System.Drawing.Point(132, 2)
-        Me.RBTmorf_2.Size = New System.Drawing.Size(240, 24)
+        Me.RBTmorf_2.Location = New System.Drawing.Point(2, 28)
+        Me.RBTmorf_2.Size = New System.Drawing.Size(460, 24)
         Me.RBTmorf_2.Text = "Su leggero pendio (15°÷30°)"
         Me.RBTmorf_2.UseVisualStyleBackColor = True
         Me.RBTmorf_2.Name = "RBTmorf_2"
@@ -930,8 +930,8 @@ Partial Class scheda_AE
         '
         Me.RBTmorf_3.AutoSize = True
         Me.RBTmorf_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTmorf_3.Location = New System.Drawing.Point(382, 2)
-        Me.RBTmorf_3.Size = New System.Drawing.Size(200, 24)
+        Me.RBTmorf_3.Location = New System.Drawing.Point(2, 54)
+        Me.RBTmorf_3.Size = New System.Drawing.Size(460, 24)
         Me.RBTmorf_3.Text = "Su forte pendio (>30°)"
         Me.RBTmorf_3.UseVisualStyleBackColor = True
         Me.RBTmorf_3.Name = "RBTmorf_3"
@@ -939,7 +939,7 @@ Partial Class scheda_AE
         '
         'Label86
         '
-        Me.Label86.Location = New System.Drawing.Point(10, 660)
+        Me.Label86.Location = New System.Drawing.Point(10, 712)
         Me.Label86.Size = New System.Drawing.Size(380, 24)
         Me.Label86.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label86.Text = "22 - Ubicazione"
@@ -951,7 +951,7 @@ Partial Class scheda_AE
         '
         Me.CKBubi_1.AutoSize = True
         Me.CKBubi_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBubi_1.Location = New System.Drawing.Point(402, 662)
+        Me.CKBubi_1.Location = New System.Drawing.Point(402, 714)
         Me.CKBubi_1.Size = New System.Drawing.Size(460, 24)
         Me.CKBubi_1.Text = "Sotto versante incombente o forte pendio"
         Me.CKBubi_1.UseVisualStyleBackColor = True
@@ -962,7 +962,7 @@ Partial Class scheda_AE
         '
         Me.CKBubi_2.AutoSize = True
         Me.CKBubi_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBubi_2.Location = New System.Drawing.Point(402, 688)
+        Me.CKBubi_2.Location = New System.Drawing.Point(402, 740)
         Me.CKBubi_2.Size = New System.Drawing.Size(460, 24)
         Me.CKBubi_2.Text = "Sopra versante incombente o cresta"
         Me.CKBubi_2.UseVisualStyleBackColor = True
@@ -972,7 +972,7 @@ Partial Class scheda_AE
         'LBLzon
         '
         Me.LBLzon.BackColor = System.Drawing.Color.Transparent
-        Me.LBLzon.Location = New System.Drawing.Point(10, 720)
+        Me.LBLzon.Location = New System.Drawing.Point(10, 772)
         Me.LBLzon.Size = New System.Drawing.Size(380, 24)
         Me.LBLzon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBLzon.Text = "23 - Zona di microzonazione sismica"
@@ -986,7 +986,7 @@ Partial Class scheda_AE
         Me.Panel12.Controls.Add(Me.RBTzona_2)
         Me.Panel12.Controls.Add(Me.RBTzona_1)
         Me.Panel12.BackColor = System.Drawing.Color.Transparent
-        Me.Panel12.Location = New System.Drawing.Point(400, 720)
+        Me.Panel12.Location = New System.Drawing.Point(400, 772)
         Me.Panel12.Size = New System.Drawing.Size(470, 28)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.TabIndex = 24
@@ -996,7 +996,7 @@ Partial Class scheda_AE
         Me.RBTzona_1.AutoSize = True
         Me.RBTzona_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTzona_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTzona_1.Size = New System.Drawing.Size(80, 24)
+        Me.RBTzona_1.Size = New System.Drawing.Size(79, 24)
         Me.RBTzona_1.Text = "Stabile"
         Me.RBTzona_1.UseVisualStyleBackColor = True
         Me.RBTzona_1.Name = "RBTzona_1"
@@ -1006,8 +1006,8 @@ Partial Class scheda_AE
         '
         Me.RBTzona_2.AutoSize = True
         Me.RBTzona_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTzona_2.Location = New System.Drawing.Point(92, 2)
-        Me.RBTzona_2.Size = New System.Drawing.Size(232, 24)
+        Me.RBTzona_2.Location = New System.Drawing.Point(91, 2)
+        Me.RBTzona_2.Size = New System.Drawing.Size(212, 24)
         Me.RBTzona_2.Text = "Stabile con amplificazioni"
         Me.RBTzona_2.UseVisualStyleBackColor = True
         Me.RBTzona_2.Name = "RBTzona_2"
@@ -1017,8 +1017,8 @@ Partial Class scheda_AE
         '
         Me.RBTzona_3.AutoSize = True
         Me.RBTzona_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTzona_3.Location = New System.Drawing.Point(334, 2)
-        Me.RBTzona_3.Size = New System.Drawing.Size(96, 24)
+        Me.RBTzona_3.Location = New System.Drawing.Point(313, 2)
+        Me.RBTzona_3.Size = New System.Drawing.Size(93, 24)
         Me.RBTzona_3.Text = "Instabile"
         Me.RBTzona_3.UseVisualStyleBackColor = True
         Me.RBTzona_3.Name = "RBTzona_3"
@@ -1027,7 +1027,7 @@ Partial Class scheda_AE
         'LBLtip
         '
         Me.LBLtip.BackColor = System.Drawing.Color.Transparent
-        Me.LBLtip.Location = New System.Drawing.Point(10, 756)
+        Me.LBLtip.Location = New System.Drawing.Point(10, 808)
         Me.LBLtip.Size = New System.Drawing.Size(380, 24)
         Me.LBLtip.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBLtip.Text = "24 - Tipo di instabilità"
@@ -1039,7 +1039,7 @@ Partial Class scheda_AE
         '
         Me.CKBinst_1.AutoSize = True
         Me.CKBinst_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBinst_1.Location = New System.Drawing.Point(402, 758)
+        Me.CKBinst_1.Location = New System.Drawing.Point(402, 810)
         Me.CKBinst_1.Size = New System.Drawing.Size(460, 24)
         Me.CKBinst_1.Text = "Frana"
         Me.CKBinst_1.UseVisualStyleBackColor = True
@@ -1051,7 +1051,7 @@ Partial Class scheda_AE
         '
         Me.CKBinst_2.AutoSize = True
         Me.CKBinst_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBinst_2.Location = New System.Drawing.Point(402, 784)
+        Me.CKBinst_2.Location = New System.Drawing.Point(402, 836)
         Me.CKBinst_2.Size = New System.Drawing.Size(460, 24)
         Me.CKBinst_2.Text = "Liquefazione"
         Me.CKBinst_2.UseVisualStyleBackColor = True
@@ -1063,7 +1063,7 @@ Partial Class scheda_AE
         '
         Me.CKBinst_3.AutoSize = True
         Me.CKBinst_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBinst_3.Location = New System.Drawing.Point(402, 810)
+        Me.CKBinst_3.Location = New System.Drawing.Point(402, 862)
         Me.CKBinst_3.Size = New System.Drawing.Size(460, 24)
         Me.CKBinst_3.Text = "Faglia attiva e capace"
         Me.CKBinst_3.UseVisualStyleBackColor = True
@@ -1075,7 +1075,7 @@ Partial Class scheda_AE
         '
         Me.CKBinst_4.AutoSize = True
         Me.CKBinst_4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBinst_4.Location = New System.Drawing.Point(402, 836)
+        Me.CKBinst_4.Location = New System.Drawing.Point(402, 888)
         Me.CKBinst_4.Size = New System.Drawing.Size(460, 24)
         Me.CKBinst_4.Text = "Cedimenti differenziali"
         Me.CKBinst_4.UseVisualStyleBackColor = True
@@ -1087,7 +1087,7 @@ Partial Class scheda_AE
         '
         Me.CKBinst_5.AutoSize = True
         Me.CKBinst_5.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBinst_5.Location = New System.Drawing.Point(402, 862)
+        Me.CKBinst_5.Location = New System.Drawing.Point(402, 914)
         Me.CKBinst_5.Size = New System.Drawing.Size(460, 24)
         Me.CKBinst_5.Text = "Cavità sotterranee"
         Me.CKBinst_5.UseVisualStyleBackColor = True
@@ -1097,7 +1097,7 @@ Partial Class scheda_AE
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(10, 894)
+        Me.Label94.Location = New System.Drawing.Point(10, 946)
         Me.Label94.Size = New System.Drawing.Size(380, 24)
         Me.Label94.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label94.Text = "25 - Localizzazione della frana"
@@ -1109,7 +1109,7 @@ Partial Class scheda_AE
         '
         Me.CKBlocal_1.AutoSize = True
         Me.CKBlocal_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBlocal_1.Location = New System.Drawing.Point(402, 896)
+        Me.CKBlocal_1.Location = New System.Drawing.Point(402, 948)
         Me.CKBlocal_1.Size = New System.Drawing.Size(460, 24)
         Me.CKBlocal_1.Text = "Interferente con l'area"
         Me.CKBlocal_1.UseVisualStyleBackColor = True
@@ -1120,7 +1120,7 @@ Partial Class scheda_AE
         '
         Me.CKBlocal_2.AutoSize = True
         Me.CKBlocal_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBlocal_2.Location = New System.Drawing.Point(402, 922)
+        Me.CKBlocal_2.Location = New System.Drawing.Point(402, 974)
         Me.CKBlocal_2.Size = New System.Drawing.Size(460, 24)
         Me.CKBlocal_2.Text = "A monte"
         Me.CKBlocal_2.UseVisualStyleBackColor = True
@@ -1131,7 +1131,7 @@ Partial Class scheda_AE
         '
         Me.CKBlocal_3.AutoSize = True
         Me.CKBlocal_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CKBlocal_3.Location = New System.Drawing.Point(402, 948)
+        Me.CKBlocal_3.Location = New System.Drawing.Point(402, 1000)
         Me.CKBlocal_3.Size = New System.Drawing.Size(460, 24)
         Me.CKBlocal_3.Text = "A valle"
         Me.CKBlocal_3.UseVisualStyleBackColor = True
@@ -1141,7 +1141,7 @@ Partial Class scheda_AE
         'LBLfal
         '
         Me.LBLfal.BackColor = System.Drawing.Color.Transparent
-        Me.LBLfal.Location = New System.Drawing.Point(10, 980)
+        Me.LBLfal.Location = New System.Drawing.Point(10, 1032)
         Me.LBLfal.Size = New System.Drawing.Size(380, 24)
         Me.LBLfal.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBLfal.Text = "26 - Falda"
@@ -1155,7 +1155,7 @@ Partial Class scheda_AE
         Me.Panel13.Controls.Add(Me.RBTfalda_2)
         Me.Panel13.Controls.Add(Me.RBTfalda_1)
         Me.Panel13.BackColor = System.Drawing.Color.Transparent
-        Me.Panel13.Location = New System.Drawing.Point(400, 980)
+        Me.Panel13.Location = New System.Drawing.Point(400, 1032)
         Me.Panel13.Size = New System.Drawing.Size(470, 28)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.TabIndex = 36
@@ -1165,7 +1165,7 @@ Partial Class scheda_AE
         Me.RBTfalda_1.AutoSize = True
         Me.RBTfalda_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTfalda_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTfalda_1.Size = New System.Drawing.Size(80, 24)
+        Me.RBTfalda_1.Size = New System.Drawing.Size(79, 24)
         Me.RBTfalda_1.Text = "Assente"
         Me.RBTfalda_1.UseVisualStyleBackColor = True
         Me.RBTfalda_1.Name = "RBTfalda_1"
@@ -1175,8 +1175,8 @@ Partial Class scheda_AE
         '
         Me.RBTfalda_2.AutoSize = True
         Me.RBTfalda_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTfalda_2.Location = New System.Drawing.Point(92, 2)
-        Me.RBTfalda_2.Size = New System.Drawing.Size(88, 24)
+        Me.RBTfalda_2.Location = New System.Drawing.Point(91, 2)
+        Me.RBTfalda_2.Size = New System.Drawing.Size(86, 24)
         Me.RBTfalda_2.Text = "Freatica"
         Me.RBTfalda_2.UseVisualStyleBackColor = True
         Me.RBTfalda_2.Name = "RBTfalda_2"
@@ -1186,8 +1186,8 @@ Partial Class scheda_AE
         '
         Me.RBTfalda_3.AutoSize = True
         Me.RBTfalda_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTfalda_3.Location = New System.Drawing.Point(190, 2)
-        Me.RBTfalda_3.Size = New System.Drawing.Size(96, 24)
+        Me.RBTfalda_3.Location = New System.Drawing.Point(187, 2)
+        Me.RBTfalda_3.Size = New System.Drawing.Size(93, 24)
         Me.RBTfalda_3.Text = "Artesiana"
         Me.RBTfalda_3.UseVisualStyleBackColor = True
         Me.RBTfalda_3.Name = "RBTfalda_3"
@@ -1196,7 +1196,7 @@ Partial Class scheda_AE
         'LBLacq
         '
         Me.LBLacq.BackColor = System.Drawing.Color.Transparent
-        Me.LBLacq.Location = New System.Drawing.Point(10, 1016)
+        Me.LBLacq.Location = New System.Drawing.Point(10, 1068)
         Me.LBLacq.Size = New System.Drawing.Size(380, 24)
         Me.LBLacq.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LBLacq.Text = "27 - Acque superficiali"
@@ -1210,8 +1210,8 @@ Partial Class scheda_AE
         Me.Panel14.Controls.Add(Me.RBTacque_2)
         Me.Panel14.Controls.Add(Me.RBTacque_1)
         Me.Panel14.BackColor = System.Drawing.Color.Transparent
-        Me.Panel14.Location = New System.Drawing.Point(400, 1016)
-        Me.Panel14.Size = New System.Drawing.Size(470, 28)
+        Me.Panel14.Location = New System.Drawing.Point(400, 1068)
+        Me.Panel14.Size = New System.Drawing.Size(470, 80)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.TabIndex = 38
         '
@@ -1220,7 +1220,7 @@ Partial Class scheda_AE
         Me.RBTacque_1.AutoSize = True
         Me.RBTacque_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RBTacque_1.Location = New System.Drawing.Point(2, 2)
-        Me.RBTacque_1.Size = New System.Drawing.Size(80, 24)
+        Me.RBTacque_1.Size = New System.Drawing.Size(460, 24)
         Me.RBTacque_1.Text = "Assenti"
         Me.RBTacque_1.UseVisualStyleBackColor = True
         Me.RBTacque_1.Name = "RBTacque_1"
@@ -1230,8 +1230,8 @@ Partial Class scheda_AE
         '
         Me.RBTacque_2.AutoSize = True
         Me.RBTacque_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTacque_2.Location = New System.Drawing.Point(92, 2)
-        Me.RBTacque_2.Size = New System.Drawing.Size(192, 24)
+        Me.RBTacque_2.Location = New System.Drawing.Point(2, 28)
+        Me.RBTacque_2.Size = New System.Drawing.Size(460, 24)
         Me.RBTacque_2.Text = "Ruscellamento diffuso"
         Me.RBTacque_2.UseVisualStyleBackColor = True
         Me.RBTacque_2.Name = "RBTacque_2"
@@ -1241,8 +1241,8 @@ Partial Class scheda_AE
         '
         Me.RBTacque_3.AutoSize = True
         Me.RBTacque_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTacque_3.Location = New System.Drawing.Point(294, 2)
-        Me.RBTacque_3.Size = New System.Drawing.Size(224, 24)
+        Me.RBTacque_3.Location = New System.Drawing.Point(2, 54)
+        Me.RBTacque_3.Size = New System.Drawing.Size(460, 24)
         Me.RBTacque_3.Text = "Ruscellamento concentrato"
         Me.RBTacque_3.UseVisualStyleBackColor = True
         Me.RBTacque_3.Name = "RBTacque_3"
@@ -1250,7 +1250,7 @@ Partial Class scheda_AE
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(10, 1052)
+        Me.Label32.Location = New System.Drawing.Point(10, 1156)
         Me.Label32.Size = New System.Drawing.Size(380, 24)
         Me.Label32.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label32.Text = "28 - Rischio frana del PAI"
@@ -1265,7 +1265,7 @@ Partial Class scheda_AE
         Me.Panel15.Controls.Add(Me.RBTr_2)
         Me.Panel15.Controls.Add(Me.RBTr_1)
         Me.Panel15.BackColor = System.Drawing.Color.Transparent
-        Me.Panel15.Location = New System.Drawing.Point(400, 1052)
+        Me.Panel15.Location = New System.Drawing.Point(400, 1156)
         Me.Panel15.Size = New System.Drawing.Size(470, 28)
         Me.Panel15.Name = "Panel15"
         Me.Panel15.TabIndex = 40
@@ -1316,7 +1316,7 @@ Partial Class scheda_AE
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(10, 1088)
+        Me.Label111.Location = New System.Drawing.Point(10, 1192)
         Me.Label111.Size = New System.Drawing.Size(380, 24)
         Me.Label111.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label111.Text = "29 - Area alluvionabile"
@@ -1329,7 +1329,7 @@ Partial Class scheda_AE
         Me.Panel23.Controls.Add(Me.RBTalluvio_no)
         Me.Panel23.Controls.Add(Me.RBTalluvio_sì)
         Me.Panel23.BackColor = System.Drawing.Color.Transparent
-        Me.Panel23.Location = New System.Drawing.Point(400, 1088)
+        Me.Panel23.Location = New System.Drawing.Point(400, 1192)
         Me.Panel23.Size = New System.Drawing.Size(470, 28)
         Me.Panel23.Name = "Panel23"
         Me.Panel23.TabIndex = 42
@@ -1477,14 +1477,14 @@ Partial Class scheda_AE
         Me.Panel3.Controls.Add(Me.LBLpav_per)
         Me.Panel3.BackColor = System.Drawing.Color.Transparent
         Me.Panel3.Location = New System.Drawing.Point(10, 506)
-        Me.Panel3.Size = New System.Drawing.Size(880, 1124)
+        Me.Panel3.Size = New System.Drawing.Size(880, 1228)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.TabIndex = 4
         '
         'BTTsalva
         '
         Me.BTTsalva.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BTTsalva.Location = New System.Drawing.Point(560, 1638)
+        Me.BTTsalva.Location = New System.Drawing.Point(560, 1742)
         Me.BTTsalva.Size = New System.Drawing.Size(100, 32)
         Me.BTTsalva.Text = "&Salva"
         Me.BTTsalva.UseVisualStyleBackColor = True
@@ -1494,7 +1494,7 @@ Partial Class scheda_AE
         'BTTstampa
         '
         Me.BTTstampa.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BTTstampa.Location = New System.Drawing.Point(670, 1638)
+        Me.BTTstampa.Location = New System.Drawing.Point(670, 1742)
         Me.BTTstampa.Size = New System.Drawing.Size(100, 32)
         Me.BTTstampa.Text = "&Stampa"
         Me.BTTstampa.UseVisualStyleBackColor = True
@@ -1505,7 +1505,7 @@ Partial Class scheda_AE
         'BTTchiudi
         '
         Me.BTTchiudi.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BTTchiudi.Location = New System.Drawing.Point(780, 1638)
+        Me.BTTchiudi.Location = New System.Drawing.Point(780, 1742)
         Me.BTTchiudi.Size = New System.Drawing.Size(100, 32)
         Me.BTTchiudi.Text = "&Chiudi"
         Me.BTTchiudi.UseVisualStyleBackColor = True
@@ -1514,7 +1514,7 @@ Partial Class scheda_AE
         '
         'TXBid_ae
         '
-        Me.TXBid_ae.Location = New System.Drawing.Point(10, 1638)
+        Me.TXBid_ae.Location = New System.Drawing.Point(10, 1742)
         Me.TXBid_ae.Size = New System.Drawing.Size(100, 24)
         Me.TXBid_ae.Visible = False
         Me.TXBid_ae.ReadOnly = True
@@ -1523,7 +1523,7 @@ Partial Class scheda_AE
         '
         'TXBid_ae_m
         '
-        Me.TXBid_ae_m.Location = New System.Drawing.Point(120, 1638)
+        Me.TXBid_ae_m.Location = New System.Drawing.Point(120, 1742)
         Me.TXBid_ae_m.Size = New System.Drawing.Size(100, 24)
         Me.TXBid_ae_m.Visible = False
         Me.TXBid_ae_m.ReadOnly = True
@@ -1532,7 +1532,7 @@ Partial Class scheda_AE
         '
         'TXBcheck
         '
-        Me.TXBcheck.Location = New System.Drawing.Point(230, 1638)
+        Me.TXBcheck.Location = New System.Drawing.Point(230, 1742)
         Me.TXBcheck.Size = New System.Drawing.Size(100, 24)
         Me.TXBcheck.Visible = False
         Me.TXBcheck.Name = "TXBcheck"
