@@ -39,7 +39,8 @@ Partial Public Class scheda_AS
         '---------------------------------------------------------------------------------------------------------------
         'creo il documento pdf
 
-        PdfWriter.GetInstance(pdfdoc, New FileStream(sfilestr, FileMode.Create))
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(pdfdoc, flusso)
 
         ' The document must be open before the first Add; iTextSharp refuses content added to a
         ' closed document.
@@ -1478,10 +1479,11 @@ Partial Public Class scheda_AS
         ' The table is added once, after the background. If the fixed heights ever add up to more
         ' than the page, the table continues on a second page with no scan behind it.
         pdfdoc.Add(table_1)
-        ' Close finishes the PDF and releases the file stream. There is no Try/Finally, so if
-        ' anything above throws, this line is never reached and the file stays open and incomplete
-        ' until the process lets it go.
+        ' Close finishes the PDF; the file stream is closed here, as the writer leaves it open. There
+        ' is no Try/Finally, so if anything above throws, these lines are never reached and the file
+        ' stays open and incomplete until the process lets it go.
         pdfdoc.Close()
+        flusso.Close()
 
     End Sub
 
