@@ -626,20 +626,20 @@ Partial Public Class scheda_AS
         '
         'RBTconnes_1_sì
         '
-        Me.RBTconnes_1_sì.AutoSize = True
         Me.RBTconnes_1_sì.Text = "Sì"
         Me.RBTconnes_1_sì.UseVisualStyleBackColor = True
-        Me.RBTconnes_1_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTconnes_1_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTconnes_1_sì.Name = "RBTconnes_1_sì"
+        Me.RBTconnes_1_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTconnes_1_sì.TabIndex = 30
         '
         'RBTconnes_1_no
         '
-        Me.RBTconnes_1_no.AutoSize = True
         Me.RBTconnes_1_no.Text = "No"
         Me.RBTconnes_1_no.UseVisualStyleBackColor = True
-        Me.RBTconnes_1_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTconnes_1_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTconnes_1_no.Name = "RBTconnes_1_no"
+        Me.RBTconnes_1_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTconnes_1_no.TabIndex = 31
         '
         'Label26
@@ -660,20 +660,20 @@ Partial Public Class scheda_AS
         '
         'RBTconnes_2_sì
         '
-        Me.RBTconnes_2_sì.AutoSize = True
         Me.RBTconnes_2_sì.Text = "Sì"
         Me.RBTconnes_2_sì.UseVisualStyleBackColor = True
-        Me.RBTconnes_2_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTconnes_2_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTconnes_2_sì.Name = "RBTconnes_2_sì"
+        Me.RBTconnes_2_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTconnes_2_sì.TabIndex = 33
         '
         'RBTconnes_2_no
         '
-        Me.RBTconnes_2_no.AutoSize = True
         Me.RBTconnes_2_no.Text = "No"
         Me.RBTconnes_2_no.UseVisualStyleBackColor = True
-        Me.RBTconnes_2_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTconnes_2_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTconnes_2_no.Name = "RBTconnes_2_no"
+        Me.RBTconnes_2_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTconnes_2_no.TabIndex = 34
         '
         'Label27
@@ -694,20 +694,20 @@ Partial Public Class scheda_AS
         '
         'RBTregol_1_sì
         '
-        Me.RBTregol_1_sì.AutoSize = True
         Me.RBTregol_1_sì.Text = "Sì"
         Me.RBTregol_1_sì.UseVisualStyleBackColor = True
-        Me.RBTregol_1_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTregol_1_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTregol_1_sì.Name = "RBTregol_1_sì"
+        Me.RBTregol_1_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_1_sì.TabIndex = 36
         '
         'RBTregol_1_no
         '
-        Me.RBTregol_1_no.AutoSize = True
         Me.RBTregol_1_no.Text = "No"
         Me.RBTregol_1_no.UseVisualStyleBackColor = True
-        Me.RBTregol_1_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTregol_1_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTregol_1_no.Name = "RBTregol_1_no"
+        Me.RBTregol_1_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_1_no.TabIndex = 37
         '
         'Label28
@@ -728,20 +728,20 @@ Partial Public Class scheda_AS
         '
         'RBTregol_2_sì
         '
-        Me.RBTregol_2_sì.AutoSize = True
         Me.RBTregol_2_sì.Text = "Sì"
         Me.RBTregol_2_sì.UseVisualStyleBackColor = True
-        Me.RBTregol_2_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTregol_2_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTregol_2_sì.Name = "RBTregol_2_sì"
+        Me.RBTregol_2_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_2_sì.TabIndex = 39
         '
         'RBTregol_2_no
         '
-        Me.RBTregol_2_no.AutoSize = True
         Me.RBTregol_2_no.Text = "No"
         Me.RBTregol_2_no.UseVisualStyleBackColor = True
-        Me.RBTregol_2_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTregol_2_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTregol_2_no.Name = "RBTregol_2_no"
+        Me.RBTregol_2_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_2_no.TabIndex = 40
         '
         'Label29
@@ -762,20 +762,20 @@ Partial Public Class scheda_AS
         '
         'RBTregol_3_sì
         '
-        Me.RBTregol_3_sì.AutoSize = True
         Me.RBTregol_3_sì.Text = "Sì"
         Me.RBTregol_3_sì.UseVisualStyleBackColor = True
-        Me.RBTregol_3_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTregol_3_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTregol_3_sì.Name = "RBTregol_3_sì"
+        Me.RBTregol_3_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_3_sì.TabIndex = 42
         '
         'RBTregol_3_no
         '
-        Me.RBTregol_3_no.AutoSize = True
         Me.RBTregol_3_no.Text = "No"
         Me.RBTregol_3_no.UseVisualStyleBackColor = True
-        Me.RBTregol_3_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTregol_3_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTregol_3_no.Name = "RBTregol_3_no"
+        Me.RBTregol_3_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_3_no.TabIndex = 43
         '
         'Label30
@@ -796,20 +796,20 @@ Partial Public Class scheda_AS
         '
         'RBTregol_4_sì
         '
-        Me.RBTregol_4_sì.AutoSize = True
         Me.RBTregol_4_sì.Text = "Sì"
         Me.RBTregol_4_sì.UseVisualStyleBackColor = True
-        Me.RBTregol_4_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTregol_4_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTregol_4_sì.Name = "RBTregol_4_sì"
+        Me.RBTregol_4_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_4_sì.TabIndex = 45
         '
         'RBTregol_4_no
         '
-        Me.RBTregol_4_no.AutoSize = True
         Me.RBTregol_4_no.Text = "No"
         Me.RBTregol_4_no.UseVisualStyleBackColor = True
-        Me.RBTregol_4_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTregol_4_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTregol_4_no.Name = "RBTregol_4_no"
+        Me.RBTregol_4_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_4_no.TabIndex = 46
         '
         'Label31
@@ -830,20 +830,20 @@ Partial Public Class scheda_AS
         '
         'RBTregol_5_sì
         '
-        Me.RBTregol_5_sì.AutoSize = True
         Me.RBTregol_5_sì.Text = "Sì"
         Me.RBTregol_5_sì.UseVisualStyleBackColor = True
-        Me.RBTregol_5_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTregol_5_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTregol_5_sì.Name = "RBTregol_5_sì"
+        Me.RBTregol_5_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_5_sì.TabIndex = 48
         '
         'RBTregol_5_no
         '
-        Me.RBTregol_5_no.AutoSize = True
         Me.RBTregol_5_no.Text = "No"
         Me.RBTregol_5_no.UseVisualStyleBackColor = True
-        Me.RBTregol_5_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTregol_5_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTregol_5_no.Name = "RBTregol_5_no"
+        Me.RBTregol_5_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTregol_5_no.TabIndex = 49
         '
         'Label32
@@ -864,20 +864,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_1_sì
         '
-        Me.RBTvuln_1_sì.AutoSize = True
         Me.RBTvuln_1_sì.Text = "Sì"
         Me.RBTvuln_1_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_1_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_1_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_1_sì.Name = "RBTvuln_1_sì"
+        Me.RBTvuln_1_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_1_sì.TabIndex = 51
         '
         'RBTvuln_1_no
         '
-        Me.RBTvuln_1_no.AutoSize = True
         Me.RBTvuln_1_no.Text = "No"
         Me.RBTvuln_1_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_1_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_1_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_1_no.Name = "RBTvuln_1_no"
+        Me.RBTvuln_1_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_1_no.TabIndex = 52
         '
         'Label33
@@ -898,20 +898,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_2_sì
         '
-        Me.RBTvuln_2_sì.AutoSize = True
         Me.RBTvuln_2_sì.Text = "Sì"
         Me.RBTvuln_2_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_2_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_2_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_2_sì.Name = "RBTvuln_2_sì"
+        Me.RBTvuln_2_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_2_sì.TabIndex = 54
         '
         'RBTvuln_2_no
         '
-        Me.RBTvuln_2_no.AutoSize = True
         Me.RBTvuln_2_no.Text = "No"
         Me.RBTvuln_2_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_2_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_2_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_2_no.Name = "RBTvuln_2_no"
+        Me.RBTvuln_2_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_2_no.TabIndex = 55
         '
         'Label34
@@ -932,20 +932,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_3_sì
         '
-        Me.RBTvuln_3_sì.AutoSize = True
         Me.RBTvuln_3_sì.Text = "Sì"
         Me.RBTvuln_3_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_3_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_3_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_3_sì.Name = "RBTvuln_3_sì"
+        Me.RBTvuln_3_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_3_sì.TabIndex = 57
         '
         'RBTvuln_3_no
         '
-        Me.RBTvuln_3_no.AutoSize = True
         Me.RBTvuln_3_no.Text = "No"
         Me.RBTvuln_3_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_3_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_3_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_3_no.Name = "RBTvuln_3_no"
+        Me.RBTvuln_3_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_3_no.TabIndex = 58
         '
         'Label35
@@ -966,20 +966,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_4_sì
         '
-        Me.RBTvuln_4_sì.AutoSize = True
         Me.RBTvuln_4_sì.Text = "Sì"
         Me.RBTvuln_4_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_4_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_4_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_4_sì.Name = "RBTvuln_4_sì"
+        Me.RBTvuln_4_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_4_sì.TabIndex = 60
         '
         'RBTvuln_4_no
         '
-        Me.RBTvuln_4_no.AutoSize = True
         Me.RBTvuln_4_no.Text = "No"
         Me.RBTvuln_4_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_4_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_4_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_4_no.Name = "RBTvuln_4_no"
+        Me.RBTvuln_4_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_4_no.TabIndex = 61
         '
         'Label36
@@ -1000,20 +1000,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_5_sì
         '
-        Me.RBTvuln_5_sì.AutoSize = True
         Me.RBTvuln_5_sì.Text = "Sì"
         Me.RBTvuln_5_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_5_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_5_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_5_sì.Name = "RBTvuln_5_sì"
+        Me.RBTvuln_5_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_5_sì.TabIndex = 63
         '
         'RBTvuln_5_no
         '
-        Me.RBTvuln_5_no.AutoSize = True
         Me.RBTvuln_5_no.Text = "No"
         Me.RBTvuln_5_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_5_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_5_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_5_no.Name = "RBTvuln_5_no"
+        Me.RBTvuln_5_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_5_no.TabIndex = 64
         '
         'Label37
@@ -1034,20 +1034,20 @@ Partial Public Class scheda_AS
         '
         'RBTvuln_6_sì
         '
-        Me.RBTvuln_6_sì.AutoSize = True
         Me.RBTvuln_6_sì.Text = "Sì"
         Me.RBTvuln_6_sì.UseVisualStyleBackColor = True
-        Me.RBTvuln_6_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTvuln_6_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTvuln_6_sì.Name = "RBTvuln_6_sì"
+        Me.RBTvuln_6_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_6_sì.TabIndex = 66
         '
         'RBTvuln_6_no
         '
-        Me.RBTvuln_6_no.AutoSize = True
         Me.RBTvuln_6_no.Text = "No"
         Me.RBTvuln_6_no.UseVisualStyleBackColor = True
-        Me.RBTvuln_6_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTvuln_6_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTvuln_6_no.Name = "RBTvuln_6_no"
+        Me.RBTvuln_6_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTvuln_6_no.TabIndex = 67
         '
         'Label38
@@ -1068,20 +1068,20 @@ Partial Public Class scheda_AS
         '
         'RBTrinfor_1_sì
         '
-        Me.RBTrinfor_1_sì.AutoSize = True
         Me.RBTrinfor_1_sì.Text = "Sì"
         Me.RBTrinfor_1_sì.UseVisualStyleBackColor = True
-        Me.RBTrinfor_1_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTrinfor_1_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTrinfor_1_sì.Name = "RBTrinfor_1_sì"
+        Me.RBTrinfor_1_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTrinfor_1_sì.TabIndex = 69
         '
         'RBTrinfor_1_no
         '
-        Me.RBTrinfor_1_no.AutoSize = True
         Me.RBTrinfor_1_no.Text = "No"
         Me.RBTrinfor_1_no.UseVisualStyleBackColor = True
-        Me.RBTrinfor_1_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTrinfor_1_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTrinfor_1_no.Name = "RBTrinfor_1_no"
+        Me.RBTrinfor_1_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTrinfor_1_no.TabIndex = 70
         '
         'Label39
@@ -1102,20 +1102,20 @@ Partial Public Class scheda_AS
         '
         'RBTrinfor_2_sì
         '
-        Me.RBTrinfor_2_sì.AutoSize = True
         Me.RBTrinfor_2_sì.Text = "Sì"
         Me.RBTrinfor_2_sì.UseVisualStyleBackColor = True
-        Me.RBTrinfor_2_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTrinfor_2_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTrinfor_2_sì.Name = "RBTrinfor_2_sì"
+        Me.RBTrinfor_2_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTrinfor_2_sì.TabIndex = 72
         '
         'RBTrinfor_2_no
         '
-        Me.RBTrinfor_2_no.AutoSize = True
         Me.RBTrinfor_2_no.Text = "No"
         Me.RBTrinfor_2_no.UseVisualStyleBackColor = True
-        Me.RBTrinfor_2_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTrinfor_2_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTrinfor_2_no.Name = "RBTrinfor_2_no"
+        Me.RBTrinfor_2_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTrinfor_2_no.TabIndex = 73
         '
         'Label40
@@ -1145,29 +1145,29 @@ Partial Public Class scheda_AS
         '
         'RBTmorf_1
         '
-        Me.RBTmorf_1.AutoSize = True
         Me.RBTmorf_1.Text = "Pianeggiante"
         Me.RBTmorf_1.UseVisualStyleBackColor = True
-        Me.RBTmorf_1.Location = New System.Drawing.Point(3, 2)
+        Me.RBTmorf_1.Location = New System.Drawing.Point(3, 1)
         Me.RBTmorf_1.Name = "RBTmorf_1"
+        Me.RBTmorf_1.Size = New System.Drawing.Size(116, 22)
         Me.RBTmorf_1.TabIndex = 75
         '
         'RBTmorf_2
         '
-        Me.RBTmorf_2.AutoSize = True
         Me.RBTmorf_2.Text = "Su leggero pendio (15°÷30°)"
         Me.RBTmorf_2.UseVisualStyleBackColor = True
-        Me.RBTmorf_2.Location = New System.Drawing.Point(123, 2)
+        Me.RBTmorf_2.Location = New System.Drawing.Point(123, 1)
         Me.RBTmorf_2.Name = "RBTmorf_2"
+        Me.RBTmorf_2.Size = New System.Drawing.Size(206, 22)
         Me.RBTmorf_2.TabIndex = 76
         '
         'RBTmorf_3
         '
-        Me.RBTmorf_3.AutoSize = True
         Me.RBTmorf_3.Text = "Su forte pendio (>30°)"
         Me.RBTmorf_3.UseVisualStyleBackColor = True
-        Me.RBTmorf_3.Location = New System.Drawing.Point(333, 2)
+        Me.RBTmorf_3.Location = New System.Drawing.Point(333, 1)
         Me.RBTmorf_3.Name = "RBTmorf_3"
+        Me.RBTmorf_3.Size = New System.Drawing.Size(176, 22)
         Me.RBTmorf_3.TabIndex = 77
         '
         'Label41
@@ -1179,18 +1179,20 @@ Partial Public Class scheda_AS
         '
         'CKBubi_1
         '
-        Me.CKBubi_1.AutoSize = True
         Me.CKBubi_1.Text = "Sotto versante incombente o forte pendio"
-        Me.CKBubi_1.Location = New System.Drawing.Point(340, 1195)
+        Me.CKBubi_1.UseVisualStyleBackColor = True
+        Me.CKBubi_1.Location = New System.Drawing.Point(340, 1192)
         Me.CKBubi_1.Name = "CKBubi_1"
+        Me.CKBubi_1.Size = New System.Drawing.Size(300, 23)
         Me.CKBubi_1.TabIndex = 78
         '
         'CKBubi_2
         '
-        Me.CKBubi_2.AutoSize = True
         Me.CKBubi_2.Text = "Sopra versante incombente o cresta"
-        Me.CKBubi_2.Location = New System.Drawing.Point(638, 1195)
+        Me.CKBubi_2.UseVisualStyleBackColor = True
+        Me.CKBubi_2.Location = New System.Drawing.Point(648, 1192)
         Me.CKBubi_2.Name = "CKBubi_2"
+        Me.CKBubi_2.Size = New System.Drawing.Size(270, 23)
         Me.CKBubi_2.TabIndex = 79
         '
         'LBLzon
@@ -1212,29 +1214,29 @@ Partial Public Class scheda_AS
         '
         'RBTzona_1
         '
-        Me.RBTzona_1.AutoSize = True
         Me.RBTzona_1.Text = "Stabile"
         Me.RBTzona_1.UseVisualStyleBackColor = True
-        Me.RBTzona_1.Location = New System.Drawing.Point(3, 2)
+        Me.RBTzona_1.Location = New System.Drawing.Point(3, 1)
         Me.RBTzona_1.Name = "RBTzona_1"
+        Me.RBTzona_1.Size = New System.Drawing.Size(86, 22)
         Me.RBTzona_1.TabIndex = 81
         '
         'RBTzona_2
         '
-        Me.RBTzona_2.AutoSize = True
         Me.RBTzona_2.Text = "Stabile con amplificazioni"
         Me.RBTzona_2.UseVisualStyleBackColor = True
-        Me.RBTzona_2.Location = New System.Drawing.Point(93, 2)
+        Me.RBTzona_2.Location = New System.Drawing.Point(93, 1)
         Me.RBTzona_2.Name = "RBTzona_2"
+        Me.RBTzona_2.Size = New System.Drawing.Size(196, 22)
         Me.RBTzona_2.TabIndex = 82
         '
         'RBTzona_3
         '
-        Me.RBTzona_3.AutoSize = True
         Me.RBTzona_3.Text = "Instabile"
         Me.RBTzona_3.UseVisualStyleBackColor = True
-        Me.RBTzona_3.Location = New System.Drawing.Point(293, 2)
+        Me.RBTzona_3.Location = New System.Drawing.Point(293, 1)
         Me.RBTzona_3.Name = "RBTzona_3"
+        Me.RBTzona_3.Size = New System.Drawing.Size(96, 22)
         Me.RBTzona_3.TabIndex = 83
         '
         'LBLtip
@@ -1246,47 +1248,52 @@ Partial Public Class scheda_AS
         '
         'CKBinst_1
         '
-        Me.CKBinst_1.AutoSize = True
         Me.CKBinst_1.Text = "Frana"
         Me.CKBinst_1.Enabled = False
-        Me.CKBinst_1.Location = New System.Drawing.Point(340, 1251)
+        Me.CKBinst_1.UseVisualStyleBackColor = True
+        Me.CKBinst_1.Location = New System.Drawing.Point(340, 1248)
         Me.CKBinst_1.Name = "CKBinst_1"
+        Me.CKBinst_1.Size = New System.Drawing.Size(80, 23)
         Me.CKBinst_1.TabIndex = 84
         '
         'CKBinst_2
         '
-        Me.CKBinst_2.AutoSize = True
         Me.CKBinst_2.Text = "Liquefazione"
         Me.CKBinst_2.Enabled = False
-        Me.CKBinst_2.Location = New System.Drawing.Point(428, 1251)
+        Me.CKBinst_2.UseVisualStyleBackColor = True
+        Me.CKBinst_2.Location = New System.Drawing.Point(428, 1248)
         Me.CKBinst_2.Name = "CKBinst_2"
+        Me.CKBinst_2.Size = New System.Drawing.Size(110, 23)
         Me.CKBinst_2.TabIndex = 85
         '
         'CKBinst_3
         '
-        Me.CKBinst_3.AutoSize = True
         Me.CKBinst_3.Text = "Faglia attiva e capace"
         Me.CKBinst_3.Enabled = False
-        Me.CKBinst_3.Location = New System.Drawing.Point(546, 1251)
+        Me.CKBinst_3.UseVisualStyleBackColor = True
+        Me.CKBinst_3.Location = New System.Drawing.Point(546, 1248)
         Me.CKBinst_3.Name = "CKBinst_3"
+        Me.CKBinst_3.Size = New System.Drawing.Size(170, 23)
         Me.CKBinst_3.TabIndex = 86
         '
         'CKBinst_4
         '
-        Me.CKBinst_4.AutoSize = True
         Me.CKBinst_4.Text = "Cedimenti differenziali"
         Me.CKBinst_4.Enabled = False
-        Me.CKBinst_4.Location = New System.Drawing.Point(724, 1251)
+        Me.CKBinst_4.UseVisualStyleBackColor = True
+        Me.CKBinst_4.Location = New System.Drawing.Point(724, 1248)
         Me.CKBinst_4.Name = "CKBinst_4"
+        Me.CKBinst_4.Size = New System.Drawing.Size(180, 23)
         Me.CKBinst_4.TabIndex = 87
         '
         'CKBinst_5
         '
-        Me.CKBinst_5.AutoSize = True
         Me.CKBinst_5.Text = "Cavità sotterranee"
         Me.CKBinst_5.Enabled = False
-        Me.CKBinst_5.Location = New System.Drawing.Point(340, 1275)
+        Me.CKBinst_5.UseVisualStyleBackColor = True
+        Me.CKBinst_5.Location = New System.Drawing.Point(340, 1272)
         Me.CKBinst_5.Name = "CKBinst_5"
+        Me.CKBinst_5.Size = New System.Drawing.Size(170, 23)
         Me.CKBinst_5.TabIndex = 88
         '
         'Label42
@@ -1298,26 +1305,29 @@ Partial Public Class scheda_AS
         '
         'CKBlocal_1
         '
-        Me.CKBlocal_1.AutoSize = True
         Me.CKBlocal_1.Text = "Interferente con l'aggregato"
-        Me.CKBlocal_1.Location = New System.Drawing.Point(340, 1303)
+        Me.CKBlocal_1.UseVisualStyleBackColor = True
+        Me.CKBlocal_1.Location = New System.Drawing.Point(340, 1300)
         Me.CKBlocal_1.Name = "CKBlocal_1"
+        Me.CKBlocal_1.Size = New System.Drawing.Size(230, 23)
         Me.CKBlocal_1.TabIndex = 89
         '
         'CKBlocal_2
         '
-        Me.CKBlocal_2.AutoSize = True
         Me.CKBlocal_2.Text = "A monte"
-        Me.CKBlocal_2.Location = New System.Drawing.Point(568, 1303)
+        Me.CKBlocal_2.UseVisualStyleBackColor = True
+        Me.CKBlocal_2.Location = New System.Drawing.Point(578, 1300)
         Me.CKBlocal_2.Name = "CKBlocal_2"
+        Me.CKBlocal_2.Size = New System.Drawing.Size(90, 23)
         Me.CKBlocal_2.TabIndex = 90
         '
         'CKBlocal_3
         '
-        Me.CKBlocal_3.AutoSize = True
         Me.CKBlocal_3.Text = "A valle"
-        Me.CKBlocal_3.Location = New System.Drawing.Point(666, 1303)
+        Me.CKBlocal_3.UseVisualStyleBackColor = True
+        Me.CKBlocal_3.Location = New System.Drawing.Point(676, 1300)
         Me.CKBlocal_3.Name = "CKBlocal_3"
+        Me.CKBlocal_3.Size = New System.Drawing.Size(90, 23)
         Me.CKBlocal_3.TabIndex = 91
         '
         'Label43
@@ -1340,38 +1350,38 @@ Partial Public Class scheda_AS
         '
         'RBTr_1
         '
-        Me.RBTr_1.AutoSize = True
         Me.RBTr_1.Text = "R1"
         Me.RBTr_1.UseVisualStyleBackColor = True
-        Me.RBTr_1.Location = New System.Drawing.Point(3, 2)
+        Me.RBTr_1.Location = New System.Drawing.Point(3, 1)
         Me.RBTr_1.Name = "RBTr_1"
+        Me.RBTr_1.Size = New System.Drawing.Size(56, 22)
         Me.RBTr_1.TabIndex = 93
         '
         'RBTr_2
         '
-        Me.RBTr_2.AutoSize = True
         Me.RBTr_2.Text = "R2"
         Me.RBTr_2.UseVisualStyleBackColor = True
-        Me.RBTr_2.Location = New System.Drawing.Point(63, 2)
+        Me.RBTr_2.Location = New System.Drawing.Point(63, 1)
         Me.RBTr_2.Name = "RBTr_2"
+        Me.RBTr_2.Size = New System.Drawing.Size(56, 22)
         Me.RBTr_2.TabIndex = 94
         '
         'RBTr_3
         '
-        Me.RBTr_3.AutoSize = True
         Me.RBTr_3.Text = "R3"
         Me.RBTr_3.UseVisualStyleBackColor = True
-        Me.RBTr_3.Location = New System.Drawing.Point(123, 2)
+        Me.RBTr_3.Location = New System.Drawing.Point(123, 1)
         Me.RBTr_3.Name = "RBTr_3"
+        Me.RBTr_3.Size = New System.Drawing.Size(56, 22)
         Me.RBTr_3.TabIndex = 95
         '
         'RBTr_4
         '
-        Me.RBTr_4.AutoSize = True
         Me.RBTr_4.Text = "R4"
         Me.RBTr_4.UseVisualStyleBackColor = True
-        Me.RBTr_4.Location = New System.Drawing.Point(183, 2)
+        Me.RBTr_4.Location = New System.Drawing.Point(183, 1)
         Me.RBTr_4.Name = "RBTr_4"
+        Me.RBTr_4.Size = New System.Drawing.Size(56, 22)
         Me.RBTr_4.TabIndex = 96
         '
         'Label44
@@ -1392,20 +1402,20 @@ Partial Public Class scheda_AS
         '
         'RBTalluvio_sì
         '
-        Me.RBTalluvio_sì.AutoSize = True
         Me.RBTalluvio_sì.Text = "Sì"
         Me.RBTalluvio_sì.UseVisualStyleBackColor = True
-        Me.RBTalluvio_sì.Location = New System.Drawing.Point(3, 2)
+        Me.RBTalluvio_sì.Location = New System.Drawing.Point(3, 1)
         Me.RBTalluvio_sì.Name = "RBTalluvio_sì"
+        Me.RBTalluvio_sì.Size = New System.Drawing.Size(56, 22)
         Me.RBTalluvio_sì.TabIndex = 98
         '
         'RBTalluvio_no
         '
-        Me.RBTalluvio_no.AutoSize = True
         Me.RBTalluvio_no.Text = "No"
         Me.RBTalluvio_no.UseVisualStyleBackColor = True
-        Me.RBTalluvio_no.Location = New System.Drawing.Point(63, 2)
+        Me.RBTalluvio_no.Location = New System.Drawing.Point(63, 1)
         Me.RBTalluvio_no.Name = "RBTalluvio_no"
+        Me.RBTalluvio_no.Size = New System.Drawing.Size(56, 22)
         Me.RBTalluvio_no.TabIndex = 99
         '
         'BTTsalva
@@ -1465,7 +1475,8 @@ Partial Public Class scheda_AS
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 17.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(900, 700)
+        Me.AutoScrollMargin = New System.Drawing.Size(0, 12)
+        Me.ClientSize = New System.Drawing.Size(1000, 640)
         Me.Controls.Add(Me.TXBcheck)
         Me.Controls.Add(Me.TXBid_as_m)
         Me.Controls.Add(Me.TXBid_as)
