@@ -92,6 +92,8 @@ Partial Class Aggregato
         '
         'TSBaggiungi
         '
+        Me.TSBaggiungi.Image = My.Resources.Resources.new_1
+        Me.TSBaggiungi.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TSBaggiungi.Name = "TSBaggiungi"
         Me.TSBaggiungi.Size = New System.Drawing.Size(94, 32)
         Me.TSBaggiungi.Text = "Aggiungi"
@@ -111,6 +113,8 @@ Partial Class Aggregato
         'BTTmodifica
         '
         Me.BTTmodifica.Enabled = False
+        Me.BTTmodifica.Image = My.Resources.Resources.modifica
+        Me.BTTmodifica.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BTTmodifica.Name = "BTTmodifica"
         Me.BTTmodifica.Size = New System.Drawing.Size(88, 29)
         Me.BTTmodifica.Text = "&Modifica"
