@@ -78,7 +78,7 @@ Partial Public Class scheda_AC
             TXBelem_4.Text = ""
         End If
     End Sub
-    Private Sub TXBelem_5_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TXBelem_5_GotFocus(sender As Object, e As EventArgs) Handles TXBelem_5.GotFocus
         If TXBelem_5.Text = "0" Then
             TXBelem_5.Text = ""
         End If
@@ -153,7 +153,7 @@ Partial Public Class scheda_AC
             TXBelem_4.Text = "0"
         End If
     End Sub
-    Private Sub TXBelem_5_LostFocus(sender As Object, e As EventArgs)
+    Private Sub TXBelem_5_LostFocus(sender As Object, e As EventArgs) Handles TXBelem_5.LostFocus
         If TXBelem_5.Text = "" Then
             TXBelem_5.Text = "0"
         End If
@@ -363,6 +363,7 @@ Partial Public Class scheda_AC
             If mex = Windows.Forms.DialogResult.OK Then
                 riempivuoti()
                 modifica_2()
+                TXBid_ac.Text = TXBid_ac_m.Text
                 invia_stampa()
                 BTTstampa.Enabled = True
                 If TXBcheck.Text = "ok" Then

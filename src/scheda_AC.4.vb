@@ -141,6 +141,10 @@ Partial Public Class scheda_AC
         If TXBelem_5.Text = "" Then
             TXBelem_5.Text = "0"
         End If
+
+        If TXBpendenza.Text = "" Then
+            TXBpendenza.Text = "0"
+        End If
         ' This starts a fixed chain: controllo_max, controllo_lungh, pav_per, ost_dis, morf,
         ' tipo_inst, fal, acq, evidenzia. evidenzia must run last because it reads the colours the
         ' earlier steps set.
