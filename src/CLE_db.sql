@@ -43,3 +43,16 @@ INSERT INTO Località VALUES ('057', '002', 'Sommati', '10002');
 INSERT INTO Località VALUES ('058', '091', 'Roma', '10001');
 INSERT INTO Località VALUES ('066', '049', 'L''Aquila', '10001');
 INSERT INTO Località VALUES ('066', '049', 'Paganica', '10002');
+
+-- scheda_AC: the access/connection sheets, in the order of the INSERT in scheda_AC.3.vb.
+CREATE TABLE scheda_AC (
+  data_ac DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
+  cod_com TEXT, località TEXT, cod_local TEXT, tipo_infra INTEGER, ID_infra TEXT,
+  strade_a YESNO, strade_b YESNO, strade_c YESNO, strade_d YESNO, strade_e YESNO, strade_f YESNO,
+  largh_max INTEGER, largh_min INTEGER, lungh INTEGER, lungh_vuo INTEGER, pav_per INTEGER,
+  ost_disc INTEGER, n_aggreg INTEGER, n_manuf INTEGER, el_ferrov INTEGER, el_pont INTEGER,
+  el_tunn INTEGER, el_pont_at INTEGER, el_muri INTEGER, pendenza INTEGER, morf INTEGER,
+  ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER, inst_fran YESNO, inst_liq YESNO,
+  inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_AC YESNO, frana_mon YESNO, frana_val YESNO,
+  falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AC TEXT PRIMARY KEY, test TEXT
+);
