@@ -7,8 +7,11 @@ Imports System.Data.OleDb
 Public Class Infrastrutture
     Public sSQL1 As String
 
-    ''' <summary>L'elenco si ricarica all'apertura e al ritorno da una scheda.</summary>
-    Private Sub Infrastrutture_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    ''' <summary>
+    ''' L'elenco si ricarica all'apertura e al ritorno da una scheda. Load c'è perché Mono senza
+    ''' window manager non solleva Activated.
+    ''' </summary>
+    Private Sub Infrastrutture_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
         compila()
     End Sub
 

@@ -17,8 +17,11 @@ Partial Public Class scheda_AC
         Dim image_1 As iTextSharp.text.Image
         Dim table_1 As PdfPTable
         Dim cella As PdfPCell
+        ' iTextSharp.LGPLv2.Core non chiude il file con pdfdoc.Close: lo si chiude in fondo, o la
+        ' stampa seguente dello stesso file (salva stampa due volte) trova il file ancora aperto.
+        Dim file_pdf As New FileStream(sfilestr, FileMode.Create)
 
-        PdfWriter.GetInstance(pdfdoc, New FileStream(sfilestr, FileMode.Create))
+        PdfWriter.GetInstance(pdfdoc, file_pdf)
         pdfdoc.Open()
 
         image_1 = iTextSharp.text.Image.GetInstance(percorsoesecuzione & "schedaAC_1.jpg")
@@ -73,6 +76,7 @@ Partial Public Class scheda_AC
 
         pdfdoc.Add(table_1)
         pdfdoc.Close()
+        file_pdf.Close()
     End Sub
 
     ''' <summary>Una riga della stampa: la didascalia su 16 colonne, il valore sulle altre 24.</summary>
