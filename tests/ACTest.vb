@@ -53,7 +53,7 @@ Public Class ACTest
         elenco.Show()
         Application.DoEvents()
         Dim riga = elenco.DTGinfra.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = id).Index
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(elenco.DTGinfra, {New DataGridViewCellEventArgs(1, riga)})
+        Aiuto.clic_cella(elenco.DTGinfra, riga, 1)
         elenco.BTTmodifica.PerformClick()
         Return aperta()
     End Function
