@@ -63,6 +63,8 @@ Partial Class Infrastrutture
         '
         'TSBaggiungi
         '
+        Me.TSBaggiungi.Image = My.Resources.Resources.new_1
+        Me.TSBaggiungi.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TSBaggiungi.Name = "TSBaggiungi"
         Me.TSBaggiungi.Size = New System.Drawing.Size(94, 32)
         Me.TSBaggiungi.Text = "Aggiungi"
@@ -82,6 +84,8 @@ Partial Class Infrastrutture
         'BTTmodifica
         '
         Me.BTTmodifica.Enabled = False
+        Me.BTTmodifica.Image = My.Resources.Resources.modifica
+        Me.BTTmodifica.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BTTmodifica.Name = "BTTmodifica"
         Me.BTTmodifica.Size = New System.Drawing.Size(88, 29)
         Me.BTTmodifica.Text = "&Modifica"
