@@ -56,6 +56,8 @@ CREATE TABLE scheda_AS (
     morf INTEGER, ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER,
     inst_fran YESNO, inst_liq YESNO, inst_fag YESNO, inst_ced YESNO, inst_cav YESNO,
     frana_ar YESNO, frana_mon YESNO, frana_val YESNO, pai INTEGER, alluvio YESNO, ID_AS TEXT, test TEXT
+);
+
 -- scheda_AC: the access/connection sheets, in the order of the INSERT in scheda_AC.3.vb.
 CREATE TABLE scheda_AC (
   data_ac DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
