@@ -11,8 +11,11 @@ Public Class Aree_di_emergenza
         Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;data source=" & Application.StartupPath & "\CLE_db.MDB;Persist Security Info=False")
     End Function
 
-    ''' <summary>A ogni ritorno (anche dalla chiusura di una scheda) l'elenco si ricarica.</summary>
-    Private Sub Aree_di_emergenza_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    ''' <summary>
+    ''' A ogni ritorno (anche dalla chiusura di una scheda) l'elenco si ricarica; anche a Load, perché
+    ''' Mono senza window manager non dà Activated.
+    ''' </summary>
+    Private Sub Aree_di_emergenza_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
         TXBcodice_AE.Text = ""
         BTTmodifica.Enabled = False
         compila()

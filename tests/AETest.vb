@@ -17,10 +17,7 @@ Public Class AETest
 
     Private Function elenco() As Aree_di_emergenza
         Dim l As New Aree_di_emergenza
-        l.Show()
-        ' Activated (the reload) comes only with focus, which Xvfb without a window manager does not give.
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(l, {EventArgs.Empty})
-        Application.DoEvents()
+        Aiuto.attiva(l)
         Return l
     End Function
 
@@ -44,7 +41,7 @@ Public Class AETest
     ''' <summary>The saved sheet chosen in the list (row click) and opened by Modifica.</summary>
     Private Function riapri() As scheda_AE
         Dim l = elenco()
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(l.DTGaree, {New DataGridViewCellEventArgs(0, 0)})
+        Aiuto.clic_cella(l.DTGaree, 0)
         l.BTTmodifica.PerformClick()
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of scheda_AE).Last()
