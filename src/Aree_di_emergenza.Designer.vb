@@ -95,15 +95,19 @@ Partial Class Aree_di_emergenza
         '
         'ToolStrip2
         '
+        Me.ToolStrip2.AutoSize = False
         Me.ToolStrip2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBaggiungi})
         Me.ToolStrip2.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ToolStrip2.Size = New System.Drawing.Size(767, 35)
         Me.ToolStrip2.TabIndex = 1
         '
         'TSBaggiungi
         '
+        Me.TSBaggiungi.Image = My.Resources.Resources.new_1
+        Me.TSBaggiungi.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TSBaggiungi.Name = "TSBaggiungi"
         Me.TSBaggiungi.Size = New System.Drawing.Size(94, 32)
         Me.TSBaggiungi.Text = "Aggiungi"
@@ -123,6 +127,8 @@ Partial Class Aree_di_emergenza
         'BTTmodifica
         '
         Me.BTTmodifica.Enabled = False
+        Me.BTTmodifica.Image = My.Resources.Resources.modifica
+        Me.BTTmodifica.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BTTmodifica.Name = "BTTmodifica"
         Me.BTTmodifica.Size = New System.Drawing.Size(88, 29)
         Me.BTTmodifica.Text = "&Modifica"
