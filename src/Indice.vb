@@ -26,8 +26,7 @@ Partial Public Class Indice
     Private Sub BTTsalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTsalva.Click
         If TXBid_cle.Text = "" Then
             nuova_CLE()
-        Else
-            esegui("UPDATE Indice SET data_in = ?, soggetto = ?, ufficio = ?, responsabile = ? WHERE ID_CLE = ?", DTPdata.Value.Date, TXBsoggetto.Text, TXBufficio.Text, TXBresp.Text, TXBid_cle.Text)
+        ElseIf esegui("UPDATE Indice SET data_in = ?, soggetto = ?, ufficio = ?, responsabile = ? WHERE ID_CLE = ?", DTPdata.Value.Date, TXBsoggetto.Text, TXBufficio.Text, TXBresp.Text, TXBid_cle.Text) Then
             MessageBox.Show("I dati modificati sono stati salvati correttamente.", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         End If
     End Sub
