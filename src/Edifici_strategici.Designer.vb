@@ -1,5 +1,10 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Edifici_strategici
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
@@ -396,4 +401,28 @@ Partial Class Edifici_strategici
     Friend WithEvents TXBcodice_ES As System.Windows.Forms.TextBox
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents TSBaggiungi As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBimporta As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBstampa As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSBcartella As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSBmanuale As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TSBmanualeCLE As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSBistruzioni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSBinfo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents TSMFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMaggiungi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMimporta As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMstampa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMcartella As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMinfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TXBid_cle As System.Windows.Forms.TextBox
+    Friend WithEvents DTGnascosto As System.Windows.Forms.DataGridView
+    Public sfilestr As String
 End Class
