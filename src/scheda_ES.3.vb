@@ -280,7 +280,7 @@ Partial Public Class scheda_ES
         pilotis = "-1"
     End Sub
 
-    Private Sub RBTpilotis_no_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTpilotis_sì.CheckedChanged
+    Private Sub RBTpilotis_no_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTpilotis_no.CheckedChanged
         pilotis = "0"
     End Sub
 
@@ -527,7 +527,7 @@ Partial Public Class scheda_ES
     End Sub
 
     'SCELTA FUNZIONE STRATEGICA
-    Private Sub RBTfun_1_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RBTfun_1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTfun_1.CheckedChanged
         ' Boxes 1 to 3 become enabled but read-only, so their text is shown and cannot be typed.
         Me.LBLfs.BackColor = Color.Transparent
         If RBTfun_1.Checked Then
@@ -538,7 +538,7 @@ Partial Public Class scheda_ES
         End If
     End Sub
 
-    Private Sub RBTfun_2_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RBTfun_2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTfun_2.CheckedChanged
         Me.LBLfs.BackColor = Color.Transparent
         If RBTfun_2.Checked Then
             Me.TXBfun_2.Enabled = True
@@ -548,7 +548,7 @@ Partial Public Class scheda_ES
         End If
     End Sub
 
-    Private Sub RBTfun_3_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RBTfun_3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTfun_3.CheckedChanged
         Me.LBLfs.BackColor = Color.Transparent
         If RBTfun_3.Checked Then
             Me.TXBfun_3.Enabled = True
@@ -558,7 +558,7 @@ Partial Public Class scheda_ES
         End If
     End Sub
 
-    Private Sub RBTfun_4_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RBTfun_4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RBTfun_4.CheckedChanged
         Me.LBLfs.BackColor = Color.Transparent
         If RBTfun_4.Checked Then
             Me.TXBfun_4.Enabled = True

@@ -28,7 +28,7 @@ Partial Public Class scheda_ES
     End Sub
 
     'unità locali
-    Private Sub TXBden_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TXBden_TextChanged(sender As Object, e As EventArgs) Handles TXBden.TextChanged
         TXBden.BackColor = Color.White
     End Sub
 

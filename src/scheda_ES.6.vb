@@ -72,11 +72,12 @@ Partial Public Class scheda_ES
     End Sub
 
     ''' <summary>
-    ''' Writes a new row in scheda_ES from the controls and from the class fields. Every
+    ''' Writes a new row in scheda_ES from the controls and from the class fields, or, given the
+    ''' ID of a saved row (modifica, modifica_2), writes the same values over that row. Every
     ''' text-to-number conversion happens before the connection is opened, so a failing box stops
     ''' the routine and leaves the database untouched.
     ''' </summary>
-    Private Sub compila()
+    Private Sub compila(Optional ByVal ID_riga As String = Nothing)
         '*******DICHIARAZIONE VARIABILI SCHEDA**********
         Dim data_es As Date
 
@@ -102,7 +103,7 @@ Partial Public Class scheda_ES
         Dim indirizzo As String = TXBindirizzo.Text
         Dim civico As String = TXBcivico.Text
         Dim den As String = TXBden.Text
-        Dim i_statoint, i_statoext, i_n_piani, i_alt_totale, i_superf, i_strutt As Integer
+        Dim i_statoint, i_statoext, i_n_piani, i_alt_totale, i_superf As Integer
         Dim i_pubb, i_priv, i_ubi5, i_ubi4, i_local1, i_local2, i_local3 As Integer
         Dim i_eme, i_eme2, i_eme3, i_eme4, i_eme5, i_eme6 As Integer
         Dim i_inst, i_inst2, i_inst3, i_inst4, i_inst5 As Integer
@@ -220,7 +221,7 @@ Partial Public Class scheda_ES
         Dim db_link As String = "Provider=Microsoft.Jet.OLEDB.4.0;" + data_link + "Persist Security Info=False"
         '****inserimento dati *******
         Dim valori As String() = {CStr(data_es), Trim(reg), cod_reg, Trim(prov), cod_prov, Trim(com), cod_com, Trim(local), cod_local, sez, ID_aggr, ID_unit, ID_area, ID_infra_a, ID_infra_b, ID_infra_c, ID_infra_d, Trim(indirizzo), civico, Trim(den), _
-                                  CStr(i_statoint), CStr(i_statoext), CStr(fronte), CStr(spec), CStr(specialis), CStr(i_n_piani), CStr(n_interr), CStr(alt_piano), CStr(i_alt_totale), CStr(volume), CStr(i_superf), CStr(strutt_ver), CStr(i_strutt), CStr(cordoli), CStr(pilastri), CStr(pilotis), CStr(soprael), CStr(danno), CStr(stato_man), _
+                                  CStr(i_statoint), CStr(i_statoext), CStr(fronte), CStr(spec), CStr(specialis), CStr(i_n_piani), CStr(n_interr), CStr(alt_piano), CStr(i_alt_totale), CStr(volume), CStr(i_superf), CStr(strutt_ver), CStr(tipo_mur), CStr(cordoli), CStr(pilastri), CStr(pilotis), CStr(soprael), CStr(danno), CStr(stato_man), _
                                   CStr(i_pubb), CStr(i_priv), CStr(morfologia), CStr(i_ubi4), CStr(i_ubi5), CStr(zona), CStr(i_inst), CStr(i_inst2), CStr(i_inst3), CStr(i_inst4), CStr(i_inst5), CStr(i_local1), CStr(i_local2), CStr(i_local3), CStr(pai), CStr(alluvio), frana, _
                                   CStr(i_eme), CStr(i_eme2), CStr(i_eme3), CStr(i_eme4), CStr(i_eme5), CStr(i_eme6), d_mod_att, d_mod_orig, d_prog, d_costr, CStr(i_persone), CStr(i_order), CStr(i_omini), CStr(interventi), d_inter, _
                                   CStr(i_interv1), CStr(i_interv2), CStr(i_interv3), CStr(i_interv4), CStr(i_interv5), CStr(i_interv6), CStr(i_interv7), _
@@ -230,6 +231,12 @@ Partial Public Class scheda_ES
         ' comes from valori.Length, so a new column needs its value at the matching position.
         sSQL1 = ("INSERT into scheda_ES (data_es,regione,cod_reg,provincia,cod_prov,comune,cod_com,località,cod_local,sezione,ID_aggr,ID_unit,ID_area,ID_infra_a,ID_infra_b,ID_infra_c,ID_infra_d,indirizzo,civico,denom,isolato,posizio,fronte,spec,specialis,n_piani,n_interr,alt_piano,alt_totale,vol_unico,superf_m,strutt_ver,tipo_mur,cord_cat,pilastri,pilotis,sopraelev,danno,stato_man,pr_pubb,pr_priv,morf,ubic_sotto,ubic_sopra,zona_ms,inst_fran,inst_liq,inst_fag,inst_ced,inst_cav,frana_ar,frana_mon,frana_val,pai,alluvio,ID_edif,emerg_1,emerg_2,emerg_3,emerg_4,emerg_5,emerg_6,uso_orig,uso_att,anno_prog,anno_cost,esp_pers,esp_ore,esp_mes,interv,interv_ann,interv_1,interv_2,interv_3,interv_4,interv_5,interv_6,interv_7,evento_1,data_ev_1,tipo_1,evento_2,data_ev_2,tipo_2,evento_3,data_ev_3,tipo_3,verif_sism,ID_ES,test)" _
                      & " VALUES (" & String.Join(",", Enumerable.Repeat("?", valori.Length)) & ")")
+        If ID_riga IsNot Nothing Then
+            ' The same column list as an UPDATE of the row whose ID_ES is ID_riga.
+            Dim colonne As String = sSQL1.Substring(sSQL1.IndexOf("(") + 1, sSQL1.IndexOf(")") - sSQL1.IndexOf("(") - 1)
+            sSQL1 = "UPDATE scheda_ES SET " & colonne.Replace(",", " = ?,") & " = ? WHERE ID_ES = ?"
+            valori = valori.Concat({ID_riga}).ToArray()
+        End If
 
         Dim db As OleDb.OleDbConnection = New OleDb.OleDbConnection(db_link)
         Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(sSQL1, db)
