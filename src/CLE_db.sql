@@ -43,3 +43,23 @@ INSERT INTO Località VALUES ('057', '002', 'Sommati', '10002');
 INSERT INTO Località VALUES ('058', '091', 'Roma', '10001');
 INSERT INTO Località VALUES ('066', '049', 'L''Aquila', '10001');
 INSERT INTO Località VALUES ('066', '049', 'Paganica', '10002');
+
+-- scheda_ES: in the order of apri_ES (Edifici_strategici.vb) and of the INSERT in compila (scheda_ES.6.vb).
+CREATE TABLE scheda_ES (
+  data_es DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
+  cod_com TEXT, località TEXT, cod_local TEXT, sezione TEXT, ID_aggr TEXT, ID_unit TEXT,
+  ID_area TEXT, ID_infra_a TEXT, ID_infra_b TEXT, ID_infra_c TEXT, ID_infra_d TEXT, indirizzo TEXT,
+  civico TEXT, denom TEXT, isolato INTEGER, posizio INTEGER, fronte INTEGER, spec INTEGER,
+  specialis INTEGER, n_piani INTEGER, n_interr INTEGER, alt_piano INTEGER, alt_totale INTEGER,
+  vol_unico INTEGER, superf_m INTEGER, strutt_ver INTEGER, tipo_mur INTEGER, cord_cat INTEGER,
+  pilastri INTEGER, pilotis INTEGER, sopraelev INTEGER, danno INTEGER, stato_man INTEGER,
+  pr_pubb YESNO, pr_priv YESNO, morf INTEGER, ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER,
+  inst_fran YESNO, inst_liq YESNO, inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_ar YESNO,
+  frana_mon YESNO, frana_val YESNO, pai INTEGER, alluvio INTEGER, ID_edif TEXT, emerg_1 YESNO,
+  emerg_2 YESNO, emerg_3 YESNO, emerg_4 YESNO, emerg_5 YESNO, emerg_6 YESNO, uso_orig TEXT,
+  uso_att TEXT, anno_prog TEXT, anno_cost TEXT, esp_pers INTEGER, esp_ore INTEGER, esp_mes INTEGER,
+  interv INTEGER, interv_ann TEXT, interv_1 YESNO, interv_2 YESNO, interv_3 YESNO, interv_4 YESNO,
+  interv_5 YESNO, interv_6 YESNO, interv_7 YESNO, evento_1 TEXT, data_ev_1 TEXT, tipo_1 TEXT,
+  evento_2 TEXT, data_ev_2 TEXT, tipo_2 TEXT, evento_3 TEXT, data_ev_3 TEXT, tipo_3 TEXT,
+  verif_sism INTEGER, ID_ES TEXT, test TEXT
+);
