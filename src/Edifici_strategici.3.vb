@@ -24,12 +24,10 @@ Partial Public Class Edifici_strategici
     End Sub
     ''' <summary>
     ''' On showing and on return from a sheet: the count, the list and the hidden grid of every
-    ''' column that recupero_dati prints, for the sheets of the current CLE.
+    ''' column that recupero_dati prints, for the sheets of the current CLE. A sheet chosen
+    ''' earlier stays chosen (TXBcodice_ES), as in Cle: Activated also runs when a message box closes.
     ''' </summary>
     Private Sub Edifici_strategici_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        TXBcodice_ES.Text = ""
-        BTTmodifica.Enabled = False
-        BTTelimina.Enabled = False
         conta_schede()
     End Sub
     Private Sub conta_schede()

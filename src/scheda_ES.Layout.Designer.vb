@@ -583,18 +583,18 @@ Partial Public Class scheda_ES
         '
         'RBTisolato_sì
         '
-        Me.RBTisolato_sì.AutoSize = True
         Me.RBTisolato_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTisolato_sì.Name = "RBTisolato_sì"
+        Me.RBTisolato_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTisolato_sì.TabIndex = 37
         Me.RBTisolato_sì.TabStop = True
         Me.RBTisolato_sì.Text = "Sì"
         '
         'RBTisolato_no
         '
-        Me.RBTisolato_no.AutoSize = True
         Me.RBTisolato_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTisolato_no.Name = "RBTisolato_no"
+        Me.RBTisolato_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTisolato_no.TabIndex = 38
         Me.RBTisolato_no.TabStop = True
         Me.RBTisolato_no.Text = "No"
@@ -618,27 +618,27 @@ Partial Public Class scheda_ES
         '
         'RBTposizio_1
         '
-        Me.RBTposizio_1.AutoSize = True
         Me.RBTposizio_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTposizio_1.Name = "RBTposizio_1"
+        Me.RBTposizio_1.Size = New System.Drawing.Size(76, 22)
         Me.RBTposizio_1.TabIndex = 41
         Me.RBTposizio_1.TabStop = True
         Me.RBTposizio_1.Text = "Interna"
         '
         'RBTposizio_2
         '
-        Me.RBTposizio_2.AutoSize = True
         Me.RBTposizio_2.Location = New System.Drawing.Point(86, 2)
         Me.RBTposizio_2.Name = "RBTposizio_2"
+        Me.RBTposizio_2.Size = New System.Drawing.Size(105, 22)
         Me.RBTposizio_2.TabIndex = 42
         Me.RBTposizio_2.TabStop = True
         Me.RBTposizio_2.Text = "D'estremità"
         '
         'RBTposizio_3
         '
-        Me.RBTposizio_3.AutoSize = True
         Me.RBTposizio_3.Location = New System.Drawing.Point(197, 2)
         Me.RBTposizio_3.Name = "RBTposizio_3"
+        Me.RBTposizio_3.Size = New System.Drawing.Size(83, 22)
         Me.RBTposizio_3.TabIndex = 43
         Me.RBTposizio_3.TabStop = True
         Me.RBTposizio_3.Text = "D'angolo"
@@ -663,18 +663,18 @@ Partial Public Class scheda_ES
         '
         'RBTfronte_sì
         '
-        Me.RBTfronte_sì.AutoSize = True
         Me.RBTfronte_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTfronte_sì.Name = "RBTfronte_sì"
+        Me.RBTfronte_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTfronte_sì.TabIndex = 46
         Me.RBTfronte_sì.TabStop = True
         Me.RBTfronte_sì.Text = "Sì"
         '
         'RBTfronte_no
         '
-        Me.RBTfronte_no.AutoSize = True
         Me.RBTfronte_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTfronte_no.Name = "RBTfronte_no"
+        Me.RBTfronte_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTfronte_no.TabIndex = 47
         Me.RBTfronte_no.TabStop = True
         Me.RBTfronte_no.Text = "No"
@@ -698,18 +698,18 @@ Partial Public Class scheda_ES
         '
         'RBTspec_sì
         '
-        Me.RBTspec_sì.AutoSize = True
         Me.RBTspec_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTspec_sì.Name = "RBTspec_sì"
+        Me.RBTspec_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTspec_sì.TabIndex = 50
         Me.RBTspec_sì.TabStop = True
         Me.RBTspec_sì.Text = "Sì"
         '
         'RBTspec_no
         '
-        Me.RBTspec_no.AutoSize = True
         Me.RBTspec_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTspec_no.Name = "RBTspec_no"
+        Me.RBTspec_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTspec_no.TabIndex = 51
         Me.RBTspec_no.TabStop = True
         Me.RBTspec_no.Text = "No"
@@ -733,36 +733,36 @@ Partial Public Class scheda_ES
         '
         'RBTspecialis_1
         '
-        Me.RBTspecialis_1.AutoSize = True
         Me.RBTspecialis_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTspecialis_1.Name = "RBTspecialis_1"
+        Me.RBTspecialis_1.Size = New System.Drawing.Size(90, 22)
         Me.RBTspecialis_1.TabIndex = 54
         Me.RBTspecialis_1.TabStop = True
         Me.RBTspecialis_1.Text = "Capannone"
         '
         'RBTspecialis_2
         '
-        Me.RBTspecialis_2.AutoSize = True
         Me.RBTspecialis_2.Location = New System.Drawing.Point(100, 2)
         Me.RBTspecialis_2.Name = "RBTspecialis_2"
+        Me.RBTspecialis_2.Size = New System.Drawing.Size(148, 22)
         Me.RBTspecialis_2.TabIndex = 55
         Me.RBTspecialis_2.TabStop = True
         Me.RBTspecialis_2.Text = "Edificio di culto"
         '
         'RBTspecialis_3
         '
-        Me.RBTspecialis_3.AutoSize = True
         Me.RBTspecialis_3.Location = New System.Drawing.Point(254, 2)
         Me.RBTspecialis_3.Name = "RBTspecialis_3"
+        Me.RBTspecialis_3.Size = New System.Drawing.Size(119, 22)
         Me.RBTspecialis_3.TabIndex = 56
         Me.RBTspecialis_3.TabStop = True
         Me.RBTspecialis_3.Text = "Sala o teatro"
         '
         'RBTspecialis_4
         '
-        Me.RBTspecialis_4.AutoSize = True
         Me.RBTspecialis_4.Location = New System.Drawing.Point(379, 2)
         Me.RBTspecialis_4.Name = "RBTspecialis_4"
+        Me.RBTspecialis_4.Size = New System.Drawing.Size(62, 22)
         Me.RBTspecialis_4.TabIndex = 57
         Me.RBTspecialis_4.TabStop = True
         Me.RBTspecialis_4.Text = "Altro"
@@ -806,36 +806,36 @@ Partial Public Class scheda_ES
         '
         'RBTpiani_in_1
         '
-        Me.RBTpiani_in_1.AutoSize = True
         Me.RBTpiani_in_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTpiani_in_1.Name = "RBTpiani_in_1"
+        Me.RBTpiani_in_1.Size = New System.Drawing.Size(76, 22)
         Me.RBTpiani_in_1.TabIndex = 62
         Me.RBTpiani_in_1.TabStop = True
         Me.RBTpiani_in_1.Text = "Nessuno"
         '
         'RBTpiani_in_2
         '
-        Me.RBTpiani_in_2.AutoSize = True
         Me.RBTpiani_in_2.Location = New System.Drawing.Point(86, 2)
         Me.RBTpiani_in_2.Name = "RBTpiani_in_2"
+        Me.RBTpiani_in_2.Size = New System.Drawing.Size(33, 22)
         Me.RBTpiani_in_2.TabIndex = 63
         Me.RBTpiani_in_2.TabStop = True
         Me.RBTpiani_in_2.Text = "1"
         '
         'RBTpiani_in_3
         '
-        Me.RBTpiani_in_3.AutoSize = True
         Me.RBTpiani_in_3.Location = New System.Drawing.Point(125, 2)
         Me.RBTpiani_in_3.Name = "RBTpiani_in_3"
+        Me.RBTpiani_in_3.Size = New System.Drawing.Size(33, 22)
         Me.RBTpiani_in_3.TabIndex = 64
         Me.RBTpiani_in_3.TabStop = True
         Me.RBTpiani_in_3.Text = "2"
         '
         'RBTpiani_in_4
         '
-        Me.RBTpiani_in_4.AutoSize = True
         Me.RBTpiani_in_4.Location = New System.Drawing.Point(164, 2)
         Me.RBTpiani_in_4.Name = "RBTpiani_in_4"
+        Me.RBTpiani_in_4.Size = New System.Drawing.Size(76, 22)
         Me.RBTpiani_in_4.TabIndex = 65
         Me.RBTpiani_in_4.TabStop = True
         Me.RBTpiani_in_4.Text = "3 o più"
@@ -861,36 +861,36 @@ Partial Public Class scheda_ES
         '
         'RBTalt_piano_1
         '
-        Me.RBTalt_piano_1.AutoSize = True
         Me.RBTalt_piano_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTalt_piano_1.Name = "RBTalt_piano_1"
+        Me.RBTalt_piano_1.Size = New System.Drawing.Size(119, 22)
         Me.RBTalt_piano_1.TabIndex = 68
         Me.RBTalt_piano_1.TabStop = True
         Me.RBTalt_piano_1.Text = "Fino a 2,50 m"
         '
         'RBTalt_piano_2
         '
-        Me.RBTalt_piano_2.AutoSize = True
         Me.RBTalt_piano_2.Location = New System.Drawing.Point(129, 2)
         Me.RBTalt_piano_2.Name = "RBTalt_piano_2"
+        Me.RBTalt_piano_2.Size = New System.Drawing.Size(141, 22)
         Me.RBTalt_piano_2.TabIndex = 69
         Me.RBTalt_piano_2.TabStop = True
         Me.RBTalt_piano_2.Text = "Da 2,50 a 3,50 m"
         '
         'RBTalt_piano_3
         '
-        Me.RBTalt_piano_3.AutoSize = True
         Me.RBTalt_piano_3.Location = New System.Drawing.Point(276, 2)
         Me.RBTalt_piano_3.Name = "RBTalt_piano_3"
+        Me.RBTalt_piano_3.Size = New System.Drawing.Size(141, 22)
         Me.RBTalt_piano_3.TabIndex = 70
         Me.RBTalt_piano_3.TabStop = True
         Me.RBTalt_piano_3.Text = "Da 3,50 a 5,00 m"
         '
         'RBTalt_piano_4
         '
-        Me.RBTalt_piano_4.AutoSize = True
         Me.RBTalt_piano_4.Location = New System.Drawing.Point(423, 2)
         Me.RBTalt_piano_4.Name = "RBTalt_piano_4"
+        Me.RBTalt_piano_4.Size = New System.Drawing.Size(112, 22)
         Me.RBTalt_piano_4.TabIndex = 71
         Me.RBTalt_piano_4.TabStop = True
         Me.RBTalt_piano_4.Text = "Oltre 5,00 m"
@@ -933,18 +933,18 @@ Partial Public Class scheda_ES
         '
         'RBTvolume_sì
         '
-        Me.RBTvolume_sì.AutoSize = True
         Me.RBTvolume_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTvolume_sì.Name = "RBTvolume_sì"
+        Me.RBTvolume_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTvolume_sì.TabIndex = 76
         Me.RBTvolume_sì.TabStop = True
         Me.RBTvolume_sì.Text = "Sì"
         '
         'RBTvolume_no
         '
-        Me.RBTvolume_no.AutoSize = True
         Me.RBTvolume_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTvolume_no.Name = "RBTvolume_no"
+        Me.RBTvolume_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTvolume_no.TabIndex = 77
         Me.RBTvolume_no.TabStop = True
         Me.RBTvolume_no.Text = "No"
@@ -994,63 +994,63 @@ Partial Public Class scheda_ES
         '
         'RBTstrutt_1
         '
-        Me.RBTstrutt_1.AutoSize = True
         Me.RBTstrutt_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTstrutt_1.Name = "RBTstrutt_1"
+        Me.RBTstrutt_1.Size = New System.Drawing.Size(83, 22)
         Me.RBTstrutt_1.TabIndex = 83
         Me.RBTstrutt_1.TabStop = True
         Me.RBTstrutt_1.Text = "Non nota"
         '
         'RBTstrutt_2
         '
-        Me.RBTstrutt_2.AutoSize = True
         Me.RBTstrutt_2.Location = New System.Drawing.Point(93, 2)
         Me.RBTstrutt_2.Name = "RBTstrutt_2"
+        Me.RBTstrutt_2.Size = New System.Drawing.Size(126, 22)
         Me.RBTstrutt_2.TabIndex = 84
         Me.RBTstrutt_2.TabStop = True
         Me.RBTstrutt_2.Text = "Cemento armato"
         '
         'RBTstrutt_3
         '
-        Me.RBTstrutt_3.AutoSize = True
         Me.RBTstrutt_3.Location = New System.Drawing.Point(225, 2)
         Me.RBTstrutt_3.Name = "RBTstrutt_3"
+        Me.RBTstrutt_3.Size = New System.Drawing.Size(76, 22)
         Me.RBTstrutt_3.TabIndex = 85
         Me.RBTstrutt_3.TabStop = True
         Me.RBTstrutt_3.Text = "Acciaio"
         '
         'RBTstrutt_4
         '
-        Me.RBTstrutt_4.AutoSize = True
         Me.RBTstrutt_4.Location = New System.Drawing.Point(307, 2)
         Me.RBTstrutt_4.Name = "RBTstrutt_4"
+        Me.RBTstrutt_4.Size = New System.Drawing.Size(83, 22)
         Me.RBTstrutt_4.TabIndex = 86
         Me.RBTstrutt_4.TabStop = True
         Me.RBTstrutt_4.Text = "Muratura"
         '
         'RBTstrutt_5
         '
-        Me.RBTstrutt_5.AutoSize = True
         Me.RBTstrutt_5.Location = New System.Drawing.Point(396, 2)
         Me.RBTstrutt_5.Name = "RBTstrutt_5"
+        Me.RBTstrutt_5.Size = New System.Drawing.Size(62, 22)
         Me.RBTstrutt_5.TabIndex = 87
         Me.RBTstrutt_5.TabStop = True
         Me.RBTstrutt_5.Text = "Mista"
         '
         'RBTstrutt_6
         '
-        Me.RBTstrutt_6.AutoSize = True
         Me.RBTstrutt_6.Location = New System.Drawing.Point(464, 2)
         Me.RBTstrutt_6.Name = "RBTstrutt_6"
+        Me.RBTstrutt_6.Size = New System.Drawing.Size(62, 22)
         Me.RBTstrutt_6.TabIndex = 88
         Me.RBTstrutt_6.TabStop = True
         Me.RBTstrutt_6.Text = "Legno"
         '
         'RBTstrutt_7
         '
-        Me.RBTstrutt_7.AutoSize = True
         Me.RBTstrutt_7.Location = New System.Drawing.Point(532, 2)
         Me.RBTstrutt_7.Name = "RBTstrutt_7"
+        Me.RBTstrutt_7.Size = New System.Drawing.Size(62, 22)
         Me.RBTstrutt_7.TabIndex = 89
         Me.RBTstrutt_7.TabStop = True
         Me.RBTstrutt_7.Text = "Altro"
@@ -1079,27 +1079,27 @@ Partial Public Class scheda_ES
         '
         'RBTtipo_mur_1
         '
-        Me.RBTtipo_mur_1.AutoSize = True
         Me.RBTtipo_mur_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTtipo_mur_1.Name = "RBTtipo_mur_1"
+        Me.RBTtipo_mur_1.Size = New System.Drawing.Size(98, 22)
         Me.RBTtipo_mur_1.TabIndex = 92
         Me.RBTtipo_mur_1.TabStop = True
         Me.RBTtipo_mur_1.Text = "Irregolare"
         '
         'RBTtipo_mur_2
         '
-        Me.RBTtipo_mur_2.AutoSize = True
         Me.RBTtipo_mur_2.Location = New System.Drawing.Point(108, 2)
         Me.RBTtipo_mur_2.Name = "RBTtipo_mur_2"
+        Me.RBTtipo_mur_2.Size = New System.Drawing.Size(83, 22)
         Me.RBTtipo_mur_2.TabIndex = 93
         Me.RBTtipo_mur_2.TabStop = True
         Me.RBTtipo_mur_2.Text = "Regolare"
         '
         'RBTtipo_mur_3
         '
-        Me.RBTtipo_mur_3.AutoSize = True
         Me.RBTtipo_mur_3.Location = New System.Drawing.Point(197, 2)
         Me.RBTtipo_mur_3.Name = "RBTtipo_mur_3"
+        Me.RBTtipo_mur_3.Size = New System.Drawing.Size(83, 22)
         Me.RBTtipo_mur_3.TabIndex = 94
         Me.RBTtipo_mur_3.TabStop = True
         Me.RBTtipo_mur_3.Text = "Non nota"
@@ -1125,18 +1125,18 @@ Partial Public Class scheda_ES
         '
         'RBTcordoli_sì
         '
-        Me.RBTcordoli_sì.AutoSize = True
         Me.RBTcordoli_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTcordoli_sì.Name = "RBTcordoli_sì"
+        Me.RBTcordoli_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTcordoli_sì.TabIndex = 97
         Me.RBTcordoli_sì.TabStop = True
         Me.RBTcordoli_sì.Text = "Sì"
         '
         'RBTcordoli_no
         '
-        Me.RBTcordoli_no.AutoSize = True
         Me.RBTcordoli_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTcordoli_no.Name = "RBTcordoli_no"
+        Me.RBTcordoli_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTcordoli_no.TabIndex = 98
         Me.RBTcordoli_no.TabStop = True
         Me.RBTcordoli_no.Text = "No"
@@ -1160,18 +1160,18 @@ Partial Public Class scheda_ES
         '
         'RBTpilastri_sì
         '
-        Me.RBTpilastri_sì.AutoSize = True
         Me.RBTpilastri_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTpilastri_sì.Name = "RBTpilastri_sì"
+        Me.RBTpilastri_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTpilastri_sì.TabIndex = 101
         Me.RBTpilastri_sì.TabStop = True
         Me.RBTpilastri_sì.Text = "Sì"
         '
         'RBTpilastri_no
         '
-        Me.RBTpilastri_no.AutoSize = True
         Me.RBTpilastri_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTpilastri_no.Name = "RBTpilastri_no"
+        Me.RBTpilastri_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTpilastri_no.TabIndex = 102
         Me.RBTpilastri_no.TabStop = True
         Me.RBTpilastri_no.Text = "No"
@@ -1195,18 +1195,18 @@ Partial Public Class scheda_ES
         '
         'RBTpilotis_sì
         '
-        Me.RBTpilotis_sì.AutoSize = True
         Me.RBTpilotis_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTpilotis_sì.Name = "RBTpilotis_sì"
+        Me.RBTpilotis_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTpilotis_sì.TabIndex = 105
         Me.RBTpilotis_sì.TabStop = True
         Me.RBTpilotis_sì.Text = "Sì"
         '
         'RBTpilotis_no
         '
-        Me.RBTpilotis_no.AutoSize = True
         Me.RBTpilotis_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTpilotis_no.Name = "RBTpilotis_no"
+        Me.RBTpilotis_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTpilotis_no.TabIndex = 106
         Me.RBTpilotis_no.TabStop = True
         Me.RBTpilotis_no.Text = "No"
@@ -1230,18 +1230,18 @@ Partial Public Class scheda_ES
         '
         'RBTsoprael_sì
         '
-        Me.RBTsoprael_sì.AutoSize = True
         Me.RBTsoprael_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTsoprael_sì.Name = "RBTsoprael_sì"
+        Me.RBTsoprael_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTsoprael_sì.TabIndex = 109
         Me.RBTsoprael_sì.TabStop = True
         Me.RBTsoprael_sì.Text = "Sì"
         '
         'RBTsoprael_no
         '
-        Me.RBTsoprael_no.AutoSize = True
         Me.RBTsoprael_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTsoprael_no.Name = "RBTsoprael_no"
+        Me.RBTsoprael_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTsoprael_no.TabIndex = 110
         Me.RBTsoprael_no.TabStop = True
         Me.RBTsoprael_no.Text = "No"
@@ -1265,36 +1265,36 @@ Partial Public Class scheda_ES
         '
         'RBTdanno_1
         '
-        Me.RBTdanno_1.AutoSize = True
         Me.RBTdanno_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTdanno_1.Name = "RBTdanno_1"
+        Me.RBTdanno_1.Size = New System.Drawing.Size(76, 22)
         Me.RBTdanno_1.TabIndex = 113
         Me.RBTdanno_1.TabStop = True
         Me.RBTdanno_1.Text = "Nessuno"
         '
         'RBTdanno_2
         '
-        Me.RBTdanno_2.AutoSize = True
         Me.RBTdanno_2.Location = New System.Drawing.Point(86, 2)
         Me.RBTdanno_2.Name = "RBTdanno_2"
+        Me.RBTdanno_2.Size = New System.Drawing.Size(76, 22)
         Me.RBTdanno_2.TabIndex = 114
         Me.RBTdanno_2.TabStop = True
         Me.RBTdanno_2.Text = "Leggero"
         '
         'RBTdanno_3
         '
-        Me.RBTdanno_3.AutoSize = True
         Me.RBTdanno_3.Location = New System.Drawing.Point(168, 2)
         Me.RBTdanno_3.Name = "RBTdanno_3"
+        Me.RBTdanno_3.Size = New System.Drawing.Size(105, 22)
         Me.RBTdanno_3.TabIndex = 115
         Me.RBTdanno_3.TabStop = True
         Me.RBTdanno_3.Text = "Medio-grave"
         '
         'RBTdanno_4
         '
-        Me.RBTdanno_4.AutoSize = True
         Me.RBTdanno_4.Location = New System.Drawing.Point(279, 2)
         Me.RBTdanno_4.Name = "RBTdanno_4"
+        Me.RBTdanno_4.Size = New System.Drawing.Size(98, 22)
         Me.RBTdanno_4.TabIndex = 116
         Me.RBTdanno_4.TabStop = True
         Me.RBTdanno_4.Text = "Gravissimo"
@@ -1320,27 +1320,27 @@ Partial Public Class scheda_ES
         '
         'RBTstato_man_1
         '
-        Me.RBTstato_man_1.AutoSize = True
         Me.RBTstato_man_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTstato_man_1.Name = "RBTstato_man_1"
+        Me.RBTstato_man_1.Size = New System.Drawing.Size(62, 22)
         Me.RBTstato_man_1.TabIndex = 119
         Me.RBTstato_man_1.TabStop = True
         Me.RBTstato_man_1.Text = "Buono"
         '
         'RBTstato_man_2
         '
-        Me.RBTstato_man_2.AutoSize = True
         Me.RBTstato_man_2.Location = New System.Drawing.Point(72, 2)
         Me.RBTstato_man_2.Name = "RBTstato_man_2"
+        Me.RBTstato_man_2.Size = New System.Drawing.Size(83, 22)
         Me.RBTstato_man_2.TabIndex = 120
         Me.RBTstato_man_2.TabStop = True
         Me.RBTstato_man_2.Text = "Mediocre"
         '
         'RBTstato_man_3
         '
-        Me.RBTstato_man_3.AutoSize = True
         Me.RBTstato_man_3.Location = New System.Drawing.Point(161, 2)
         Me.RBTstato_man_3.Name = "RBTstato_man_3"
+        Me.RBTstato_man_3.Size = New System.Drawing.Size(76, 22)
         Me.RBTstato_man_3.TabIndex = 121
         Me.RBTstato_man_3.TabStop = True
         Me.RBTstato_man_3.Text = "Cattivo"
@@ -1365,19 +1365,19 @@ Partial Public Class scheda_ES
         '
         'CKBpubb
         '
-        Me.CKBpubb.AutoSize = True
-        Me.CKBpubb.Location = New System.Drawing.Point(350, 1086)
+        Me.CKBpubb.Location = New System.Drawing.Point(350, 1085)
         Me.CKBpubb.Name = "CKBpubb"
-        Me.CKBpubb.Text = "Pubblica"
+        Me.CKBpubb.Size = New System.Drawing.Size(83, 22)
         Me.CKBpubb.TabIndex = 124
+        Me.CKBpubb.Text = "Pubblica"
         '
         'CKBpriv
         '
-        Me.CKBpriv.AutoSize = True
-        Me.CKBpriv.Location = New System.Drawing.Point(439, 1086)
+        Me.CKBpriv.Location = New System.Drawing.Point(439, 1085)
         Me.CKBpriv.Name = "CKBpriv"
-        Me.CKBpriv.Text = "Privata"
+        Me.CKBpriv.Size = New System.Drawing.Size(76, 22)
         Me.CKBpriv.TabIndex = 125
+        Me.CKBpriv.Text = "Privata"
         '
         'Label16
         '
@@ -1398,27 +1398,27 @@ Partial Public Class scheda_ES
         '
         'RBTmorf_1
         '
-        Me.RBTmorf_1.AutoSize = True
         Me.RBTmorf_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTmorf_1.Name = "RBTmorf_1"
+        Me.RBTmorf_1.Size = New System.Drawing.Size(184, 22)
         Me.RBTmorf_1.TabIndex = 128
         Me.RBTmorf_1.TabStop = True
         Me.RBTmorf_1.Text = "Pianura o pendio lieve"
         '
         'RBTmorf_2
         '
-        Me.RBTmorf_2.AutoSize = True
         Me.RBTmorf_2.Location = New System.Drawing.Point(194, 2)
         Me.RBTmorf_2.Name = "RBTmorf_2"
+        Me.RBTmorf_2.Size = New System.Drawing.Size(112, 22)
         Me.RBTmorf_2.TabIndex = 129
         Me.RBTmorf_2.TabStop = True
         Me.RBTmorf_2.Text = "Pendio forte"
         '
         'RBTmorf_3
         '
-        Me.RBTmorf_3.AutoSize = True
         Me.RBTmorf_3.Location = New System.Drawing.Point(312, 2)
         Me.RBTmorf_3.Name = "RBTmorf_3"
+        Me.RBTmorf_3.Size = New System.Drawing.Size(69, 22)
         Me.RBTmorf_3.TabIndex = 130
         Me.RBTmorf_3.TabStop = True
         Me.RBTmorf_3.Text = "Cresta"
@@ -1443,19 +1443,19 @@ Partial Public Class scheda_ES
         '
         'CKBubi_1
         '
-        Me.CKBubi_1.AutoSize = True
-        Me.CKBubi_1.Location = New System.Drawing.Point(350, 1184)
+        Me.CKBubi_1.Location = New System.Drawing.Point(350, 1183)
         Me.CKBubi_1.Name = "CKBubi_1"
-        Me.CKBubi_1.Text = "Al piede di un versante"
+        Me.CKBubi_1.Size = New System.Drawing.Size(191, 22)
         Me.CKBubi_1.TabIndex = 133
+        Me.CKBubi_1.Text = "Al piede di un versante"
         '
         'CKBubi_2
         '
-        Me.CKBubi_2.AutoSize = True
-        Me.CKBubi_2.Location = New System.Drawing.Point(547, 1184)
+        Me.CKBubi_2.Location = New System.Drawing.Point(547, 1183)
         Me.CKBubi_2.Name = "CKBubi_2"
-        Me.CKBubi_2.Text = "In cima a un versante"
+        Me.CKBubi_2.Size = New System.Drawing.Size(177, 22)
         Me.CKBubi_2.TabIndex = 134
+        Me.CKBubi_2.Text = "In cima a un versante"
         '
         'LBLzon
         '
@@ -1467,27 +1467,27 @@ Partial Public Class scheda_ES
         '
         'RBTzona_1
         '
-        Me.RBTzona_1.AutoSize = True
         Me.RBTzona_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTzona_1.Name = "RBTzona_1"
+        Me.RBTzona_1.Size = New System.Drawing.Size(76, 22)
         Me.RBTzona_1.TabIndex = 136
         Me.RBTzona_1.TabStop = True
         Me.RBTzona_1.Text = "Stabile"
         '
         'RBTzona_2
         '
-        Me.RBTzona_2.AutoSize = True
         Me.RBTzona_2.Location = New System.Drawing.Point(86, 2)
         Me.RBTzona_2.Name = "RBTzona_2"
+        Me.RBTzona_2.Size = New System.Drawing.Size(213, 22)
         Me.RBTzona_2.TabIndex = 137
         Me.RBTzona_2.TabStop = True
         Me.RBTzona_2.Text = "Stabile con amplificazione"
         '
         'RBTzona_3
         '
-        Me.RBTzona_3.AutoSize = True
         Me.RBTzona_3.Location = New System.Drawing.Point(305, 2)
         Me.RBTzona_3.Name = "RBTzona_3"
+        Me.RBTzona_3.Size = New System.Drawing.Size(90, 22)
         Me.RBTzona_3.TabIndex = 138
         Me.RBTzona_3.TabStop = True
         Me.RBTzona_3.Text = "Instabile"
@@ -1512,48 +1512,48 @@ Partial Public Class scheda_ES
         '
         'CKBinst_1
         '
-        Me.CKBinst_1.AutoSize = True
-        Me.CKBinst_1.Location = New System.Drawing.Point(350, 1246)
+        Me.CKBinst_1.Location = New System.Drawing.Point(350, 1245)
         Me.CKBinst_1.Name = "CKBinst_1"
-        Me.CKBinst_1.Text = "Frana"
+        Me.CKBinst_1.Size = New System.Drawing.Size(62, 22)
         Me.CKBinst_1.Enabled = False
         Me.CKBinst_1.TabIndex = 141
+        Me.CKBinst_1.Text = "Frana"
         '
         'CKBinst_2
         '
-        Me.CKBinst_2.AutoSize = True
-        Me.CKBinst_2.Location = New System.Drawing.Point(418, 1246)
+        Me.CKBinst_2.Location = New System.Drawing.Point(418, 1245)
         Me.CKBinst_2.Name = "CKBinst_2"
-        Me.CKBinst_2.Text = "Liquefazione"
+        Me.CKBinst_2.Size = New System.Drawing.Size(112, 22)
         Me.CKBinst_2.Enabled = False
         Me.CKBinst_2.TabIndex = 142
+        Me.CKBinst_2.Text = "Liquefazione"
         '
         'CKBinst_3
         '
-        Me.CKBinst_3.AutoSize = True
-        Me.CKBinst_3.Location = New System.Drawing.Point(536, 1246)
+        Me.CKBinst_3.Location = New System.Drawing.Point(536, 1245)
         Me.CKBinst_3.Name = "CKBinst_3"
-        Me.CKBinst_3.Text = "Faglia"
+        Me.CKBinst_3.Size = New System.Drawing.Size(69, 22)
         Me.CKBinst_3.Enabled = False
         Me.CKBinst_3.TabIndex = 143
+        Me.CKBinst_3.Text = "Faglia"
         '
         'CKBinst_4
         '
-        Me.CKBinst_4.AutoSize = True
-        Me.CKBinst_4.Location = New System.Drawing.Point(611, 1246)
+        Me.CKBinst_4.Location = New System.Drawing.Point(611, 1245)
         Me.CKBinst_4.Name = "CKBinst_4"
-        Me.CKBinst_4.Text = "Cedimenti"
+        Me.CKBinst_4.Size = New System.Drawing.Size(90, 22)
         Me.CKBinst_4.Enabled = False
         Me.CKBinst_4.TabIndex = 144
+        Me.CKBinst_4.Text = "Cedimenti"
         '
         'CKBinst_5
         '
-        Me.CKBinst_5.AutoSize = True
-        Me.CKBinst_5.Location = New System.Drawing.Point(707, 1246)
+        Me.CKBinst_5.Location = New System.Drawing.Point(707, 1245)
         Me.CKBinst_5.Name = "CKBinst_5"
-        Me.CKBinst_5.Text = "Cavità"
+        Me.CKBinst_5.Size = New System.Drawing.Size(69, 22)
         Me.CKBinst_5.Enabled = False
         Me.CKBinst_5.TabIndex = 145
+        Me.CKBinst_5.Text = "Cavità"
         '
         'Label139
         '
@@ -1565,27 +1565,27 @@ Partial Public Class scheda_ES
         '
         'CKBlocal_1
         '
-        Me.CKBlocal_1.AutoSize = True
-        Me.CKBlocal_1.Location = New System.Drawing.Point(350, 1276)
+        Me.CKBlocal_1.Location = New System.Drawing.Point(350, 1275)
         Me.CKBlocal_1.Name = "CKBlocal_1"
-        Me.CKBlocal_1.Text = "Sulla frana"
+        Me.CKBlocal_1.Size = New System.Drawing.Size(105, 22)
         Me.CKBlocal_1.TabIndex = 147
+        Me.CKBlocal_1.Text = "Sulla frana"
         '
         'CKBlocal_2
         '
-        Me.CKBlocal_2.AutoSize = True
-        Me.CKBlocal_2.Location = New System.Drawing.Point(461, 1276)
+        Me.CKBlocal_2.Location = New System.Drawing.Point(461, 1275)
         Me.CKBlocal_2.Name = "CKBlocal_2"
-        Me.CKBlocal_2.Text = "A monte"
+        Me.CKBlocal_2.Size = New System.Drawing.Size(76, 22)
         Me.CKBlocal_2.TabIndex = 148
+        Me.CKBlocal_2.Text = "A monte"
         '
         'CKBlocal_3
         '
-        Me.CKBlocal_3.AutoSize = True
-        Me.CKBlocal_3.Location = New System.Drawing.Point(543, 1276)
+        Me.CKBlocal_3.Location = New System.Drawing.Point(543, 1275)
         Me.CKBlocal_3.Name = "CKBlocal_3"
-        Me.CKBlocal_3.Text = "A valle"
+        Me.CKBlocal_3.Size = New System.Drawing.Size(76, 22)
         Me.CKBlocal_3.TabIndex = 149
+        Me.CKBlocal_3.Text = "A valle"
         '
         'Label140
         '
@@ -1597,36 +1597,36 @@ Partial Public Class scheda_ES
         '
         'RBTr_1
         '
-        Me.RBTr_1.AutoSize = True
         Me.RBTr_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTr_1.Name = "RBTr_1"
+        Me.RBTr_1.Size = New System.Drawing.Size(40, 22)
         Me.RBTr_1.TabIndex = 151
         Me.RBTr_1.TabStop = True
         Me.RBTr_1.Text = "R1"
         '
         'RBTr_2
         '
-        Me.RBTr_2.AutoSize = True
         Me.RBTr_2.Location = New System.Drawing.Point(50, 2)
         Me.RBTr_2.Name = "RBTr_2"
+        Me.RBTr_2.Size = New System.Drawing.Size(40, 22)
         Me.RBTr_2.TabIndex = 152
         Me.RBTr_2.TabStop = True
         Me.RBTr_2.Text = "R2"
         '
         'RBTr_3
         '
-        Me.RBTr_3.AutoSize = True
         Me.RBTr_3.Location = New System.Drawing.Point(96, 2)
         Me.RBTr_3.Name = "RBTr_3"
+        Me.RBTr_3.Size = New System.Drawing.Size(40, 22)
         Me.RBTr_3.TabIndex = 153
         Me.RBTr_3.TabStop = True
         Me.RBTr_3.Text = "R3"
         '
         'RBTr_4
         '
-        Me.RBTr_4.AutoSize = True
         Me.RBTr_4.Location = New System.Drawing.Point(142, 2)
         Me.RBTr_4.Name = "RBTr_4"
+        Me.RBTr_4.Size = New System.Drawing.Size(40, 22)
         Me.RBTr_4.TabIndex = 154
         Me.RBTr_4.TabStop = True
         Me.RBTr_4.Text = "R4"
@@ -1652,18 +1652,18 @@ Partial Public Class scheda_ES
         '
         'RBTalluvio_sì
         '
-        Me.RBTalluvio_sì.AutoSize = True
         Me.RBTalluvio_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTalluvio_sì.Name = "RBTalluvio_sì"
+        Me.RBTalluvio_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTalluvio_sì.TabIndex = 157
         Me.RBTalluvio_sì.TabStop = True
         Me.RBTalluvio_sì.Text = "Sì"
         '
         'RBTalluvio_no
         '
-        Me.RBTalluvio_no.AutoSize = True
         Me.RBTalluvio_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTalluvio_no.Name = "RBTalluvio_no"
+        Me.RBTalluvio_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTalluvio_no.TabIndex = 158
         Me.RBTalluvio_no.TabStop = True
         Me.RBTalluvio_no.Text = "No"
@@ -1696,9 +1696,9 @@ Partial Public Class scheda_ES
         '
         'RBTfun_1
         '
-        Me.RBTfun_1.AutoSize = True
-        Me.RBTfun_1.Location = New System.Drawing.Point(4, 3)
+        Me.RBTfun_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTfun_1.Name = "RBTfun_1"
+        Me.RBTfun_1.Size = New System.Drawing.Size(119, 22)
         Me.RBTfun_1.TabIndex = 162
         Me.RBTfun_1.TabStop = True
         Me.RBTfun_1.Text = "Coordinamento"
@@ -1716,9 +1716,9 @@ Partial Public Class scheda_ES
         '
         'RBTfun_2
         '
-        Me.RBTfun_2.AutoSize = True
-        Me.RBTfun_2.Location = New System.Drawing.Point(175, 3)
+        Me.RBTfun_2.Location = New System.Drawing.Point(175, 2)
         Me.RBTfun_2.Name = "RBTfun_2"
+        Me.RBTfun_2.Size = New System.Drawing.Size(69, 22)
         Me.RBTfun_2.TabIndex = 164
         Me.RBTfun_2.TabStop = True
         Me.RBTfun_2.Text = "Sanità"
@@ -1736,9 +1736,9 @@ Partial Public Class scheda_ES
         '
         'RBTfun_3
         '
-        Me.RBTfun_3.AutoSize = True
-        Me.RBTfun_3.Location = New System.Drawing.Point(296, 3)
+        Me.RBTfun_3.Location = New System.Drawing.Point(296, 2)
         Me.RBTfun_3.Name = "RBTfun_3"
+        Me.RBTfun_3.Size = New System.Drawing.Size(83, 22)
         Me.RBTfun_3.TabIndex = 166
         Me.RBTfun_3.TabStop = True
         Me.RBTfun_3.Text = "Soccorso"
@@ -1756,9 +1756,9 @@ Partial Public Class scheda_ES
         '
         'RBTfun_4
         '
-        Me.RBTfun_4.AutoSize = True
-        Me.RBTfun_4.Location = New System.Drawing.Point(431, 3)
+        Me.RBTfun_4.Location = New System.Drawing.Point(431, 2)
         Me.RBTfun_4.Name = "RBTfun_4"
+        Me.RBTfun_4.Size = New System.Drawing.Size(62, 22)
         Me.RBTfun_4.TabIndex = 168
         Me.RBTfun_4.TabStop = True
         Me.RBTfun_4.Text = "Altra"
@@ -1797,51 +1797,51 @@ Partial Public Class scheda_ES
         '
         'CKBeme_1
         '
-        Me.CKBeme_1.AutoSize = True
-        Me.CKBeme_1.Location = New System.Drawing.Point(350, 1436)
+        Me.CKBeme_1.Location = New System.Drawing.Point(350, 1435)
         Me.CKBeme_1.Name = "CKBeme_1"
-        Me.CKBeme_1.Text = "Coordinamento"
+        Me.CKBeme_1.Size = New System.Drawing.Size(119, 22)
         Me.CKBeme_1.TabIndex = 172
+        Me.CKBeme_1.Text = "Coordinamento"
         '
         'CKBeme_2
         '
-        Me.CKBeme_2.AutoSize = True
-        Me.CKBeme_2.Location = New System.Drawing.Point(475, 1436)
+        Me.CKBeme_2.Location = New System.Drawing.Point(475, 1435)
         Me.CKBeme_2.Name = "CKBeme_2"
-        Me.CKBeme_2.Text = "Soccorso sanitario"
+        Me.CKBeme_2.Size = New System.Drawing.Size(155, 22)
         Me.CKBeme_2.TabIndex = 173
+        Me.CKBeme_2.Text = "Soccorso sanitario"
         '
         'CKBeme_3
         '
-        Me.CKBeme_3.AutoSize = True
-        Me.CKBeme_3.Location = New System.Drawing.Point(636, 1436)
+        Me.CKBeme_3.Location = New System.Drawing.Point(636, 1435)
         Me.CKBeme_3.Name = "CKBeme_3"
-        Me.CKBeme_3.Text = "Soccorso"
+        Me.CKBeme_3.Size = New System.Drawing.Size(83, 22)
         Me.CKBeme_3.TabIndex = 174
+        Me.CKBeme_3.Text = "Soccorso"
         '
         'CKBeme_4
         '
-        Me.CKBeme_4.AutoSize = True
-        Me.CKBeme_4.Location = New System.Drawing.Point(725, 1436)
+        Me.CKBeme_4.Location = New System.Drawing.Point(725, 1435)
         Me.CKBeme_4.Name = "CKBeme_4"
-        Me.CKBeme_4.Text = "Ricovero"
+        Me.CKBeme_4.Size = New System.Drawing.Size(83, 22)
         Me.CKBeme_4.TabIndex = 175
+        Me.CKBeme_4.Text = "Ricovero"
         '
         'CKBeme_5
         '
-        Me.CKBeme_5.AutoSize = True
-        Me.CKBeme_5.Location = New System.Drawing.Point(814, 1436)
+        Me.CKBeme_5.Location = New System.Drawing.Point(814, 1435)
         Me.CKBeme_5.Name = "CKBeme_5"
-        Me.CKBeme_5.Text = "Comunicazioni"
+        Me.CKBeme_5.Size = New System.Drawing.Size(119, 22)
         Me.CKBeme_5.TabIndex = 176
+        Me.CKBeme_5.Text = "Comunicazioni"
         '
         'CKBeme_6
         '
-        Me.CKBeme_6.AutoSize = True
-        Me.CKBeme_6.Location = New System.Drawing.Point(350, 1460)
+        Me.CKBeme_6.Location = New System.Drawing.Point(350, 1459)
         Me.CKBeme_6.Name = "CKBeme_6"
-        Me.CKBeme_6.Text = "Altro"
+        Me.CKBeme_6.Size = New System.Drawing.Size(62, 22)
         Me.CKBeme_6.TabIndex = 177
+        Me.CKBeme_6.Text = "Altro"
         '
         'LBLuso
         '
@@ -1991,18 +1991,18 @@ Partial Public Class scheda_ES
         '
         'RBTinterv_sì
         '
-        Me.RBTinterv_sì.AutoSize = True
         Me.RBTinterv_sì.Location = New System.Drawing.Point(4, 2)
         Me.RBTinterv_sì.Name = "RBTinterv_sì"
+        Me.RBTinterv_sì.Size = New System.Drawing.Size(40, 22)
         Me.RBTinterv_sì.TabIndex = 194
         Me.RBTinterv_sì.TabStop = True
         Me.RBTinterv_sì.Text = "Sì"
         '
         'RBTinterv_no
         '
-        Me.RBTinterv_no.AutoSize = True
         Me.RBTinterv_no.Location = New System.Drawing.Point(50, 2)
         Me.RBTinterv_no.Name = "RBTinterv_no"
+        Me.RBTinterv_no.Size = New System.Drawing.Size(40, 22)
         Me.RBTinterv_no.TabIndex = 195
         Me.RBTinterv_no.TabStop = True
         Me.RBTinterv_no.Text = "No"
@@ -2043,66 +2043,66 @@ Partial Public Class scheda_ES
         '
         'CKBinterv_1
         '
-        Me.CKBinterv_1.AutoSize = True
-        Me.CKBinterv_1.Location = New System.Drawing.Point(350, 1798)
+        Me.CKBinterv_1.Location = New System.Drawing.Point(350, 1797)
         Me.CKBinterv_1.Name = "CKBinterv_1"
-        Me.CKBinterv_1.Text = "Riparazione"
+        Me.CKBinterv_1.Size = New System.Drawing.Size(105, 22)
         Me.CKBinterv_1.Enabled = False
         Me.CKBinterv_1.TabIndex = 200
+        Me.CKBinterv_1.Text = "Riparazione"
         '
         'CKBinterv_2
         '
-        Me.CKBinterv_2.AutoSize = True
-        Me.CKBinterv_2.Location = New System.Drawing.Point(461, 1798)
+        Me.CKBinterv_2.Location = New System.Drawing.Point(461, 1797)
         Me.CKBinterv_2.Name = "CKBinterv_2"
-        Me.CKBinterv_2.Text = "Miglioramento"
+        Me.CKBinterv_2.Size = New System.Drawing.Size(119, 22)
         Me.CKBinterv_2.Enabled = False
         Me.CKBinterv_2.TabIndex = 201
+        Me.CKBinterv_2.Text = "Miglioramento"
         '
         'CKBinterv_3
         '
-        Me.CKBinterv_3.AutoSize = True
-        Me.CKBinterv_3.Location = New System.Drawing.Point(586, 1798)
+        Me.CKBinterv_3.Location = New System.Drawing.Point(586, 1797)
         Me.CKBinterv_3.Name = "CKBinterv_3"
-        Me.CKBinterv_3.Text = "Adeguamento"
+        Me.CKBinterv_3.Size = New System.Drawing.Size(105, 22)
         Me.CKBinterv_3.Enabled = False
         Me.CKBinterv_3.TabIndex = 202
+        Me.CKBinterv_3.Text = "Adeguamento"
         '
         'CKBinterv_4
         '
-        Me.CKBinterv_4.AutoSize = True
-        Me.CKBinterv_4.Location = New System.Drawing.Point(697, 1798)
+        Me.CKBinterv_4.Location = New System.Drawing.Point(697, 1797)
         Me.CKBinterv_4.Name = "CKBinterv_4"
-        Me.CKBinterv_4.Text = "Fondazioni"
+        Me.CKBinterv_4.Size = New System.Drawing.Size(98, 22)
         Me.CKBinterv_4.Enabled = False
         Me.CKBinterv_4.TabIndex = 203
+        Me.CKBinterv_4.Text = "Fondazioni"
         '
         'CKBinterv_5
         '
-        Me.CKBinterv_5.AutoSize = True
-        Me.CKBinterv_5.Location = New System.Drawing.Point(801, 1798)
+        Me.CKBinterv_5.Location = New System.Drawing.Point(801, 1797)
         Me.CKBinterv_5.Name = "CKBinterv_5"
-        Me.CKBinterv_5.Text = "Solai"
+        Me.CKBinterv_5.Size = New System.Drawing.Size(62, 22)
         Me.CKBinterv_5.Enabled = False
         Me.CKBinterv_5.TabIndex = 204
+        Me.CKBinterv_5.Text = "Solai"
         '
         'CKBinterv_6
         '
-        Me.CKBinterv_6.AutoSize = True
-        Me.CKBinterv_6.Location = New System.Drawing.Point(869, 1798)
+        Me.CKBinterv_6.Location = New System.Drawing.Point(869, 1797)
         Me.CKBinterv_6.Name = "CKBinterv_6"
-        Me.CKBinterv_6.Text = "Coperture"
+        Me.CKBinterv_6.Size = New System.Drawing.Size(90, 22)
         Me.CKBinterv_6.Enabled = False
         Me.CKBinterv_6.TabIndex = 205
+        Me.CKBinterv_6.Text = "Coperture"
         '
         'CKBinterv_7
         '
-        Me.CKBinterv_7.AutoSize = True
-        Me.CKBinterv_7.Location = New System.Drawing.Point(350, 1822)
+        Me.CKBinterv_7.Location = New System.Drawing.Point(350, 1821)
         Me.CKBinterv_7.Name = "CKBinterv_7"
-        Me.CKBinterv_7.Text = "Altro"
+        Me.CKBinterv_7.Size = New System.Drawing.Size(62, 22)
         Me.CKBinterv_7.Enabled = False
         Me.CKBinterv_7.TabIndex = 206
+        Me.CKBinterv_7.Text = "Altro"
         '
         'LBLev_1
         '
@@ -2327,27 +2327,27 @@ Partial Public Class scheda_ES
         '
         'RBTverif_1
         '
-        Me.RBTverif_1.AutoSize = True
         Me.RBTverif_1.Location = New System.Drawing.Point(4, 2)
         Me.RBTverif_1.Name = "RBTverif_1"
+        Me.RBTverif_1.Size = New System.Drawing.Size(83, 22)
         Me.RBTverif_1.TabIndex = 226
         Me.RBTverif_1.TabStop = True
         Me.RBTverif_1.Text = "Eseguita"
         '
         'RBTverif_2
         '
-        Me.RBTverif_2.AutoSize = True
         Me.RBTverif_2.Location = New System.Drawing.Point(93, 2)
         Me.RBTverif_2.Name = "RBTverif_2"
+        Me.RBTverif_2.Size = New System.Drawing.Size(83, 22)
         Me.RBTverif_2.TabIndex = 227
         Me.RBTverif_2.TabStop = True
         Me.RBTverif_2.Text = "In corso"
         '
         'RBTverif_3
         '
-        Me.RBTverif_3.AutoSize = True
         Me.RBTverif_3.Location = New System.Drawing.Point(182, 2)
         Me.RBTverif_3.Name = "RBTverif_3"
+        Me.RBTverif_3.Size = New System.Drawing.Size(112, 22)
         Me.RBTverif_3.TabIndex = 228
         Me.RBTverif_3.TabStop = True
         Me.RBTverif_3.Text = "Non eseguita"
