@@ -63,3 +63,43 @@ CREATE TABLE scheda_ES (
   evento_2 TEXT, data_ev_2 TEXT, tipo_2 TEXT, evento_3 TEXT, data_ev_3 TEXT, tipo_3 TEXT,
   verif_sism INTEGER, ID_ES TEXT, test TEXT
 );
+
+-- scheda_AS
+CREATE TABLE scheda_AS (
+    data_as DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT, cod_com TEXT,
+    località TEXT, cod_local TEXT, sezione TEXT, ID_aggr TEXT, ID_area TEXT,
+    ID_infra_a TEXT, ID_infra_b TEXT, ID_infra_c TEXT, ID_infra_d TEXT,
+    unità_st INTEGER, edifici_st INTEGER, unità_GL INTEGER, murat INTEGER, ca INTEGER, altre_US INTEGER,
+    alt_totale INTEGER, superf_m INTEGER, piani_min INTEGER, piani_max INTEGER, lungh INTEGER, n_interf TEXT,
+    volte YESNO, rifusioni YESNO, reg_1 YESNO, reg_2 YESNO, reg_3 YESNO, reg_4 YESNO, reg_5 YESNO,
+    vuln_1 YESNO, vuln_2 YESNO, vuln_3 YESNO, vuln_4 YESNO, vuln_5 YESNO, vuln_6 YESNO, rinf_1 YESNO, rinf_2 YESNO,
+    morf INTEGER, ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER,
+    inst_fran YESNO, inst_liq YESNO, inst_fag YESNO, inst_ced YESNO, inst_cav YESNO,
+    frana_ar YESNO, frana_mon YESNO, frana_val YESNO, pai INTEGER, alluvio YESNO, ID_AS TEXT, test TEXT
+);
+
+-- scheda_AC: the access/connection sheets, in the order of the INSERT in scheda_AC.3.vb.
+CREATE TABLE scheda_AC (
+  data_ac DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
+  cod_com TEXT, località TEXT, cod_local TEXT, tipo_infra INTEGER, ID_infra TEXT,
+  strade_a YESNO, strade_b YESNO, strade_c YESNO, strade_d YESNO, strade_e YESNO, strade_f YESNO,
+  largh_max INTEGER, largh_min INTEGER, lungh INTEGER, lungh_vuo INTEGER, pav_per INTEGER,
+  ost_disc INTEGER, n_aggreg INTEGER, n_manuf INTEGER, el_ferrov INTEGER, el_pont INTEGER,
+  el_tunn INTEGER, el_pont_at INTEGER, el_muri INTEGER, pendenza INTEGER, morf INTEGER,
+  ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER, inst_fran YESNO, inst_liq YESNO,
+  inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_AC YESNO, frana_mon YESNO, frana_val YESNO,
+  falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AC TEXT PRIMARY KEY, test TEXT
+);
+
+-- scheda_AE: one row per emergency-area sheet, in the order of scheda_AE.colonne (compila writes
+-- it, Aree_di_emergenza reads it by position). ID_AE = cod_prov & cod_com & ID_area.
+CREATE TABLE scheda_AE (
+  data_ae DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT,
+  cod_com TEXT, località TEXT, cod_local TEXT, tipo_area INTEGER, ID_area TEXT, denom TEXT,
+  piano INTEGER, anno_piano TEXT, ID_infra_a TEXT, ID_infra_b TEXT, ID_infra_c TEXT, ID_infra_d TEXT,
+  superf_m INTEGER, rett_max INTEGER, rett_min INTEGER, pav_per INTEGER, infra_acq INTEGER,
+  infra_ele INTEGER, infra_fog INTEGER, n_aggreg INTEGER, n_manuf INTEGER, morf INTEGER,
+  ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER, inst_fran YESNO, inst_liq YESNO,
+  inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_ar YESNO, frana_mon YESNO, frana_val YESNO,
+  falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AE TEXT, test TEXT
+);
