@@ -70,3 +70,23 @@ CREATE TABLE scheda_AC (
   inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_AC YESNO, frana_mon YESNO, frana_val YESNO,
   falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AC TEXT PRIMARY KEY, test TEXT
 );
+
+-- scheda_US: the structural units, in the order Unit_.2.vb recupero_dati reads them (+ test);
+-- compila, modifica and Unità.apri_US share it (scheda_US.colonne_US).
+CREATE TABLE scheda_US (
+    data_us DATETEXT, regione TEXT, cod_reg TEXT, provincia TEXT, cod_prov TEXT, comune TEXT, cod_com TEXT,
+    località TEXT, cod_local TEXT, sezione TEXT, ID_aggr TEXT, ID_unit TEXT, ID_area TEXT,
+    ID_infra_a TEXT, ID_infra_b TEXT, ID_infra_c TEXT, ID_infra_d TEXT, indirizzo TEXT, civico TEXT,
+    isolato YESNO, posizio INTEGER, fronte YESNO, spec YESNO, specialis INTEGER, n_piani INTEGER,
+    n_interr INTEGER, alt_piano INTEGER, alt_totale INTEGER, vol_unico YESNO, superf_m INTEGER,
+    strutt_ver INTEGER, tipo_mur INTEGER, cord_cat YESNO, pilastri YESNO, pilotis YESNO, sopraelev YESNO,
+    danno INTEGER, stato_man INTEGER, pr_pubb YESNO, pr_priv YESNO, morf INTEGER,
+    ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER,
+    inst_fran YESNO, inst_liq YESNO, inst_fag YESNO, inst_ced YESNO, inst_cav YESNO,
+    frana_ar YESNO, frana_mon YESNO, frana_val YESNO, pai INTEGER, alluvio YESNO, uso_att TEXT,
+    uso_a YESNO, uso_a_1 INTEGER, uso_b YESNO, uso_b_1 INTEGER, uso_c YESNO, uso_c_1 INTEGER,
+    uso_d YESNO, uso_d_1 INTEGER, uso_e YESNO, uso_e_1 INTEGER, uso_f YESNO, uso_f_1 INTEGER,
+    uso_g YESNO, uso_g_1 INTEGER,
+    epoca_1 YESNO, epoca_2 YESNO, epoca_3 YESNO, epoca_4 YESNO, epoca_5 YESNO, epoca_6 YESNO,
+    epoca_7 YESNO, epoca_8 YESNO, utilizz INTEGER, occupanti INTEGER, ID_US TEXT, test TEXT
+);

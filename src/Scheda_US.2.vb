@@ -320,7 +320,7 @@ Partial Public Class scheda_US
         End If
     End Sub
 
-    Private Sub BTTsalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTTsalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTsalva.Click
         Dim messaggio_1, messaggio_2 As String
         If TXBid_aggreg.Text = "" Then
             messaggio_1 = vbLf & "- l'identificativo dell'aggregato (campo 6)"

@@ -23,11 +23,11 @@ Partial Public Class Unità
     End Sub
 
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
         apristruzioni()
     End Sub
 
-    Private Sub TSBistruzioni_Click(sender As Object, e As EventArgs)
+    Private Sub TSBistruzioni_Click(sender As Object, e As EventArgs) Handles TSBistruzioni.Click
         apristruzioni()
     End Sub
     Private Sub apristruzioni()
@@ -43,21 +43,21 @@ Partial Public Class Unità
         prog98.Dispose()
     End Sub
 
-    Private Sub TSBimporta_Click(sender As Object, e As EventArgs)
+    Private Sub TSBimporta_Click(sender As Object, e As EventArgs) Handles TSBimporta.Click
         Importa_US.Show()
         Me.Close()
 
     End Sub
 
-    Private Sub ImportaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ImportaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportaToolStripMenuItem.Click
         Importa_US.Show()
         Me.Close()
     End Sub
-    Private Sub TSMcartella_Click(sender As Object, e As EventArgs)
+    Private Sub TSMcartella_Click(sender As Object, e As EventArgs) Handles TSMcartella.Click
         apri_stampa()
     End Sub
 
-    Private Sub TSBcartella_Click(sender As Object, e As EventArgs)
+    Private Sub TSBcartella_Click(sender As Object, e As EventArgs) Handles TSBcartella.Click
         apri_stampa()
     End Sub
     Private Sub apri_stampa()
@@ -73,13 +73,13 @@ Partial Public Class Unità
             Process.Start(stampapath)
         End If
     End Sub
-    Private Sub TSMstampa_Click(sender As Object, e As EventArgs)
+    Private Sub TSMstampa_Click(sender As Object, e As EventArgs) Handles TSMstampa.Click
         ' The sheets are regenerated before the folder is opened, so it shows the new files.
         stampatutto()
         apri_stampa()
     End Sub
 
-    Private Sub TSBstampe_Click(sender As Object, e As EventArgs)
+    Private Sub TSBstampe_Click(sender As Object, e As EventArgs) Handles TSBstampe.Click
         stampatutto()
         apri_stampa()
 

@@ -5,7 +5,7 @@ Imports System.Drawing.Printing
 Partial Public Class scheda_US
     Inherits System.Windows.Forms.Form
 
-    Private Sub RBTspec_sì_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspec_sì_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspec_sì.CheckedChanged
 
         Dim spec_n As Integer = "-1"
         Dim specialis As Integer
@@ -27,7 +27,7 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub RBTspec_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspec_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspec_no.CheckedChanged
 
         Dim spec_n As Integer = "0"
         Dim specialis As Integer
@@ -55,28 +55,28 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub RBTspecialis_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspecialis_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspecialis_1.CheckedChanged
 
         Dim specialis As Integer = "1"
         LBLspec.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub RBTspecialis_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspecialis_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspecialis_2.CheckedChanged
 
         Dim specialis As Integer = "2"
         LBLspec.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub RBTspecialis_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspecialis_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspecialis_3.CheckedChanged
 
         Dim specialis As Integer = "3"
         LBLspec.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub RBTspecialis_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTspecialis_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTspecialis_4.CheckedChanged
 
         Dim specialis As Integer = "4"
         LBLspec.BackColor = System.Drawing.Color.Transparent
@@ -352,7 +352,7 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub RBTpilotis_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTpilotis_sì.CheckedChanged
+    Private Sub RBTpilotis_no_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTpilotis_no.CheckedChanged
 
         pilotis = "0"
 
@@ -510,7 +510,7 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub CKBinst_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBinst_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBinst_5.CheckedChanged
 
         LBLtip.BackColor = System.Drawing.Color.Transparent
 
@@ -540,13 +540,13 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub RBTalluvio_sì_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RBTalluvio_sì_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RBTalluvio_sì.CheckedChanged
 
         alluvio = "-1"
 
     End Sub
 
-    Private Sub RBTalluvio_no_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RBTalluvio_no_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RBTalluvio_no.CheckedChanged
 
         alluvio = "0"
 
@@ -633,49 +633,49 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub CKBepoca_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_1.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_2.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_3.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_4.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_5.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_6_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_6.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_7.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
     End Sub
 
-    Private Sub CKBepoca_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CKBepoca_8_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CKBepoca_8.CheckedChanged
 
         LBLepo.BackColor = System.Drawing.Color.Transparent
 
@@ -730,7 +730,7 @@ Partial Public Class scheda_US
 
     End Sub
 
-    Private Sub CMBdestin_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CMBdestin_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBdestin.SelectedIndexChanged
         ' The lookup queries the database on every selection change.
         cambia_label_2()
     End Sub
