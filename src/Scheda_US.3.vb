@@ -32,7 +32,8 @@ Partial Public Class scheda_US
         ' FileMode.Create overwrites an existing sheet for the same id. It does not create the
         ' "CLE_…\archivio_US" folder, so the FileStream constructor throws if that folder is
         ' missing.
-        PdfWriter.GetInstance(doc, New FileStream(sfilestr, FileMode.Create))
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(doc, flusso)
 
         doc.Open()
         '*****************************carico immagine***********************************
@@ -2150,6 +2151,8 @@ Partial Public Class scheda_US
         ' Close writes the rest of the PDF and ends the output, and the file cannot be opened as a
         ' PDF before this runs. No content can be added after Close.
         doc.Close()
+        ' The writer leaves the file stream open; it is closed here.
+        flusso.Close()
 
     End Sub
 

@@ -152,7 +152,8 @@ Partial Public Class Unità
             Dim DIC_stam_1 As String = sFile & "\schedaUS_1.jpg"
             Dim DIC_stam_2 As String = sFile & "\schedaUS_2.jpg"
             ' Create a new PdfWriter object, specifying the output stream.
-            PdfWriter.GetInstance(doc, New FileStream(sfilestr, FileMode.Create))
+            Dim flusso As New FileStream(sfilestr, FileMode.Create)
+            PdfWriter.GetInstance(doc, flusso)
 
             ' Open the Document for writing.
             doc.Open()
@@ -2187,12 +2188,13 @@ Partial Public Class Unità
             table.AddCell(c2)
 
             ' The table is added after the image so it is drawn on top of it. Close finishes the
-            ' PDF and, with the writer's default settings, also closes the FileStream. An
+            ' PDF; the FileStream is closed after it, as the writer leaves it open. An
             ' exception earlier in the row skips this point, leaving the stream open and the file
             ' incomplete, and no later rows are processed.
             doc.Add(table)
             ' Close the Document to release resources.
             doc.Close()
+            flusso.Close()
         Next
     End Sub
 
