@@ -82,6 +82,7 @@ CREATE TABLE scheda_AE (
   ubic_sotto YESNO, ubic_sopra YESNO, zona_ms INTEGER, inst_fran YESNO, inst_liq YESNO,
   inst_fag YESNO, inst_ced YESNO, inst_cav YESNO, frana_ar YESNO, frana_mon YESNO, frana_val YESNO,
   falda INTEGER, acq_sup INTEGER, pai INTEGER, alluvio YESNO, ID_AE TEXT, test TEXT
+);
 
 -- scheda_US: the structural units, in the order Unit_.2.vb recupero_dati reads them (+ test);
 -- compila, modifica and Unità.apri_US share it (scheda_US.colonne_US).
