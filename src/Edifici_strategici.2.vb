@@ -157,7 +157,8 @@ Partial Public Class Edifici_strategici
             ' exist, because FileStream does not create folders and throws
             ' DirectoryNotFoundException. The writer is attached before Open so that it receives
             ' everything added to the document.
-            PdfWriter.GetInstance(doc, New FileStream(sfilestr, FileMode.Create))
+            Dim flusso As New FileStream(sfilestr, FileMode.Create)
+            PdfWriter.GetInstance(doc, flusso)
             ' Adding content to an iTextSharp Document before Open throws, so the image and table
             ' are added only after this call.
             doc.Open()
@@ -2391,9 +2392,10 @@ Partial Public Class Edifici_strategici
             ' pass over the underlying image.
             doc.Add(schede2)
 
-            ' Close finishes the PDF and writes it out. The writer also closes the FileStream it
-            ' was given, releasing the file before the next row starts.
+            ' Close finishes the PDF and writes it out; the FileStream is closed after it, as the
+            ' writer leaves it open, releasing the file before the next row starts.
             doc.Close()
+            flusso.Close()
 
         Next
 

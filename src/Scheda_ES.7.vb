@@ -51,7 +51,8 @@ Partial Public Class scheda_ES
         ' The writer must be attached before doc.Open. FileMode.Create creates the file here or
         ' empties an existing one with the same id. If a later step throws, the file is left open
         ' and incomplete, since nothing here closes it on failure.
-        PdfWriter.GetInstance(doc, New FileStream(sfilestr, FileMode.Create))
+        Dim flusso As New FileStream(sfilestr, FileMode.Create)
+        PdfWriter.GetInstance(doc, flusso)
 
         doc.Open()
 
@@ -2163,9 +2164,10 @@ Partial Public Class scheda_ES
 
         ' The table is added once, after the image. If the summed row heights ever exceed the page
         ' height, iTextSharp continues the table on a new page, and that page has no background
-        ' scan. doc.Close writes the PDF and closes the output file.
+        ' scan. doc.Close writes the PDF; the output file is closed after it, as the writer leaves it open.
         doc.Add(Table)
         doc.Close()
+        flusso.Close()
 
     End Sub
 

@@ -141,10 +141,6 @@ Partial Public Class scheda_ES
         If Not System.IO.Directory.Exists(cartella) Then
             System.IO.Directory.CreateDirectory(cartella)
         End If
-        ' The PDF library leaves the file of an earlier print open until it is collected, and a
-        ' second print of the same sheet could not write it again.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
         STAMPAPDF()
     End Sub
 
