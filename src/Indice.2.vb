@@ -1,6 +1,6 @@
 Partial Public Class Indice
     ''' <summary>
-    ''' The list buttons whose lists come with their own sheets (ES, AE, AC, AS, US). The header stays open.
+    ''' The buttons that open the lists of the CLE's five kinds of sheet. The header stays open.
     ''' </summary>
     Private Sub BTTes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTTes.Click
         Edifici_strategici.Show()

@@ -171,4 +171,18 @@ Public Class CleTest
         Assert.Equal(1, Aiuto.righe("SELECT * FROM Metadati WHERE id_metadato = '057002M1' AND genealogia IS NULL"))
     End Sub
 
+    <Fact>
+    Public Sub i_pulsanti_dell_indice_aprono_le_cinque_liste()
+        Aiuto.nuova_CLE()
+        Aiuto.attiva(Forme.Cle)
+        Aiuto.clic_cella(Forme.Cle.DTGcle, 0)
+        Forme.Cle.BTTmodifica.PerformClick()
+        Dim f = aperto(Of Indice)()
+        For Each b In {f.BTTes, f.BTTae, f.BTTac, f.BTTas, f.BTTus}
+            b.PerformClick()
+        Next
+        Dim liste = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).Select(Function(x) x.GetType().Name).ToList()
+        Assert.Subset(New HashSet(Of String)(liste), New HashSet(Of String)({"Edifici_strategici", "Aree_di_emergenza", "Infrastrutture", "Aggregato", "Unità", "Indice"}))
+    End Sub
+
 End Class
