@@ -11,9 +11,7 @@ Public Class ACTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     ''' <summary>The last sheet opened, once its Shown has run.</summary>

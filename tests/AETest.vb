@@ -10,9 +10,7 @@ Public Class AETest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) TypeOf x Is scheda_AE OrElse TypeOf x Is Aree_di_emergenza).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     Private Function elenco() As Aree_di_emergenza

@@ -35,13 +35,30 @@ Public Module Aiuto
         End Get
     End Property
 
-    ''' <summary>A fresh CLE_db.MDB made from CLE_db.sql, the placeholders the jobs read, no stampe\ and no log.</summary>
-    Public Sub nuovo_db()
-        For Each f In Directory.GetFiles(cartella, "*.MDB")
+    Private Function segnaposto() As IEnumerable(Of String)
+        Return Directory.GetFiles(sorgente).Where(Function(x) x.EndsWith(".jpg") OrElse x.EndsWith(".pdf"))
+    End Function
+
+    ''' <summary>Removes what the tests made beside the program: databases, stampe\, placeholders.</summary>
+    Private Sub pulisci()
+        For Each f In Directory.GetFiles(cartella, "*.MDB").Concat(segnaposto().Select(Function(x) Path.Combine(cartella, Path.GetFileName(x))))
             File.Delete(f)
         Next
         If Directory.Exists(Path.Combine(cartella, "stampe")) Then Directory.Delete(Path.Combine(cartella, "stampe"), True)
-        For Each f In Directory.GetFiles(sorgente).Where(Function(x) x.EndsWith(".jpg") OrElse x.EndsWith(".pdf"))
+    End Sub
+
+    ''' <summary>At the end of a test: its forms closed, and what it made beside the program removed.</summary>
+    Public Sub fine()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        pulisci()
+    End Sub
+
+    ''' <summary>A fresh CLE_db.MDB made from CLE_db.sql, the placeholders the jobs read, no stampe\ and no log.</summary>
+    Public Sub nuovo_db()
+        pulisci()
+        For Each f In segnaposto
             File.Copy(f, Path.Combine(cartella, Path.GetFileName(f)), True)
         Next
         SqliteConnection.CreateFile(db)

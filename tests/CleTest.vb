@@ -9,9 +9,7 @@ Public Class CleTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     Private Function aperto(Of T As Form)() As T

@@ -13,9 +13,7 @@ Public Class ESTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     ''' <summary>Aggiungi in the list, then the two identifiers the save asks for.</summary>

@@ -10,9 +10,7 @@ Public Class MainTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     <Fact>

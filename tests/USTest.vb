@@ -10,9 +10,7 @@ Public Class USTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
+        Aiuto.fine()
     End Sub
 
     ''' <summary>Aggiungi in the list, then the sheet filled as a user fills it.</summary>
