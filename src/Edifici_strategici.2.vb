@@ -856,7 +856,7 @@ Partial Public Class Edifici_strategici
 
             cella8 = New iTextSharp.text.pdf.PdfPCell(New Phrase(alt_2, FontFactory.GetFont("ZapfDingbats", 6)))
             cella8.Border = 0
-            cella8.Colspan = 4
+            cella8.Colspan = 3
             cella8.Rowspan = 1
             cella8.FixedHeight = 12.7
             schede2.AddCell(cella8)
