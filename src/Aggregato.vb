@@ -9,8 +9,8 @@ Partial Public Class Aggregato
 
     Public sSQL1 As String
 
-    ''' <summary>Reloads the list every time the form comes back to the front.</summary>
-    Private Sub Aggregato_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    ''' <summary>Reloads the list when it opens and every time it comes back to the front (Mono raises no Activated without a window manager).</summary>
+    Private Sub Aggregato_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Load
         DTGaggregati.Rows.Clear()
         sSQL1 = "SELECT data_as,località,ID_aggr,test,ID_AS FROM scheda_AS WHERE ID_AS LIKE ? ORDER BY ID_AS"
         Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;data source=" & Application.StartupPath & "\CLE_db.MDB;Persist Security Info=False")
@@ -51,10 +51,6 @@ Partial Public Class Aggregato
         apri_AS()
     End Sub
 
-    ''' <summary>valore 1..n checks the n-th button; 0 (nothing chosen) leaves them all unchecked.</summary>
-    Private Sub scegli(ByVal valore As Integer, ByVal ParamArray bottoni() As RadioButton)
-        If valore >= 1 And valore <= bottoni.Length Then bottoni(valore - 1).Checked = True
-    End Sub
 
     ''' <summary>
     ''' Opens a new scheda_AS filled from the row TXBcodice_AS; its TXBid_as is set, so its save

@@ -144,10 +144,4 @@ Public Class Aree_di_emergenza
         Me.Close()
     End Sub
 
-    ''' <summary>Spunta la scelta numero n (da 1) del gruppo; 0 lascia il gruppo vuoto.</summary>
-    Private Sub scegli(ByVal n As Integer, ByVal ParamArray gruppo() As RadioButton)
-        If n >= 1 And n <= gruppo.Length Then
-            gruppo(n - 1).Checked = True
-        End If
-    End Sub
 End Class

@@ -1,7 +1,8 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' The location cascade shared by the forms: region → province → comune from the table Comuni,
-''' località from the table Località. Each form's SelectedIndexChanged handlers call these.
+''' località from the table Località. Each form's SelectedIndexChanged handlers call these. And
+''' scegli, with which the lists check a sheet's stored choices when they open it.
 ''' </summary>
 Module Elenchi
 
@@ -120,6 +121,11 @@ Module Elenchi
         Finally
             conn.Close()
         End Try
+    End Sub
+
+    ''' <summary>valore 1..n checks the n-th button of the group; 0 (nothing chosen) leaves them all unchecked.</summary>
+    Public Sub scegli(ByVal valore As Integer, ByVal ParamArray bottoni() As RadioButton)
+        If valore >= 1 And valore <= bottoni.Length Then bottoni(valore - 1).Checked = True
     End Sub
 
 End Module

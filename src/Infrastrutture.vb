@@ -144,9 +144,5 @@ Public Class Infrastrutture
         Me.Close()
     End Sub
 
-    ''' <summary>Spunta l'opzione numero valore (1, 2, ...) del gruppo; 0 non ne spunta nessuna.</summary>
-    Private Sub scegli(ByVal valore As Integer, ByVal ParamArray opzioni() As RadioButton)
-        If valore >= 1 And valore <= opzioni.Length Then opzioni(valore - 1).Checked = True
-    End Sub
 
 End Class

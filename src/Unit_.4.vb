@@ -70,10 +70,6 @@ Partial Public Class Unità
         frmInfo.Show()
     End Sub
 
-    ''' <summary>valore 1..n checks the n-th button; 0 (nothing chosen) leaves them all unchecked.</summary>
-    Private Sub scegli(ByVal valore As Integer, ByVal ParamArray bottoni() As RadioButton)
-        If valore >= 1 And valore <= bottoni.Length Then bottoni(valore - 1).Checked = True
-    End Sub
 
     ''' <summary>-1 checks sì, 0 checks no.</summary>
     Private Sub sì_no(ByVal valore As Integer, ByVal sì As RadioButton, ByVal no As RadioButton)
