@@ -58,30 +58,44 @@ Module Elenchi
     End Sub
 
     ''' <summary>
-    ''' A region was chosen: its code into TXBistat1, its provinces into CMBprovincia. A combo filled
-    ''' by an opener (no item chosen) is left as it is.
+    ''' A region was chosen: its code into TXBistat1, its provinces into CMBprovincia, and the combos
+    ''' and code boxes below it (sotto) emptied. A combo filled by an opener (no item chosen) is left
+    ''' as it is.
     ''' </summary>
-    Public Sub scelta_regione(ByVal CMBregione As ComboBox, ByVal TXBistat1 As TextBox, ByVal CMBprovincia As ComboBox)
+    Public Sub scelta_regione(ByVal CMBregione As ComboBox, ByVal TXBistat1 As TextBox, ByVal CMBprovincia As ComboBox, ByVal ParamArray sotto() As Control)
         If CMBregione.SelectedIndex < 0 Then Exit Sub
         TXBistat1.Text = leggi("SELECT cod_reg FROM Comuni WHERE regione = ?", CMBregione.Text)
         riempi(CMBprovincia, "SELECT DISTINCT provincia FROM Comuni WHERE regione = ? ORDER BY provincia", CMBregione.Text)
+        svuota(sotto)
     End Sub
 
-    ''' <summary>A province was chosen: its code into TXBistat2, its comuni into CMBcomune.</summary>
-    Public Sub scelta_provincia(ByVal CMBprovincia As ComboBox, ByVal TXBistat2 As TextBox, ByVal CMBcomune As ComboBox)
+    ''' <summary>A province was chosen: its code into TXBistat2, its comuni into CMBcomune, the levels below it (sotto) emptied.</summary>
+    Public Sub scelta_provincia(ByVal CMBprovincia As ComboBox, ByVal TXBistat2 As TextBox, ByVal CMBcomune As ComboBox, ByVal ParamArray sotto() As Control)
         If CMBprovincia.SelectedIndex < 0 Then Exit Sub
         TXBistat2.Text = leggi("SELECT cod_prov FROM Comuni WHERE provincia = ?", CMBprovincia.Text)
         riempi(CMBcomune, "SELECT comune FROM Comuni WHERE provincia = ? ORDER BY comune", CMBprovincia.Text)
+        svuota(sotto)
     End Sub
 
     ''' <summary>
     ''' A comune was chosen: its code into TXBistat3 and, where the form has one, its località into
-    ''' CMBlocalità.
+    ''' CMBlocalità, whose code TXBistat4 is emptied.
     ''' </summary>
-    Public Sub scelta_comune(ByVal CMBcomune As ComboBox, ByVal TXBistat2 As TextBox, ByVal TXBistat3 As TextBox, Optional ByVal CMBlocalità As ComboBox = Nothing)
+    Public Sub scelta_comune(ByVal CMBcomune As ComboBox, ByVal TXBistat2 As TextBox, ByVal TXBistat3 As TextBox, Optional ByVal CMBlocalità As ComboBox = Nothing, Optional ByVal TXBistat4 As TextBox = Nothing)
         If CMBcomune.SelectedIndex < 0 Then Exit Sub
         TXBistat3.Text = leggi("SELECT cod_com FROM Comuni WHERE cod_prov = ? AND comune = ?", TXBistat2.Text, CMBcomune.Text)
-        If CMBlocalità IsNot Nothing Then carica_località(CMBlocalità, TXBistat2.Text, TXBistat3.Text)
+        If CMBlocalità IsNot Nothing Then
+            carica_località(CMBlocalità, TXBistat2.Text, TXBistat3.Text)
+            TXBistat4.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>Empties the code boxes and the combos (their lists too) below a new choice.</summary>
+    Private Sub svuota(ByVal controlli() As Control)
+        For Each c As Control In controlli
+            If TypeOf c Is ComboBox Then CType(c, ComboBox).Items.Clear()
+            c.Text = ""
+        Next
     End Sub
 
     ''' <summary>Lists the località of the comune cod_prov & cod_com in CMBlocalità.</summary>

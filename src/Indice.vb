@@ -10,10 +10,10 @@ Partial Public Class Indice
         carica_regioni(CMBregione)
     End Sub
     Private Sub CMBregione_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBregione.SelectedIndexChanged
-        scelta_regione(CMBregione, TXBistat1, CMBprovincia)
+        scelta_regione(CMBregione, TXBistat1, CMBprovincia, TXBistat2, CMBcomune, TXBistat3)
     End Sub
     Private Sub CMBprovincia_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBprovincia.SelectedIndexChanged
-        scelta_provincia(CMBprovincia, TXBistat2, CMBcomune)
+        scelta_provincia(CMBprovincia, TXBistat2, CMBcomune, TXBistat3)
     End Sub
     Private Sub CMBcomune_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CMBcomune.SelectedIndexChanged
         scelta_comune(CMBcomune, TXBistat2, TXBistat3)

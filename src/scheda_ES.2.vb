@@ -28,15 +28,15 @@ Partial Public Class scheda_ES
 
     'CASCATA REGIONE - PROVINCIA - COMUNE - LOCALITA'
     Private Sub CMBregione_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMBregione.SelectedIndexChanged
-        Elenchi.scelta_regione(CMBregione, TXBistat1, CMBprovincia)
+        Elenchi.scelta_regione(CMBregione, TXBistat1, CMBprovincia, TXBistat2, CMBcomune, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
 
     Private Sub CMBprovincia_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMBprovincia.SelectedIndexChanged
-        Elenchi.scelta_provincia(CMBprovincia, TXBistat2, CMBcomune)
+        Elenchi.scelta_provincia(CMBprovincia, TXBistat2, CMBcomune, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
 
     Private Sub CMBcomune_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMBcomune.SelectedIndexChanged
-        Elenchi.scelta_comune(CMBcomune, TXBistat2, TXBistat3, CMBlocalità)
+        Elenchi.scelta_comune(CMBcomune, TXBistat2, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
 
     Private Sub CMBlocalità_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMBlocalità.SelectedIndexChanged

@@ -25,13 +25,13 @@ Partial Public Class scheda_US
     End Sub
 
     Private Sub CMBregione_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBregione.SelectedIndexChanged
-        Elenchi.scelta_regione(CMBregione, TXBistat1, CMBprovincia)
+        Elenchi.scelta_regione(CMBregione, TXBistat1, CMBprovincia, TXBistat2, CMBcomune, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
     Private Sub CMBprovincia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBprovincia.SelectedIndexChanged
-        Elenchi.scelta_provincia(CMBprovincia, TXBistat2, CMBcomune)
+        Elenchi.scelta_provincia(CMBprovincia, TXBistat2, CMBcomune, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
     Private Sub CMBcomune_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBcomune.SelectedIndexChanged
-        Elenchi.scelta_comune(CMBcomune, TXBistat2, TXBistat3, CMBlocalità)
+        Elenchi.scelta_comune(CMBcomune, TXBistat2, TXBistat3, CMBlocalità, TXBistat4)
     End Sub
     Private Sub CMBlocalità_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMBlocalità.SelectedIndexChanged
         Elenchi.scelta_località(CMBlocalità, TXBistat2, TXBistat3, TXBistat4)

@@ -59,7 +59,10 @@ Public Class CleTest
 
     <Fact>
     Public Sub salva_rifiuta_senza_comune()
+        ' A comune chosen, then another region: the comune and its code are dropped.
         Forme.Indice.Show()
+        scegli_comune(Forme.Indice)
+        Forme.Indice.CMBregione.SelectedItem = "Abruzzo"
         Aiuto.rispondi(DialogResult.OK)
         Forme.Indice.BTTsalva.PerformClick()
         Assert.Contains("il comune", Aiuto.messaggi.Single())
