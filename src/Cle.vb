@@ -160,6 +160,8 @@ Public Class Cle
                 DTGcle.Columns(40).Visible = False
                 DTGcle.Columns(41).Visible = False
                 DTGcle.Columns(42).Visible = False
+                ' Fill mode shares the width out again among the columns left visible (Mono does it only on layout).
+                DTGcle.PerformLayout()
                 meta_completa()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

@@ -63,6 +63,7 @@ Public Class MainTest
         Dim stato = Forme.Cle.DTGcle.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) CStr(r.Cells(3).Value), Function(r) CStr(r.Cells("Metadati").Value))
         Assert.Equal("ko", stato("057002"))
         Assert.Equal("ok", stato("058091"))
+        Assert.All({0, 1, 2}, Sub(i) Assert.InRange(Forme.Cle.DTGcle.Columns(i).Width, 51, 1000))
     End Sub
 
     <Fact>
