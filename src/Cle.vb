@@ -69,6 +69,7 @@ Public Class Cle
     ''' </summary>
     Private Sub DTGcle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DTGcle.CellClick
         Dim riga As Int32
+        If DTGcle.CurrentCell Is Nothing Then Exit Sub
         riga = DTGcle.CurrentCell.RowIndex
         codice_CLE = DTGcle.Item(3, riga).FormattedValue
         TXBid_CLE.Text = codice_CLE
