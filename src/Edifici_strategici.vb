@@ -226,7 +226,9 @@ Partial Public Class Edifici_strategici
                         Case "3"
                             CeckEF.RBTtipo_mur_3.Checked = "true"
                         Case "0"
-                            CeckEF.RBTtipo_mur_1.Checked = "false" And CeckEF.RBTtipo_mur_2.Checked = "false" And CeckEF.RBTtipo_mur_3.Checked = "false"
+                            CeckEF.RBTtipo_mur_1.Checked = "false"
+                            CeckEF.RBTtipo_mur_2.Checked = "false"
+                            CeckEF.RBTtipo_mur_3.Checked = "false"
                     End Select
 
                     scelta_11 = DR.GetValue(33)
