@@ -26,7 +26,7 @@ Partial Public Class scheda_ES
         Dim ore, mesi As Integer
 
         'selezione n° piani totali e interrati
-        n_piani_interrati = TXBn_piani.Text
+        Integer.TryParse(TXBn_piani.Text, n_piani_interrati)
         ' With no option checked, diner_int keeps 0, so the underground check below is skipped.
         If RBTpiani_in_1.Checked = True Then
             diner_int = "0"
@@ -39,8 +39,8 @@ Partial Public Class scheda_ES
         End If
 
         'selezione ore e mesi
-        ore = TXBore_g.Text
-        mesi = TXBore_m.Text
+        If Not Integer.TryParse(TXBore_g.Text, ore) Then ore = Integer.MaxValue
+        If Not Integer.TryParse(TXBore_m.Text, mesi) Then mesi = Integer.MaxValue
 
         'controllo stringa vuota
         If TXBanno_p.Text = "" Then
@@ -176,7 +176,7 @@ Partial Public Class scheda_ES
                 TXBanno_p.BackColor = Color.Chartreuse
                 TXBanno_c.BackColor = Color.Chartreuse
                 TXBanno_int.BackColor = Color.Chartreuse
-            ElseIf anno_progetto < anno_costruzione And anno_costruzione > anno_interventi Then
+            ElseIf anno_progetto <= anno_costruzione And anno_costruzione > anno_interventi Then
                 ERR_int = vbLf & "- l'anno relativo agli interventi (campo 58) è precedente all'anno di fine costruzione (campo 53)"
                 TXBanno_c.BackColor = Color.Chartreuse
                 TXBanno_int.BackColor = Color.Chartreuse
