@@ -10,7 +10,7 @@ Partial Public Class Unità
     Private Sub aprimanuale()
         Dim prog97 As New Process
         With prog97.StartInfo
-            .Arguments = Application.StartupPath() & "\Manuale.pdf"
+            .Arguments = """" & Application.StartupPath() & "\Manuale.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
@@ -33,7 +33,7 @@ Partial Public Class Unità
     Private Sub apristruzioni()
         Dim prog98 As New Process
         With prog98.StartInfo
-            .Arguments = Application.StartupPath() & "\Istruzioni.pdf"
+            .Arguments = """" & Application.StartupPath() & "\Istruzioni.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
