@@ -116,7 +116,11 @@ Partial Public Class scheda_ES
 
     ''' <summary>Writes the form over its own row (ID_ES = TXBid_es).</summary>
     Private Sub modifica()
-        compila(TXBid_es.Text)
+        Try
+            compila(TXBid_es.Text)
+        Catch myerror As Exception
+            MessageBox.Show(myerror.Message)
+        End Try
     End Sub
 
     ''' <summary>
@@ -126,7 +130,12 @@ Partial Public Class scheda_ES
     Private Sub modifica_2()
         Dim ID_vecchio As String = TXBid_es.Text
         TXBid_es.Text = TXBid_es_m.Text
-        compila(ID_vecchio)
+        Try
+            compila(ID_vecchio)
+        Catch myerror As Exception
+            MessageBox.Show(myerror.Message)
+        End Try
+        If Not salvata Then TXBid_es.Text = ID_vecchio
     End Sub
 
     Private Sub BTTstampa_Click(sender As Object, e As EventArgs) Handles BTTstampa.Click

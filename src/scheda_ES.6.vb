@@ -1,6 +1,9 @@
 Partial Public Class scheda_ES
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>True once compila has written its row.</summary>
+    Private salvata As Boolean
+
     '********Forma codice identificativo modifica (richiamo routine sub apposita)*******
     Private Sub codiceID_mod()
         ' The region code and TXBistat4 are not part of this ID. The pieces are joined with no
@@ -20,6 +23,7 @@ Partial Public Class scheda_ES
                 'ricerca dell'ultimo id inserito e assegnazione al testo (a-field) della maschera dati
                 accessi()
                 modifica()
+                If Not salvata Then Exit Sub
                 ' TXBcheck is read only after the save and print steps, so the message reflects
                 ' its value at that point.
                 invia_stampa()
@@ -36,6 +40,7 @@ Partial Public Class scheda_ES
             If MessageBox.Show("Modificare i dati inseriti?", "", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.OK Then
                 accessi()
                 modifica_2()
+                If Not salvata Then Exit Sub
                 invia_stampa()
                 BTTstampa.Enabled = True
                 'MSG di avvenuto salvataggio in base all'indicazione dello stato del record (completo / incompleto)
@@ -57,7 +62,16 @@ Partial Public Class scheda_ES
             ' compila takes ID_ES from TXBid_es at the moment it runs, so any step that sets that
             ' box has to come before it.
             codiceID()
-            compila()
+            Try
+                compila()
+            Catch myerror As Exception
+                MessageBox.Show(myerror.Message)
+            End Try
+            If Not salvata Then
+                ' No row was written, so the sheet stays new.
+                TXBid_es.Text = ""
+                Exit Sub
+            End If
             invia_stampa()
             'MSG di avvenuto salvataggio in base all'indicazione dello stato del record (completo / incompleto)
             If TXBcheck.Text = "ok" Then
@@ -80,6 +94,7 @@ Partial Public Class scheda_ES
     Private Sub compila(Optional ByVal ID_riga As String = Nothing)
         '*******DICHIARAZIONE VARIABILI SCHEDA**********
         Dim data_es As Date
+        salvata = False
 
         '*****ASSEGNAZIONE VARIABILI
         data_es = DTPdata.Text
@@ -144,8 +159,8 @@ Partial Public Class scheda_ES
         Else
             specialis = "0"
         End If
-        ' Empty or non-numeric text raises InvalidCastException here, and nothing in this routine
-        ' catches it. Text with decimals is rounded to the nearest whole number, halves to even,
+        ' Empty or non-numeric text raises InvalidCastException here, and the callers show its
+        ' message. Text with decimals is rounded to the nearest whole number, halves to even,
         ' so 2.5 gives 2.
         i_n_piani = TXBn_piani.Text
         i_alt_totale = TXBaltezza_tot.Text
@@ -255,6 +270,7 @@ Partial Public Class scheda_ES
             'esecuzione inserimento introdotto in SQL1
             Try
                 cmd.ExecuteNonQuery()
+                salvata = True
             Catch myerror As Exception
                 MessageBox.Show(myerror.Message)
             End Try
