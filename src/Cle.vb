@@ -688,7 +688,7 @@ Public Class Cle
     Private Sub aprimanuale()
         Dim myProcess As New Process
         With myProcess.StartInfo
-            .Arguments = Application.StartupPath & "\Manuale.pdf"
+            .Arguments = """" & Application.StartupPath & "\Manuale.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
@@ -708,7 +708,7 @@ Public Class Cle
     Private Sub apristruzioni()
         Dim myProcess As New Process
         With myProcess.StartInfo
-            .Arguments = Application.StartupPath & "\Istruzioni.pdf"
+            .Arguments = """" & Application.StartupPath & "\Istruzioni.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"

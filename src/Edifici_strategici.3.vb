@@ -156,7 +156,7 @@ Partial Public Class Edifici_strategici
     Private Sub apri_pdf(ByVal nome As String)
         Dim myProcess As New Process
         With myProcess.StartInfo
-            .Arguments = Application.StartupPath & nome
+            .Arguments = """" & Application.StartupPath & nome & """"
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
