@@ -350,6 +350,7 @@ Partial Public Class scheda_AC
             If mex = Windows.Forms.DialogResult.OK Then
                 riempivuoti()
                 modifica()
+                If Not salvata Then Exit Sub
                 invia_stampa()
                 BTTstampa.Enabled = True
                 If TXBcheck.Text = "ok" Then
@@ -363,6 +364,7 @@ Partial Public Class scheda_AC
             If mex = Windows.Forms.DialogResult.OK Then
                 riempivuoti()
                 modifica_2()
+                If Not salvata Then Exit Sub
                 TXBid_ac.Text = TXBid_ac_m.Text
                 invia_stampa()
                 BTTstampa.Enabled = True
@@ -383,6 +385,11 @@ Partial Public Class scheda_AC
             riempivuoti()
             codiceID()
             compila()
+            If Not salvata Then
+                ' No row was written, so the sheet stays new.
+                TXBid_ac.Text = ""
+                Exit Sub
+            End If
             invia_stampa()
             ' The completeness message is chosen from TXBcheck as it stands after the steps above.
             If TXBcheck.Text = "ok" Then

@@ -1,6 +1,9 @@
 Partial Public Class scheda_AC
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>True once compila, modifica or modifica_2 has written its row.</summary>
+    Private salvata As Boolean
+
     ''' <summary>
     ''' Saves the sheet as a new row in scheda_AC, then hands it to invia_stampa. All parsing
     ''' happens before the connection is created. If CDate or CInt throws, the exception leaves this
@@ -139,6 +142,7 @@ Partial Public Class scheda_AC
 
         ' If opening fails, the message is shown and State stays Closed, so the command is skipped
         ' instead of throwing.
+        salvata = False
         Try
             conn.Open()
         Catch myerror As Exception
@@ -149,6 +153,7 @@ Partial Public Class scheda_AC
         If conn.State = ConnectionState.Open Then
             Try
                 comm.ExecuteNonQuery()
+                salvata = True
             Catch myerror As Exception
                 MessageBox.Show(myerror.Message)
             End Try
@@ -281,6 +286,7 @@ Partial Public Class scheda_AC
         ' identical to compila's INSERT, or updated sheets will differ from inserted ones.
         comm = New OleDb.OleDbCommand(sSQL1, conn)
 
+        salvata = False
         Try
             conn.Open()
         Catch myerror As Exception
@@ -293,6 +299,7 @@ Partial Public Class scheda_AC
             ' the same as one that succeeded.
             Try
                 comm.ExecuteNonQuery()
+                salvata = True
             Catch myerror As Exception
                 MessageBox.Show(myerror.Message)
             End Try

@@ -75,6 +75,7 @@ Partial Public Class scheda_AC
         sSQL1 = "UPDATE scheda_AC SET data_ac = '" & data_ins & "', regione = '" & Trim(Replace(regione, "'", "''")) & "',cod_reg = '" & Replace(prov_istat1, "'", "''") & "', provincia = '" & Trim(Replace(provincia, "'", "''")) & "', cod_prov = '" & Replace(prov_istat2, "'", "''") & "', comune = '" & Trim(Replace(comune, "'", "''")) & "', cod_com = '" & Replace(comu_istat1, "'", "''") & "', località = '" & Trim(Replace(localita, "'", "''")) & "', cod_local = '" & Replace(loc_istat1, "'", "''") & "', tipo_infra = '" & tipo & "', ID_infra = '" & Replace(ID_infra, "'", "''") & "', strade_a = '" & st & "', strade_b = '" & sc & "', strade_c = '" & sd & "', strade_d = '" & se & "', strade_e = '" & sf & "', strade_f = '" & special & "', largh_max = '" & larg_max & "', largh_min = '" & larg_min & "', lungh = '" & [long] & "', lungh_vuo = '" & long_vuo & "', pav_per = '" & pavimentazione & "', ost_disc = '" & ostacoli & "', n_aggreg = '" & n_aggregazione & "', n_manuf = '" & n_manufatti & "', el_ferrov = '" & ferro & "', el_pont = '" & pontat & "', el_tunn = '" & tunnel & "', el_pont_at = '" & pons & "', el_muri = '" & muri & "', pendenza = '" & pendenza & "', morf = '" & morfologia & "', ubic_sotto = '" & ubic_sotto & "', ubic_sopra = '" & ubic_sopra & "', zona_ms = '" & zona & "', inst_fran = '" & inst_fran & "', inst_liq = '" & inst_liq & "', inst_fag = '" & inst_fag & "', inst_ced = '" & inst_cedim & "', inst_cav = '" & inst_cav & "', frana_AC = '" & frana_AC & "', frana_mon = '" & frana_mon & "', frana_val = '" & frana_val & "', falda = '" & falda & "', acq_sup = '" & acque & "', pai = '" & pai & "', alluvio = '" & alluvio & "', ID_AC = '" & Replace(ID_AC_m, "'", "''") & "', test = '" & Replace(test, "'", "''") & "' WHERE ID_AC = '" & Replace(TXBid_ac.Text, "'", "''") & "'"
         Dim con As New OleDb.OleDbConnection(sConnection)
         Dim Command As New OleDb.OleDbCommand(sSQL1, con)
+        salvata = False
         Try
             con.Open()
         Catch ex As Exception
@@ -85,6 +86,7 @@ Partial Public Class scheda_AC
         If con.State = ConnectionState.Open Then
             Try
                 Command.ExecuteNonQuery()
+                salvata = True
             Catch ex2 As Exception
                 MessageBox.Show(ex2.Message)
             End Try
