@@ -4,6 +4,8 @@ Partial Public Class scheda_AS
 
     ''' <summary>The columns of scheda_AS in the order compila, modifica and Aggregato use them.</summary>
     Friend Const colonne_AS As String = "data_as,regione,cod_reg,provincia,cod_prov,comune,cod_com,località,cod_local,sezione,ID_aggr,ID_area,ID_infra_a,ID_infra_b,ID_infra_c,ID_infra_d,unità_st,edifici_st,unità_GL,murat,ca,altre_US,alt_totale,superf_m,piani_min,piani_max,lungh,n_interf,volte,rifusioni,reg_1,reg_2,reg_3,reg_4,reg_5,vuln_1,vuln_2,vuln_3,vuln_4,vuln_5,vuln_6,rinf_1,rinf_2,morf,ubic_sotto,ubic_sopra,zona_ms,inst_fran,inst_liq,inst_fag,inst_ced,inst_cav,frana_ar,frana_mon,frana_val,pai,alluvio,ID_AS,test"
+    ''' <summary>True once scrivi has written its row.</summary>
+    Private salvata As Boolean
 
     ''' <summary>
     ''' Checks run in stages: the aggregate ID first, then the floors, then the key and the save.
@@ -83,6 +85,11 @@ Partial Public Class scheda_AS
             riempivuoti()
             codiceID()
             compila()
+            If Not salvata Then
+                ' No row was written, so the sheet stays new.
+                TXBid_as.Text = ""
+                Exit Sub
+            End If
             invia_stampa()
             If TXBcheck.Text = "ok" Then
                 MessageBox.Show("I dati inseriti sono stati salvati correttamente." + vbLf + "La scheda risulta completa.", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -104,6 +111,7 @@ Partial Public Class scheda_AS
             Else
                 modifica_2()
             End If
+            If Not salvata Then Exit Sub
             invia_stampa()
             BTTstampa.Enabled = True
             If TXBcheck.Text = "ok" Then
@@ -155,9 +163,11 @@ Partial Public Class scheda_AS
             cmd.Parameters.AddWithValue("?", v)
         Next
         If ID_vecchio IsNot Nothing Then cmd.Parameters.AddWithValue("?", ID_vecchio)
+        salvata = False
         Try
             conn.Open()
             cmd.ExecuteNonQuery()
+            salvata = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -175,7 +185,7 @@ Partial Public Class scheda_AS
     Private Sub modifica_2()
         sSQL1 = "UPDATE scheda_AS SET " & colonne_AS.Replace(",", " = ?,") & " = ? WHERE ID_AS = ?"
         scrivi(TXBid_as_m.Text, TXBid_as.Text)
-        TXBid_as.Text = TXBid_as_m.Text
+        If salvata Then TXBid_as.Text = TXBid_as_m.Text
     End Sub
 
     ''' <summary>Makes the sheet's print folder, then writes the PDF (sfilestr).</summary>
