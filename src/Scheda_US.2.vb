@@ -527,6 +527,7 @@ Partial Public Class scheda_US
             If (MessageBox.Show("Modificare i dati inseriti?", "", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)) = DialogResult.OK Then
                 riempivuoti()
                 modifica()
+                If Not salvata Then Exit Sub
                 invia_stampa()
                 ' Printing is enabled only after the user confirms and the update has run.
                 BTTstampa.Enabled = True
@@ -542,6 +543,7 @@ Partial Public Class scheda_US
             If (MessageBox.Show("Modificare i dati inseriti?", "", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)) = DialogResult.OK Then
                 riempivuoti()
                 modifica_2()
+                If Not salvata Then Exit Sub
                 invia_stampa()
                 BTTstampa.Enabled = True
                 If TXBcheck.Text = "ok" Then

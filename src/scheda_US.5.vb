@@ -4,6 +4,8 @@ Partial Public Class scheda_US
 
     ''' <summary>The columns of scheda_US in the order compila, modifica and Unità.apri_US use them.</summary>
     Friend Const colonne_US As String = "data_us,regione,cod_reg,provincia,cod_prov,comune,cod_com,località,cod_local,sezione,ID_aggr,ID_unit,ID_area,ID_infra_a,ID_infra_b,ID_infra_c,ID_infra_d,indirizzo,civico,isolato,posizio,fronte,spec,specialis,n_piani,n_interr,alt_piano,alt_totale,vol_unico,superf_m,strutt_ver,tipo_mur,cord_cat,pilastri,pilotis,sopraelev,danno,stato_man,pr_pubb,pr_priv,morf,ubic_sotto,ubic_sopra,zona_ms,inst_fran,inst_liq,inst_fag,inst_ced,inst_cav,frana_ar,frana_mon,frana_val,pai,alluvio,uso_att,uso_a,uso_a_1,uso_b,uso_b_1,uso_c,uso_c_1,uso_d,uso_d_1,uso_e,uso_e_1,uso_f,uso_f_1,uso_g,uso_g_1,epoca_1,epoca_2,epoca_3,epoca_4,epoca_5,epoca_6,epoca_7,epoca_8,utilizz,occupanti,ID_US,test"
+    ''' <summary>True once scrivi has written its row.</summary>
+    Private salvata As Boolean
 
     ''' <summary>Fills the region list and the use codes (Decodifiche02) offered by CMBdestin.</summary>
     Private Sub scheda_US_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -55,6 +57,11 @@ Partial Public Class scheda_US
             riempivuoti()
             codiceID()
             compila()
+            If Not salvata Then
+                ' No row was written, so the sheet stays new.
+                TXBid_us.Text = ""
+                Exit Sub
+            End If
             invia_stampa()
             If TXBcheck.Text = "ok" Then
                 MessageBox.Show("I dati inseriti sono stati salvati correttamente." + vbLf + "La scheda risulta completa.", "", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -123,9 +130,11 @@ Partial Public Class scheda_US
             cmd.Parameters.AddWithValue("?", v)
         Next
         If ID_vecchio IsNot Nothing Then cmd.Parameters.AddWithValue("?", ID_vecchio)
+        salvata = False
         Try
             conn.Open()
             cmd.ExecuteNonQuery()
+            salvata = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -144,7 +153,7 @@ Partial Public Class scheda_US
     Private Sub modifica_2()
         sSQL1 = "UPDATE scheda_US SET " & colonne_US.Replace(",", " = ?,") & " = ? WHERE ID_US = ?"
         scrivi(TXBid_us_m.Text, TXBid_us.Text)
-        TXBid_us.Text = TXBid_us_m.Text
+        If salvata Then TXBid_us.Text = TXBid_us_m.Text
     End Sub
 
     ''' <summary>Makes the sheet's print folder, then writes the PDF (sfilestr).</summary>
