@@ -138,4 +138,13 @@ Public Class ASTest
         Assert.Equal(0, Aiuto.righe("SELECT * FROM scheda_AS"))
     End Sub
 
+    <Fact>
+    Public Sub un_inserimento_fallito_non_si_dice_salvato()
+        Aiuto.esegui("CREATE TRIGGER rifiuta BEFORE INSERT ON scheda_AS BEGIN SELECT RAISE(ABORT, 'rifiutata'); END")
+        Dim s = salvata()
+        Assert.Contains("rifiutata", Aiuto.messaggi.Last())
+        Assert.Equal("", s.TXBid_as.Text)
+        Assert.False(s.BTTstampa.Enabled)
+    End Sub
+
 End Class

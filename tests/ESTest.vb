@@ -156,4 +156,41 @@ Public Class ESTest
         Assert.Equal(0, Aiuto.righe("SELECT * FROM scheda_ES"))
     End Sub
 
+    <Fact>
+    Public Sub anni_e_ore_fuori_regola_non_si_salvano()
+        Dim s = nuova_scheda("001")
+        s.RBTinterv_sì.Checked = True
+        s.TXBanno_p.Text = "2000"
+        s.TXBanno_c.Text = "2000"
+        s.TXBanno_int.Text = "1990"
+        s.TXBore_g.Text = ""
+        salva(s)
+        Assert.Contains("(campo 58) è precedente", Aiuto.messaggi.Single())
+        Assert.Contains("(campo 55)", Aiuto.messaggi.Single())
+        Assert.Equal(0, Aiuto.righe("SELECT * FROM scheda_ES"))
+    End Sub
+
+    <Fact>
+    Public Sub un_altezza_vuota_non_si_salva_e_la_scheda_resta_nuova()
+        Dim s = nuova_scheda("001")
+        s.TXBaltezza_tot.Text = ""
+        salva(s)
+        Assert.DoesNotContain(Aiuto.messaggi, Function(m) m.Contains("salvati correttamente"))
+        Assert.Equal("", s.TXBid_es.Text)
+        Assert.False(s.BTTstampa.Enabled)
+        s.TXBaltezza_tot.Text = "9"
+        salva(s)
+        Assert.Equal(1, Aiuto.righe("SELECT * FROM scheda_ES WHERE ID_ES = ?", ID_1))
+    End Sub
+
+    <Fact>
+    Public Sub senza_database_una_modifica_non_si_dice_salvata()
+        salva(nuova_scheda("001")).Close()
+        Dim s = modifica()
+        File.Delete(Aiuto.db)
+        salva(s)
+        Assert.Contains("CLE_db", Aiuto.messaggi.Last())
+        Assert.False(s.BTTstampa.Enabled)
+    End Sub
+
 End Class

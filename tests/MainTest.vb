@@ -99,4 +99,15 @@ Public Class MainTest
         Assert.True(Forme.main.Visible)
     End Sub
 
+    <Fact>
+    Public Sub un_clic_sull_intestazione_di_una_lista_senza_righe_non_sceglie_nulla()
+        Aiuto.esegui("INSERT INTO Indice VALUES ('01/02/2024','Lazio','12','Rieti','057','Amatrice','002','C','U','R','057002')")
+        Aiuto.attiva(Forme.Cle)
+        Assert.Equal(0, Forme.Cle.DTGcle.Rows.Count)
+        ' Mono's grid raises no CellClick for a header; the Windows grid does, with row -1.
+        Dim gestore = GetType(Cle).GetMethod("DTGcle_CellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        gestore.Invoke(Forme.Cle, {Forme.Cle.DTGcle, New DataGridViewCellEventArgs(0, -1)})
+        Assert.False(Forme.Cle.BTTmodifica.Enabled)
+    End Sub
+
 End Class
