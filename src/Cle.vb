@@ -69,6 +69,7 @@ Public Class Cle
     ''' </summary>
     Private Sub DTGcle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DTGcle.CellClick
         Dim riga As Int32
+        If DTGcle.CurrentCell Is Nothing Then Exit Sub
         riga = DTGcle.CurrentCell.RowIndex
         codice_CLE = DTGcle.Item(3, riga).FormattedValue
         TXBid_CLE.Text = codice_CLE
@@ -687,7 +688,7 @@ Public Class Cle
     Private Sub aprimanuale()
         Dim myProcess As New Process
         With myProcess.StartInfo
-            .Arguments = Application.StartupPath & "\Manuale.pdf"
+            .Arguments = """" & Application.StartupPath & "\Manuale.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
@@ -707,7 +708,7 @@ Public Class Cle
     Private Sub apristruzioni()
         Dim myProcess As New Process
         With myProcess.StartInfo
-            .Arguments = Application.StartupPath & "\Istruzioni.pdf"
+            .Arguments = """" & Application.StartupPath & "\Istruzioni.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
