@@ -67,7 +67,7 @@ Public Class Cle
     ''' Handles CellClick, so a click on any cell selects the analysis. Column 3 is the hidden
     ''' ID_CLE, and its value becomes the id every row action uses.
     ''' </summary>
-    Private Sub DTGcle_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DTGcle.CellClick
+    Private Sub DTGcle_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DTGcle.CellClick
         Dim riga As Int32
         If DTGcle.CurrentCell Is Nothing Then Exit Sub
         riga = DTGcle.CurrentCell.RowIndex

@@ -105,7 +105,7 @@ Public Class MainTest
         Aiuto.attiva(Forme.Cle)
         Assert.Equal(0, Forme.Cle.DTGcle.Rows.Count)
         ' Mono's grid raises no CellClick for a header; the Windows grid does, with row -1.
-        Dim gestore = GetType(Cle).GetMethod("DTGcle_CellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim gestore = GetType(Cle).GetMethod("DTGcle_CellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         gestore.Invoke(Forme.Cle, {Forme.Cle.DTGcle, New DataGridViewCellEventArgs(0, -1)})
         Assert.False(Forme.Cle.BTTmodifica.Enabled)
     End Sub
