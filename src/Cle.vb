@@ -741,7 +741,7 @@ Public Class Cle
     ''' <summary>
     ''' Closing this screen brings back the main form.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Cle_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         main.Show()
     End Sub
 

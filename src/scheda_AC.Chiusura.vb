@@ -10,7 +10,7 @@ Partial Public Class scheda_AC
     ''' Runs on every close path, including BTTchiudi, so Infrastrutture always comes back into
     ''' view.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub scheda_AC_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Infrastrutture.Show()
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class scheda_AE
     ''' <summary>
     ''' Runs on every close, including the button's Me.Close, so the list always reappears.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub scheda_AE_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Forms.Aree_di_emergenza.Show()
     End Sub
 

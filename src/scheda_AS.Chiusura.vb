@@ -9,7 +9,7 @@ Partial Public Class scheda_AS
     ''' <summary>
     ''' Runs on the window's close command and on Me.Close in BTTchiudi_Click alike.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub scheda_AS_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Aggregato.Show()
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public Class scheda_ES
     ''' <summary>
     ''' Runs for every close, including Me.Close from the button, so the list reappears.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub scheda_ES_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Edifici_strategici.Show()
     End Sub
 End Class

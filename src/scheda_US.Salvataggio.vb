@@ -48,7 +48,7 @@ Partial Public Class scheda_US
         Me.Close()
         Unità.Show()
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub scheda_US_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Unità.Show()
     End Sub
 
