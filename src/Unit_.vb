@@ -8,18 +8,18 @@ Partial Public Class Unità
 
    
     Private Sub aprimanuale()
-        Dim prog97 As New Process
-        With prog97.StartInfo
+        Dim myProcess As New Process
+        With myProcess.StartInfo
             .Arguments = """" & Application.StartupPath() & "\Manuale.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
         End With
-        prog97.Start()
+        myProcess.Start()
         ' Close and Dispose only release this Process object; the reader that was started keeps
         ' running.
-        prog97.Close()
-        prog97.Dispose()
+        myProcess.Close()
+        myProcess.Dispose()
     End Sub
 
 
@@ -31,16 +31,16 @@ Partial Public Class Unità
         apristruzioni()
     End Sub
     Private Sub apristruzioni()
-        Dim prog98 As New Process
-        With prog98.StartInfo
+        Dim myProcess As New Process
+        With myProcess.StartInfo
             .Arguments = """" & Application.StartupPath() & "\Istruzioni.pdf"""
             .UseShellExecute = True
             .WindowStyle = ProcessWindowStyle.Normal
             .FileName = "AcroRd32.exe"
         End With
-        prog98.Start()
-        prog98.Close()
-        prog98.Dispose()
+        myProcess.Start()
+        myProcess.Close()
+        myProcess.Dispose()
     End Sub
 
     Private Sub TSBimporta_Click(sender As Object, e As EventArgs) Handles TSBimporta.Click
