@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 6: the AC list (Infrastrutture) and the AC sheet (scheda_AC), through the forms, on the
+''' The AC list (Infrastrutture) and the AC sheet (scheda_AC), through the forms, on the
 ''' CLE 057002 (Lazio, Rieti, Amatrice).
 ''' </summary>
 Public Class ACTest

@@ -1,4 +1,4 @@
-''' <summary>Issue 8: the Aggregato list and the AS sheet (save, duplicate, reopen, edit, re-key, print, refusals).</summary>
+''' <summary>The Aggregato list and the AS sheet (save, duplicate, reopen, edit, re-key, print, refusals).</summary>
 Public Class ASTest
     Implements IDisposable
 

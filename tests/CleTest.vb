@@ -1,6 +1,6 @@
 Imports Mono.Data.Sqlite
 
-''' <summary>Issue 3: the CLE header (Indice), its metadata, export and import, through the program's forms.</summary>
+''' <summary>The CLE header (Indice), its metadata, export and import, through the program's forms.</summary>
 Public Class CleTest
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-''' <summary>Issue 4: the ES list (Edifici_strategici) and the ES sheet (scheda_ES).</summary>
+''' <summary>The ES list (Edifici_strategici) and the ES sheet (scheda_ES).</summary>
 Public Class ESTest
     Implements IDisposable
 

@@ -1,7 +1,7 @@
 Imports System.Globalization
 Imports System.Threading
 
-''' <summary>Issue 2: main, the Informazioni box, the manuals, and the Cle list's own jobs.</summary>
+''' <summary>main, the Informazioni box, the manuals, and the Cle list's own jobs.</summary>
 Public Class MainTest
     Implements IDisposable
 

@@ -1,4 +1,4 @@
-''' <summary>Issue 5: the Unità list, the US sheet (save, duplicate, reopen, edit, re-key, print, refusals) and Importa_US.</summary>
+''' <summary>The Unità list, the US sheet (save, duplicate, reopen, edit, re-key, print, refusals) and Importa_US.</summary>
 Public Class USTest
     Implements IDisposable
 
