@@ -246,10 +246,11 @@ Partial Public Class scheda_ES
                 TXBdata_a1.BackColor = Color.Chartreuse
                 TXBdata_a2.BackColor = Color.Chartreuse
                 TXBdata_a3.BackColor = Color.Chartreuse
-            ElseIf mese_ev_c = 0 Or TXBdata_a3.TextLength = 4 And mese_ev_c < DTPdata.Value.Year Then
+            ElseIf TXBdata_a3.TextLength = 4 And mese_ev_c < DTPdata.Value.Year Then
                 ' The event year is compared with the construction year when one is given,
                 ' otherwise with the design year. If both are 0, nothing can be earlier. An empty
-                ' event year with a design year set is reported as earlier than design.
+                ' or shorter event year is flagged by the next branch, as the date could not be cut
+                ' into day, month and year when the sheet is reopened or printed.
                 If anno_costruzione = "0" Then
                     If mese_ev_c < anno_progetto Then
                         ERR_anno_ev1 = vbLf & "- l'anno dell'evento subito (campo 67) è precedente alla data di progettazione"
@@ -265,7 +266,7 @@ Partial Public Class scheda_ES
                         TXBdata_a3.BackColor = Color.Chartreuse
                     End If
                 End If
-            ElseIf TXBdata_a3.TextLength < 4 And TXBdata_a3.TextLength > 0 Then
+            ElseIf TXBdata_a3.TextLength < 4 Then
                 ERR_datab = vbLf & "- la data inserita al campo 67"
                 TXBdata_a1.BackColor = Color.Chartreuse
                 TXBdata_a2.BackColor = Color.Chartreuse
@@ -311,7 +312,7 @@ Partial Public Class scheda_ES
                 TXBdata_b1.BackColor = Color.Chartreuse
                 TXBdata_b2.BackColor = Color.Chartreuse
                 TXBdata_b3.BackColor = Color.Chartreuse
-            ElseIf anno_ev_c = 0 Or TXBdata_b3.TextLength = 4 And anno_ev_c < DTPdata.Value.Year Then
+            ElseIf TXBdata_b3.TextLength = 4 And anno_ev_c < DTPdata.Value.Year Then
                 If anno_costruzione = "0" Then
                     If anno_ev_c < anno_progetto Then
                         ERR_anno_ev2 = vbLf & "- l'anno dell'evento subito (campo 70) è precedente alla data di progettazione"
@@ -327,7 +328,7 @@ Partial Public Class scheda_ES
                         TXBdata_b3.BackColor = Color.Chartreuse
                     End If
                 End If
-            ElseIf TXBdata_b3.TextLength < 4 And TXBdata_b3.TextLength > 0 Then
+            ElseIf TXBdata_b3.TextLength < 4 Then
                 ERR_data_ev2 = vbLf & "- la data inserita al campo 70"
                 TXBdata_b1.BackColor = Color.Chartreuse
                 TXBdata_b2.BackColor = Color.Chartreuse
@@ -373,7 +374,7 @@ Partial Public Class scheda_ES
                 TXBdata_c1.BackColor = Color.Chartreuse
                 TXBdata_c2.BackColor = Color.Chartreuse
                 TXBdata_c3.BackColor = Color.Chartreuse
-            ElseIf data_int3 = 0 Or TXBdata_c3.TextLength = 4 And data_int3 < DTPdata.Value.Year Then
+            ElseIf TXBdata_c3.TextLength = 4 And data_int3 < DTPdata.Value.Year Then
                 If anno_costruzione = "0" Then
                     If data_int3 < anno_progetto Then
                         ERR_anno_ev3 = vbLf & "- l'anno dell'evento subito (campo 73) è precedente alla data di progettazione"
@@ -389,7 +390,7 @@ Partial Public Class scheda_ES
                         TXBdata_c3.BackColor = Color.Chartreuse
                     End If
                 End If
-            ElseIf TXBdata_c3.TextLength < 4 And TXBdata_c3.TextLength > 0 Then
+            ElseIf TXBdata_c3.TextLength < 4 Then
                 ERR_data_ev3 = vbLf & "- la data inserita al campo 73"
                 TXBdata_c1.BackColor = Color.Chartreuse
                 TXBdata_c2.BackColor = Color.Chartreuse

@@ -171,6 +171,18 @@ Public Class ESTest
     End Sub
 
     <Fact>
+    Public Sub un_evento_senza_anno_non_si_salva()
+        Dim s = nuova_scheda("001")
+        s.CMBevento_2.SelectedIndex = 1
+        s.TXBdata_b1.Text = "05"
+        s.TXBdata_b2.Text = "06"
+        s.TXBdata_b3.Text = ""
+        salva(s)
+        Assert.Contains("campo 70", Aiuto.messaggi.Single())
+        Assert.Equal(0, Aiuto.righe("SELECT * FROM scheda_ES"))
+    End Sub
+
+    <Fact>
     Public Sub un_altezza_vuota_non_si_salva_e_la_scheda_resta_nuova()
         Dim s = nuova_scheda("001")
         s.TXBaltezza_tot.Text = ""
