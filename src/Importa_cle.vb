@@ -163,12 +163,13 @@ Partial Public Class Importa_cle
                 DTGnew.ReadOnly = True
 
                 Dim myrowCols = ds_new.Rows
+                ' Only a source that was read replaces the local rows.
+                copia_metadati()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
 
         End If
-        copia_metadati()
 
     End Sub
 

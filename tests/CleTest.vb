@@ -159,6 +159,20 @@ Public Class CleTest
     End Sub
 
     <Fact>
+    Public Sub importa_da_un_file_che_non_si_legge_non_toglie_i_metadati()
+        Aiuto.nuova_CLE()
+        Dim percorso = Path.Combine(Path.GetTempPath(), "CLE_altra_forma.mdb")
+        File.Copy(Aiuto.db, percorso, True)
+        Using conn As New SqliteConnection("Data Source=" & percorso)
+            conn.Open()
+            Call New SqliteCommand("DROP TABLE Metadati; CREATE TABLE Metadati (codice TEXT)", conn).ExecuteNonQuery()
+        End Using
+        importa(percorso)
+        Assert.Contains("id_metadato", Aiuto.messaggi.Single())
+        Assert.Equal(1, Aiuto.righe("SELECT * FROM Metadati WHERE id_metadato = '057002M1'"))
+    End Sub
+
+    <Fact>
     Public Sub importa_crea_il_segnaposto_senza_tabella_Metadati()
         Aiuto.nuova_CLE()
         Aiuto.esegui("UPDATE Metadati SET genealogia = 'locale'")
